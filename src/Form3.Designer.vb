@@ -1,0 +1,63 @@
+Partial Class frmKalkulatorWynagrodzeń
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnZwolnienia As System.Windows.Forms.Button
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDniWynagrodzeniaChorobowego100 As System.Windows.Forms.Label
+    Friend WithEvents lblDniWynagrodzeniaChorobowego80 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDniZasiłkuChorobowego100 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents lblDniZasiłkuChorobowego80 As System.Windows.Forms.Label
+    Friend WithEvents lblDniZasiłkuChorobowego70 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents lblIlośćDniChoroby As System.Windows.Forms.Label
+    Friend WithEvents btnSkładnikiMiesięczne As System.Windows.Forms.Button
+    Friend WithEvents btnSkładnikiKwartalne As System.Windows.Forms.Button
+    Friend WithEvents btnSkładnikiRoczne As System.Windows.Forms.Button
+    Friend WithEvents lblOkresRozliczeniowyMiesiąc As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents lblOkresRozliczeniowyRok As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents lblSumaWynagrodzenieStałychZmiennych As System.Windows.Forms.Label
+    Friend WithEvents lblPodstawaWynagrodzenie As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblPierwszyRokPracy As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents cmbEtatDrugie As System.Windows.Forms.ComboBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents chbPracownikMłodociany As System.Windows.Forms.CheckBox
+    Friend WithEvents chbPierwszyRokPracy As System.Windows.Forms.CheckBox
+    Friend WithEvents lblWynagrodzenieZasadnicze As System.Windows.Forms.Label
+    Friend WithEvents lblZasiłekChorobowy As System.Windows.Forms.Label
+    Friend WithEvents lblWynagrodzenieChorobowe As System.Windows.Forms.Label
+    Friend WithEvents btnWynagrodzenieZaBM As System.Windows.Forms.Button
+    Friend WithEvents lblIlośćMiesięcyDoŚredniej As System.Windows.Forms.Label
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblIlośćMiesięcyDoŚredniejZasiłek As System.Windows.Forms.Label
+    Friend WithEvents lblPodstawaZasiłek As System.Windows.Forms.Label
+    Friend WithEvents lblSumaZasiłekStałychZmiennych As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents lblRokRozliczeniowyKwartalny As System.Windows.Forms.Label
+    Friend WithEvents lblMiesiącRozliczeniowyKwartalny As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+
+End Class

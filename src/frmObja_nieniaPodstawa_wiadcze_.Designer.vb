@@ -1,0 +1,339 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmObjaśnieniaPodstawaŚwiadczeń
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmObjaśnieniaPodstawaŚwiadczeń))
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.BtnZakończ = New System.Windows.Forms.Button()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.lblKońcowy = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TextBox1
+        '
+        Me.TextBox1.BackColor = System.Drawing.Color.SeaShell
+        Me.TextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TextBox1.Enabled = False
+        Me.TextBox1.Location = New System.Drawing.Point(0, 0)
+        Me.TextBox1.Multiline = True
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(707, 2801)
+        Me.TextBox1.TabIndex = 127
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.Color.SeaShell
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(40, 9)
+        Me.PictureBox1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(99, 36)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 138
+        Me.PictureBox1.TabStop = False
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.SeaShell
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label2.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label2.Location = New System.Drawing.Point(58, 112)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(630, 81)
+        Me.Label2.TabIndex = 135
+        Me.Label2.Text = resources.GetString("Label2.Text")
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.SeaShell
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label1.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label1.Location = New System.Drawing.Point(37, 91)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(651, 21)
+        Me.Label1.TabIndex = 134
+        Me.Label1.Text = "Informacje wstępne"
+        '
+        'Label53
+        '
+        Me.Label53.BackColor = System.Drawing.Color.SeaShell
+        Me.Label53.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label53.Location = New System.Drawing.Point(122, 53)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(504, 28)
+        Me.Label53.TabIndex = 133
+        Me.Label53.Text = "Ustalenie podstawy świadczeń chorobowych"
+        Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label5
+        '
+        Me.Label5.BackColor = System.Drawing.Color.SeaShell
+        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label5.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label5.Location = New System.Drawing.Point(58, 229)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(630, 251)
+        Me.Label5.TabIndex = 140
+        Me.Label5.Text = resources.GetString("Label5.Text")
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.SeaShell
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label6.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label6.Location = New System.Drawing.Point(37, 208)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(651, 21)
+        Me.Label6.TabIndex = 139
+        Me.Label6.Text = "Wynagrodzenia chorobowe a zasiłki chorobowe i opiekuńcze"
+        '
+        'Label7
+        '
+        Me.Label7.BackColor = System.Drawing.Color.SeaShell
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label7.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label7.Location = New System.Drawing.Point(58, 528)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(630, 280)
+        Me.Label7.TabIndex = 142
+        Me.Label7.Text = resources.GetString("Label7.Text")
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.Color.SeaShell
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label8.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label8.Location = New System.Drawing.Point(37, 507)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(651, 21)
+        Me.Label8.TabIndex = 141
+        Me.Label8.Text = "Wynagrodzenia stałe i zmienne"
+        '
+        'Label9
+        '
+        Me.Label9.BackColor = System.Drawing.Color.SeaShell
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label9.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label9.Location = New System.Drawing.Point(58, 853)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(630, 870)
+        Me.Label9.TabIndex = 144
+        Me.Label9.Text = resources.GetString("Label9.Text")
+        '
+        'Label10
+        '
+        Me.Label10.BackColor = System.Drawing.Color.SeaShell
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label10.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label10.Location = New System.Drawing.Point(37, 832)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(651, 21)
+        Me.Label10.TabIndex = 143
+        Me.Label10.Text = "Dane dotyczące poprzednich miesięcy - kalendarz"
+        '
+        'Label11
+        '
+        Me.Label11.BackColor = System.Drawing.Color.SeaShell
+        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label11.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label11.Location = New System.Drawing.Point(65, 1765)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(630, 401)
+        Me.Label11.TabIndex = 146
+        Me.Label11.Text = resources.GetString("Label11.Text")
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.SeaShell
+        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label12.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label12.Location = New System.Drawing.Point(44, 1744)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(651, 21)
+        Me.Label12.TabIndex = 145
+        Me.Label12.Text = "Urlop wypoczynkowy"
+        '
+        'Label13
+        '
+        Me.Label13.BackColor = System.Drawing.Color.SeaShell
+        Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label13.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label13.Location = New System.Drawing.Point(65, 2206)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(630, 146)
+        Me.Label13.TabIndex = 148
+        Me.Label13.Text = resources.GetString("Label13.Text")
+        '
+        'Label14
+        '
+        Me.Label14.BackColor = System.Drawing.Color.SeaShell
+        Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label14.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label14.Location = New System.Drawing.Point(44, 2185)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(651, 21)
+        Me.Label14.TabIndex = 147
+        Me.Label14.Text = "Procent składki ubezpieczeń społecznych"
+        '
+        'Label15
+        '
+        Me.Label15.BackColor = System.Drawing.Color.SeaShell
+        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label15.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label15.Location = New System.Drawing.Point(65, 2392)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(630, 326)
+        Me.Label15.TabIndex = 150
+        Me.Label15.Text = resources.GetString("Label15.Text")
+        '
+        'Label16
+        '
+        Me.Label16.BackColor = System.Drawing.Color.SeaShell
+        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label16.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label16.Location = New System.Drawing.Point(44, 2371)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(651, 21)
+        Me.Label16.TabIndex = 149
+        Me.Label16.Text = "Nowo zatrudniony pracownik"
+        '
+        'BtnZakończ
+        '
+        Me.BtnZakończ.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.BtnZakończ.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.BtnZakończ.Location = New System.Drawing.Point(68, 2739)
+        Me.BtnZakończ.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BtnZakończ.Name = "BtnZakończ"
+        Me.BtnZakończ.Size = New System.Drawing.Size(141, 33)
+        Me.BtnZakończ.TabIndex = 161
+        Me.BtnZakończ.TabStop = False
+        Me.BtnZakończ.Text = "Zamknij"
+        Me.BtnZakończ.UseVisualStyleBackColor = True
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.BackColor = System.Drawing.Color.SeaShell
+        Me.Label17.Location = New System.Drawing.Point(68, 2148)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(0, 13)
+        Me.Label17.TabIndex = 162
+        '
+        'lblKońcowy
+        '
+        Me.lblKońcowy.AutoSize = True
+        Me.lblKońcowy.BackColor = System.Drawing.Color.SeaShell
+        Me.lblKońcowy.Location = New System.Drawing.Point(68, 2185)
+        Me.lblKońcowy.Name = "lblKońcowy"
+        Me.lblKońcowy.Size = New System.Drawing.Size(0, 13)
+        Me.lblKońcowy.TabIndex = 164
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.Color.SeaShell
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label3.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label3.Location = New System.Drawing.Point(65, 2775)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(630, 26)
+        Me.Label3.TabIndex = 197
+        '
+        'frmObjaśnieniaPodstawaŚwiadczeń
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(724, 660)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lblKońcowy)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.BtnZakończ)
+        Me.Controls.Add(Me.Label15)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label53)
+        Me.Controls.Add(Me.TextBox1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmObjaśnieniaPodstawaŚwiadczeń"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Objaśnienia"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents BtnZakończ As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents lblKońcowy As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmSkładnikiKwartalne
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnObliczMiesiąc4 As System.Windows.Forms.Button
+    Friend WithEvents nmrProcent4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grbProcentMiesiąc3 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnObliczMiesiąc3 As System.Windows.Forms.Button
+    Friend WithEvents nmrProcent3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents grbProcentMiesiąc2 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnObliczMiesiąc2 As System.Windows.Forms.Button
+    Friend WithEvents nmrProcent2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblKomunikatIlośćDni As System.Windows.Forms.Label
+    Friend WithEvents lblIlośćMiesięcyDoŚredniej As System.Windows.Forms.Label
+    Friend WithEvents btnPrzywróćDomyślne As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtMiałPrzepracowaćKwartał1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrzepracował1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblKwartał1 As System.Windows.Forms.Label
+    Friend WithEvents btnZmieńDniPracy As System.Windows.Forms.Button
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtMiałPrzepracowaćKwartał4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrzepracował4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblKwartał4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtMiałPrzepracowaćKwartał3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrzepracował3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblKwartał3 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtMiałPrzepracowaćKwartał2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrzepracował2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblKwartał2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnPrzepisz2 As System.Windows.Forms.Button
+    Friend WithEvents lblSumaZasiłekPrzyjmowany As System.Windows.Forms.Label
+    Friend WithEvents lblSumaWynagrodzeniePrzyjmowane As System.Windows.Forms.Label
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtZasiłekPrzyjmowane4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtWynagrodzeniePrzyjmowane4 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtZasiłekPrzyjmowane3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtWynagrodzeniePrzyjmowane3 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtZasiłekPrzyjmowane2 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmWynagrodzenieZaBM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label53 As Label
+    Friend WithEvents btnZapiszZamknij As Button
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents txtWynagrodzenieNiepotrącane As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents txtWynagrodzeniePotrącane As TextBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents txtInneNiepotrącane As TextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents rdbWybór31 As RadioButton
+    Friend WithEvents rdbWybór30 As RadioButton
+    Friend WithEvents txtPremieNiepotrącane As TextBox
+    Friend WithEvents txtPremiePotrącane As TextBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents txtLiczbaGodzinDoPrzepracowania As TextBox
+    Friend WithEvents txtLiczbaGodzNieobecności As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents txtInneLPOskładkowaneOpodatkowane As TextBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents txtInneLPOskładkowane As TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents txtInneLPOpodatkowane As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents txtInnePotrącane As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents btnObjaśnienia As Button
+    Friend WithEvents lblLiczbaDniDoPrzepracowania As Label
+    Friend WithEvents lblLiczbaDniChoroby As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents lblPotrąceniaNiezasiłkowe As Label
+    Friend WithEvents lblPotrąceniaZasiłkowe As Label
+    Friend WithEvents Label64 As Label
+    Friend WithEvents lblOkresRozliczeniowyRok As Label
+    Friend WithEvents lblOkresRozliczeniowyMiesiąc As Label
+    Friend WithEvents Label63 As Label
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents lblWynagrodzenie As Label
+    Friend WithEvents lblTekstWynagrodzenie As Label
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents btnJedenDzieńPracy As Button
+    Friend WithEvents GroupBox7 As GroupBox
+End Class

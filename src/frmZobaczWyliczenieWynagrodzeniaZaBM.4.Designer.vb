@@ -1,0 +1,4 @@
+Partial Class frmZobaczWyliczenieWynagrodzeniaZaBM
+    Inherits System.Windows.Forms.Form
+
+End Class

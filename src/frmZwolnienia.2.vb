@@ -1,0 +1,4 @@
+Partial Public Class frmZwolnienia
+    Inherits System.Windows.Forms.Form
+
+End Class
