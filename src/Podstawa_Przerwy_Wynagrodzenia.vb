@@ -35,7 +35,7 @@ Public Class frmJedenDzieńPracy
     ''' <summary>
     ''' The checkbox is also handled here, so toggling the bonus recalculates the result.
     ''' </summary>
-    Private Sub txtIlośćGodzPrzepracowanych_TextChanged(sender As Object, e As EventArgs) Handles txtIlośćGodzinPrzepracowanych.TextChanged, txtIlośćGodzinPrzepracowanych.TextChanged, chbUwzględniajPremię.CheckedChanged
+    Private Sub txtIlośćGodzPrzepracowanych_TextChanged(sender As Object, e As EventArgs) Handles txtIlośćGodzinPrzepracowanych.TextChanged, chbUwzględniajPremię.CheckedChanged
         Call Wyliczenie()
         'Sprawdzono i załączono 19.12.2020.
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' Sets up the twelve monthly rows from the day counts on frmKalkulatorWynagrodzeń. The benefit
     ''' and wage groups are decided independently, so either, both or neither can stay editable.
     ''' </summary>
-    Private Sub frmSkładnikiMiesięczne_Load(sender As Object, e As EventArgs)
+    Private Sub frmSkładnikiMiesięczne_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         WpisMiesięcy()
 

@@ -184,7 +184,7 @@ Partial Public Class frmKalkulatorWynagrodzeń : Inherits System.Windows.Forms.F
         Dim miesiącZatrudnienia, miesiącOkresZatrudnienia, dzieńZatrudnienia, rokPracownika, rokRozliczenia As Integer
         miesiącZatrudnienia = Month(dtpDzieńZatrudnienia.Value)
         rokPracownika = Year(dtpDzieńZatrudnienia.Value)
-        dzieńZatrudnienia = Day(dtpDzieńZatrudnienia.Value)
+        dzieńZatrudnienia = DateAndTime.Day(dtpDzieńZatrudnienia.Value)
         rokRozliczenia = lblOkresRozliczeniowyRok.Text
         Dim miesiącRozliczenia As String = lblOkresRozliczeniowyMiesiąc.Text
 

@@ -482,7 +482,7 @@ Partial Public Class frmSkładnikiKwartalne
 
         ' The last four characters are taken as the year, so the quarter label must end with a
         ' four-digit year.
-        strRokPomocniczy = Right(lblKwartał1.Text, 4)
+        strRokPomocniczy = Strings.Right(lblKwartał1.Text, 4)
 
         ' Must run after the three values above are set, because it reads them, and before
         ' Przelicz, so the day counts for this quarter are in place.
@@ -523,7 +523,7 @@ Partial Public Class frmSkładnikiKwartalne
 
         strKwartałZnaki = Mid(strKwartałZnaki, 1, 3)
 
-        strRokPomocniczy = Right(lblKwartał2.Text, 4)
+        strRokPomocniczy = Strings.Right(lblKwartał2.Text, 4)
 
         LiczbaDniDoKońcaKwartału()
 
@@ -558,7 +558,7 @@ Partial Public Class frmSkładnikiKwartalne
 
         strKwartałZnaki = Mid(strKwartałZnaki, 1, 3)
 
-        strRokPomocniczy = Right(lblKwartał3.Text, 4)
+        strRokPomocniczy = Strings.Right(lblKwartał3.Text, 4)
 
         LiczbaDniDoKońcaKwartału()
 
@@ -593,7 +593,7 @@ Partial Public Class frmSkładnikiKwartalne
 
         strKwartałZnaki = Mid(strKwartałZnaki, 1, 3)
 
-        strRokPomocniczy = Right(lblKwartał4.Text, 4)
+        strRokPomocniczy = Strings.Right(lblKwartał4.Text, 4)
 
         LiczbaDniDoKońcaKwartału()
 

@@ -211,7 +211,7 @@ Partial Public Class frmSkładnikiKwartalne
                 Case 12
                     strMiesiąc = "grudnia"
             End Select
-            lblDataZatrudnieniaPracownikaText.Text = "Pracownik zatrudniony w dniu " & Day(frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia.Value) & " " & strMiesiąc & " " & Year(frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia.Value)
+            lblDataZatrudnieniaPracownikaText.Text = "Pracownik zatrudniony w dniu " & DateAndTime.Day(frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia.Value) & " " & strMiesiąc & " " & Year(frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia.Value)
         End If
 
     End Function

@@ -5,10 +5,7 @@ Partial Public Class frmSkładnikiZmienne
 	''' Per-month results are kept as form fields between calls, and each recalculation overwrites
 	''' them.
 	''' </summary>
-	Public dblZmienneWynagrodzenieMiesiąc8, dblZmienneWynagrodzenieMiesiąc9, dblZmienneWynagrodzenieMiesiąc10,
-			dblZmienneZasiłekMiesiąc8, dblZmienneZasiłekMiesiąc9, dblZmienneZasiłekMiesiąc10,
-			dblZmienneFaktycznyZasiłekMiesiąc8, dblZmienneFaktycznyZasiłekMiesiąc9, dblZmienneFaktycznyZasiłekMiesiąc10,
-			dblZmienneUbezpieczenieMiesiąc8, dblZmienneUbezpieczenieMiesiąc9, dblZmienneUbezpieczenieMiesiąc10 As Double
+	Public dblZmienneWynagrodzenieMiesiąc8 As Double
 #Region "Miesiąc 8"
 	''' <summary>
 	''' Recomputes the month 8 benefit base from this form and the monthly form, updates the result

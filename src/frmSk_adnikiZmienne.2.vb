@@ -7,7 +7,7 @@ Partial Public Class frmSkładnikiZmienne
     ''' reflects whatever those forms hold when this form loads. It must run before any TextChanged
     ''' calculation, since it fills the empty boxes with zero.
     ''' </summary>
-    Private Sub frmSkładnikiZmienne_Load(sender As Object, e As EventArgs)
+    Private Sub frmSkładnikiZmienne_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'skopiuj nazwy miesięcy z formularza frmSkładniki
         lblMiesiąc1.Text = My.Forms.frmSkładnikiMiesięczne.lblMiesiąc1.Text

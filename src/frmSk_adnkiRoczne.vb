@@ -36,7 +36,7 @@ Public Class frmSkładnkiRoczne
         double.TryParse(lblPodstawaZasiłekRoczne.Text, dblPodstawaZasiłków)
         frmKalkulatorWynagrodzeń.lblSumaSkładnikówRocznychWynagrodzenia.Text = dblPodstawaWynagrodzeń.ToString("n2")
         frmKalkulatorWynagrodzeń.lblSumaSkładnikówRocznychZasiłek.Text = dblPodstawaZasiłków.ToString("n2")
-        int.TryParse(lblMiesięcy.Text, intIlośćMiesięcySprawdzanie)
+        Integer.TryParse(lblMiesięcy.Text, intIlośćMiesięcySprawdzanie)
 
         'Przepisywanie ilości miesięcy do średniej rocznej ukłądanych indywidualne - null lub liczba miesięcy.
         'Przepisywanie ilości ukladanych miesięcy oddzielnie dla składników podstawy wynagrodzenia chorobowego i zasiłku chorobowego

@@ -401,7 +401,7 @@ Partial Public Class frmZwolnienia
                 Exit Function
             End If
             ' This must run after the month check, because it compares day of month only.
-            If Day(dtpOd1.Text) <= Day(dtpDo1.Text) Then
+            If DateAndTime.Day(dtpOd1.Text) <= DateAndTime.Day(dtpDo1.Text) Then
                 lblKomunikat1.Text = ""
             Else
                 lblKomunikat1.Text = "Nieprawidłowy zakres dni!"
@@ -413,13 +413,13 @@ Partial Public Class frmZwolnienia
             ' The count is inclusive: the 5th to the 12th gives 12 - 5 + 1 = 8 days.
             ' Subtracting day numbers is only valid because start and end were checked to be
             ' in the same month.
-            intIlośćDni1 = Day(dtpDo1.Text) - Day(dtpOd1.Text) + 1
+            intIlośćDni1 = DateAndTime.Day(dtpDo1.Text) - DateAndTime.Day(dtpOd1.Text) + 1
             lblIlośćDni1.Text = intIlośćDni1
 
             ' Keeps period 2 from starting on or before the last day of period 1 by moving it
             ' to the day after, as a one-day period. These assignments re-enter period 2's
             ' handlers.
-            If Day(dtpOd2.Text) <= Day(dtpDo1.Text) Then
+            If DateAndTime.Day(dtpOd2.Text) <= DateAndTime.Day(dtpDo1.Text) Then
                 dtpOd2.Value = dtpDo1.Value.AddDays(1)
                 dtpDo2.Value = dtpOd2.Value
             End If
@@ -481,7 +481,7 @@ Partial Public Class frmZwolnienia
             ' Only day numbers are compared, which works because the month check above has
             ' already tied period 2 to the reference month. A shared day counts as overlap: if
             ' period 1 ends on the 10th, period 2 may start on the 11th at the earliest.
-            If Day(dtpOd2.Text) > Day(dtpDo1.Text) Then
+            If DateAndTime.Day(dtpOd2.Text) > DateAndTime.Day(dtpDo1.Text) Then
                 lblKomunikat2.Text = ""
             Else
                 lblKomunikat2.Text = "Okresy zwolnień pokrywają się!"
@@ -489,11 +489,11 @@ Partial Public Class frmZwolnienia
                 SumaDni()
                 Exit Function
             End If
-            intIlośćDni2 = Day(dtpDo2.Text) - Day(dtpOd2.Text) + 1
+            intIlośćDni2 = DateAndTime.Day(dtpDo2.Text) - DateAndTime.Day(dtpOd2.Text) + 1
             lblIlośćDni2.Text = intIlośćDni2
 
             'Aktualizacja dt.pickera od następnego zwolnienia
-            If Day(dtpOd3.Text) <= Day(dtpDo2.Text) Then
+            If DateAndTime.Day(dtpOd3.Text) <= DateAndTime.Day(dtpDo2.Text) Then
                 ' Pushes period 3 past the end of period 2 in the same way period 2 is pushed
                 ' past period 1.
                 dtpOd3.Value = dtpDo2.Value.AddDays(1)
@@ -544,7 +544,7 @@ Partial Public Class frmZwolnienia
             End If
             ' A shared day counts as overlap, so period 3 must start at least one day after
             ' period 2 ends.
-            If Day(dtpOd3.Text) > Day(dtpDo2.Text) Then
+            If DateAndTime.Day(dtpOd3.Text) > DateAndTime.Day(dtpDo2.Text) Then
                 lblKomunikat3.Text = ""
             Else
                 lblKomunikat3.Text = "Okresy zwolnień pokrywają się!"
@@ -552,11 +552,11 @@ Partial Public Class frmZwolnienia
                 SumaDni()
                 Exit Function
             End If
-            intIlośćDni3 = Day(dtpDo3.Text) - Day(dtpOd3.Text) + 1
+            intIlośćDni3 = DateAndTime.Day(dtpDo3.Text) - DateAndTime.Day(dtpOd3.Text) + 1
             lblIlośćDni3.Text = intIlośćDni3
 
             'Aktualizacja dt.pickera od następnego zwolnienia
-            If Day(dtpOd4.Text) <= Day(dtpDo3.Text) Then
+            If DateAndTime.Day(dtpOd4.Text) <= DateAndTime.Day(dtpDo3.Text) Then
                 ' Pushes period 4 to the day after period 3 ends, as a one-day period.
                 dtpOd4.Value = dtpDo3.Value.AddDays(1)
                 dtpDo4.Value = dtpOd4.Value
@@ -605,7 +605,7 @@ Partial Public Class frmZwolnienia
                 Exit Function
             End If
             ' Period 4 must start at least one day after period 3 ends.
-            If Day(dtpOd4.Text) > Day(dtpDo3.Text) Then
+            If DateAndTime.Day(dtpOd4.Text) > DateAndTime.Day(dtpDo3.Text) Then
                 lblKomunikat4.Text = ""
             Else
                 lblKomunikat4.Text = "Okresy zwolnień pokrywają się!"
@@ -613,10 +613,10 @@ Partial Public Class frmZwolnienia
                 SumaDni()
                 Exit Function
             End If
-            intIlośćDni4 = Day(dtpDo4.Text) - Day(dtpOd4.Text) + 1
+            intIlośćDni4 = DateAndTime.Day(dtpDo4.Text) - DateAndTime.Day(dtpOd4.Text) + 1
             lblIlośćDni4.Text = intIlośćDni4
             'Aktualizacja dt.pickera od następnego zwolnienia
-            If Day(dtpOd5.Text) <= Day(dtpDo4.Text) Then
+            If DateAndTime.Day(dtpOd5.Text) <= DateAndTime.Day(dtpDo4.Text) Then
                 ' Pushes period 5 to the day after period 4 ends. If that is the first day of
                 ' the next month, period 5 leaves the reference month.
                 dtpOd5.Value = dtpDo4.Value.AddDays(1)

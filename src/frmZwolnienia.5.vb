@@ -51,7 +51,7 @@ Partial Public Class frmZwolnienia
 
             ' Comparing only the day of the month works because both dates of this period were
             ' already checked to be in the same month.
-            If Day(dtpOd5.Text) > Day(dtpDo4.Text) Then
+            If DateAndTime.Day(dtpOd5.Text) > DateAndTime.Day(dtpDo4.Text) Then
                 lblKomunikat5.Text = ""
             Else
                 lblKomunikat5.Text = "Okresy zwolnień pokrywają się!"
@@ -61,7 +61,7 @@ Partial Public Class frmZwolnienia
             End If
 
             ' Inclusive count, e.g. the 3rd to the 7th gives 7 - 3 + 1 = 5 days.
-            intIlośćDni5 = Day(dtpDo5.Text) - Day(dtpOd5.Text) + 1
+            intIlośćDni5 = DateAndTime.Day(dtpDo5.Text) - DateAndTime.Day(dtpOd5.Text) + 1
             lblIlośćDni5.Text = intIlośćDni5
             SumaDni()
 

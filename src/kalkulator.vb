@@ -840,7 +840,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
     End Sub
 
-    Private Sub frmKalkulatorWynagrodzeń_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmKalkulatorWynagrodzeń_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' The cap page stays hidden until chbOgraniczenie is checked.
         tabTab.TabPages.Remove(tabOgraniczenie)
