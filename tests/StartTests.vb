@@ -1,0 +1,17 @@
+Public Class StartTests
+    Inherits TestOkien
+
+    <Fact>
+    Public Sub OknoGłówneUruchamiaSięZJednymEtatem()
+        Ui.BezKomunikatów(
+            Sub()
+                Dim główne = Ui.Okna.frmKalkulatorWynagrodzeń
+                główne.Show()
+                Assert.Equal("1", główne.cmbEtatPierwsze.Text)
+                Assert.Equal("1", główne.cmbEtatDrugie.Text)
+                Assert.Equal(1, Deklaracje.intEtatUp)
+                Assert.Equal(1, Deklaracje.intEtatDown)
+                Assert.False(główne.tabTab.TabPages.Contains(główne.tabOgraniczenie))
+            End Sub)
+    End Sub
+End Class
