@@ -309,6 +309,10 @@ Partial Public Class frmWynagrodzenieZaBM
                 Case 2019
                     txtLiczbaGodzinDoPrzepracowania.Text = CStr(GodzinyPracy2019(intMiesiącOd - 1))
             End Select
+            ' Part time scales the table hours by the fraction, as WprowadźDni does.
+            If Not (intEtatUp = 1 And intEtatDown = 1) And txtLiczbaGodzinDoPrzepracowania.Text <> "" Then
+                txtLiczbaGodzinDoPrzepracowania.Text = Math.Round(CDbl(txtLiczbaGodzinDoPrzepracowania.Text) * intEtatUp / intEtatDown, 2).ToString("n2")
+            End If
         Else
             txtLiczbaGodzinDoPrzepracowania.Text = Format(Convert.ToDouble(txtLiczbaGodzinDoPrzepracowania.Text), "0.00")
         End If

@@ -39,7 +39,7 @@ Partial Public Class frmWynagrodzenieZaBM
         Call WyliczenieWynagrodzeń()
     End Sub
 
-    Private Sub chbX_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chbPremiePotrącane.CheckedChanged, chbPremieNiepotrącane.CheckedChanged, chbInnePotrącane.CheckedChanged, chbInneNiepotrącane.CheckedChanged
+    Private Sub chbX_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chbPremiePotrącane.CheckedChanged, chbPremieNiepotrącane.CheckedChanged, chbInnePotrącane.CheckedChanged, chbInneNiepotrącane.CheckedChanged, chbInneOskładkowane.CheckedChanged, chbInneOpodatkowane.CheckedChanged, chbInneOskładkowaneOpodatkowane.CheckedChanged
         Call WyliczenieWynagrodzeń()
     End Sub
 
