@@ -1,0 +1,286 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmObjaśnieniaRoczne
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmObjaśnieniaRoczne))
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.BtnZakończ = New System.Windows.Forms.Button()
+        Me.Label13 = New System.Windows.Forms.Label()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TextBox1
+        '
+        Me.TextBox1.BackColor = System.Drawing.Color.SeaShell
+        Me.TextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextBox1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TextBox1.Enabled = False
+        Me.TextBox1.Location = New System.Drawing.Point(0, 0)
+        Me.TextBox1.Multiline = True
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(707, 1000)
+        Me.TextBox1.TabIndex = 127
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.Color.SeaShell
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(31, 13)
+        Me.PictureBox1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(99, 36)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 128
+        Me.PictureBox1.TabStop = False
+        '
+        'Label53
+        '
+        Me.Label53.BackColor = System.Drawing.Color.SeaShell
+        Me.Label53.Font = New System.Drawing.Font("Microsoft Sans Serif", 13.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label53.Location = New System.Drawing.Point(101, 59)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(504, 28)
+        Me.Label53.TabIndex = 129
+        Me.Label53.Text = "Składniki roczne podstawy świadczeń"
+        Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.SeaShell
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label1.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label1.Location = New System.Drawing.Point(28, 97)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(651, 21)
+        Me.Label1.TabIndex = 130
+        Me.Label1.Text = "Informacje wstępne"
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.SeaShell
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label2.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label2.Location = New System.Drawing.Point(49, 118)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(630, 110)
+        Me.Label2.TabIndex = 131
+        Me.Label2.Text = resources.GetString("Label2.Text")
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.Color.SeaShell
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label3.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label3.Location = New System.Drawing.Point(28, 247)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(651, 21)
+        Me.Label3.TabIndex = 132
+        Me.Label3.Text = "Ilość miesięcy"
+        '
+        'Label4
+        '
+        Me.Label4.BackColor = System.Drawing.Color.SeaShell
+        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label4.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label4.Location = New System.Drawing.Point(49, 268)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(630, 95)
+        Me.Label4.TabIndex = 133
+        Me.Label4.Text = resources.GetString("Label4.Text")
+        '
+        'Label5
+        '
+        Me.Label5.BackColor = System.Drawing.Color.SeaShell
+        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label5.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label5.Location = New System.Drawing.Point(28, 382)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(651, 21)
+        Me.Label5.TabIndex = 134
+        Me.Label5.Text = "Składniki podlegające uzupełnieniu"
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.SeaShell
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label6.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label6.Location = New System.Drawing.Point(49, 403)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(630, 185)
+        Me.Label6.TabIndex = 135
+        Me.Label6.Text = resources.GetString("Label6.Text")
+        '
+        'Label7
+        '
+        Me.Label7.BackColor = System.Drawing.Color.SeaShell
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label7.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label7.Location = New System.Drawing.Point(28, 607)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(651, 21)
+        Me.Label7.TabIndex = 136
+        Me.Label7.Text = "Składniki przyjmowane w kwotach wypłaconych"
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.Color.SeaShell
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label8.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label8.Location = New System.Drawing.Point(49, 628)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(630, 50)
+        Me.Label8.TabIndex = 137
+        Me.Label8.Text = resources.GetString("Label8.Text")
+        '
+        'Label9
+        '
+        Me.Label9.BackColor = System.Drawing.Color.SeaShell
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label9.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label9.Location = New System.Drawing.Point(28, 697)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(651, 21)
+        Me.Label9.TabIndex = 138
+        Me.Label9.Text = "Procent składki"
+        '
+        'Label10
+        '
+        Me.Label10.BackColor = System.Drawing.Color.SeaShell
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label10.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label10.Location = New System.Drawing.Point(49, 718)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(630, 50)
+        Me.Label10.TabIndex = 139
+        Me.Label10.Text = resources.GetString("Label10.Text")
+        '
+        'Label11
+        '
+        Me.Label11.BackColor = System.Drawing.Color.SeaShell
+        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label11.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label11.Location = New System.Drawing.Point(28, 787)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(651, 21)
+        Me.Label11.TabIndex = 140
+        Me.Label11.Text = "Podstawa świadczeń ze składników rocznych"
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.SeaShell
+        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label12.ImageAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.Label12.Location = New System.Drawing.Point(49, 808)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(630, 110)
+        Me.Label12.TabIndex = 141
+        Me.Label12.Text = resources.GetString("Label12.Text")
+        '
+        'BtnZakończ
+        '
+        Me.BtnZakończ.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.BtnZakończ.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.BtnZakończ.Location = New System.Drawing.Point(52, 939)
+        Me.BtnZakończ.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BtnZakończ.Name = "BtnZakończ"
+        Me.BtnZakończ.Size = New System.Drawing.Size(141, 33)
+        Me.BtnZakończ.TabIndex = 142
+        Me.BtnZakończ.TabStop = False
+        Me.BtnZakończ.Text = "Zamknij"
+        Me.BtnZakończ.UseVisualStyleBackColor = True
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.BackColor = System.Drawing.Color.SeaShell
+        Me.Label13.Location = New System.Drawing.Point(28, 987)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(0, 13)
+        Me.Label13.TabIndex = 143
+        '
+        'frmObjaśnieniaRoczne
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(724, 660)
+        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.BtnZakończ)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label53)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.TextBox1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmObjaśnieniaRoczne"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Objaśnienia"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents BtnZakończ As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+End Class
