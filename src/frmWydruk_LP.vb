@@ -13,7 +13,11 @@ Public Class frmWydruk_LP
     End Sub
 
     Private Sub btnDrukuj_Click(sender As Object, e As EventArgs) Handles btnDrukuj.Click
-        PrintDocument1.Print()
+        Try
+            PrintDocument1.Print()
+        Catch ex As Printing.InvalidPrinterException
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
