@@ -511,7 +511,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' The comparison converts the sickness text to a number. It relies on txtChoroba3 holding
         ' a number, which its own TextChanged and Leave handlers maintain.
         If txtChoroba3.Text > 0 Then
-            MsgBox("Za miesiąc " & lblMiesiąc1.Text & " zostały wykazane dni nieobecności spowodowane chorobą!" & vbNewLine & vbNewLine & " Jeżeli przerwa między nieobecnościami spowodowanymi chorobą w różnych miesiącach jest mniejsza niż trzy pełne miesiące kalendarzowe to podstawa wynagrodzenia chorobowego obecnej nieobecności będzie taka sama jak wyliczona i przyjęta dla poprzedniej choroby (od tej reguły istnieją jednak wyjątki!)." & vbNewLine & vbNewLine & "Obecnie można:" & vbNewLine & "1. kontynuować dalsze wyliczenia (np. w sytuacji konieczności przeliczenia wynagrodzenia w związku ze zmianą etatu," & vbNewLine & "2. zakończyć wyliczenia i przyjąć za podstawę wynagrodzenia chorobowego taką samą podstawę jak przy poprzedniej chorobie.")
+            MsgBox("Za miesiąc " & lblMiesiąc3.Text & " zostały wykazane dni nieobecności spowodowane chorobą!" & vbNewLine & vbNewLine & " Jeżeli przerwa między nieobecnościami spowodowanymi chorobą w różnych miesiącach jest mniejsza niż trzy pełne miesiące kalendarzowe to podstawa wynagrodzenia chorobowego obecnej nieobecności będzie taka sama jak wyliczona i przyjęta dla poprzedniej choroby (od tej reguły istnieją jednak wyjątki!)." & vbNewLine & vbNewLine & "Obecnie można:" & vbNewLine & "1. kontynuować dalsze wyliczenia (np. w sytuacji konieczności przeliczenia wynagrodzenia w związku ze zmianą etatu," & vbNewLine & "2. zakończyć wyliczenia i przyjąć za podstawę wynagrodzenia chorobowego taką samą podstawę jak przy poprzedniej chorobie.")
         Else
         End If
     End Sub
@@ -576,7 +576,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtChoroba3.Text = "" Then txtChoroba3.Text = "0"
 
         If txtChoroba3.Text > 0 Then
-            MsgBox("Za miesiąc " & lblMiesiąc1.Text & " zostały wykazane dni nieobecności spowodowane chorobą!" & vbNewLine & vbNewLine & " Jeżeli przerwa między nieobecnościami spowodowanymi chorobą w różnych miesiącach jest mniejsza niż trzy pełne miesiące kalendarzowe to podstawa wynagrodzenia chorobowego obecnej nieobecności będzie taka sama jak wyliczona i przyjęta dla poprzedniej choroby (od tej reguły istnieją jednak wyjątki!)." & vbNewLine & vbNewLine & "Obecnie można:" & vbNewLine & "1. kontynuować dalsze wyliczenia (np. w sytuacji konieczności przeliczenia wynagrodzenia w związku ze zmianą etatu," & vbNewLine & "2. zakończyć wyliczenia i przyjąć za podstawę wynagrodzenia chorobowego taką samą podstawę jak przy poprzedniej chorobie.")
+            MsgBox("Za miesiąc " & lblMiesiąc3.Text & " zostały wykazane dni nieobecności spowodowane chorobą!" & vbNewLine & vbNewLine & " Jeżeli przerwa między nieobecnościami spowodowanymi chorobą w różnych miesiącach jest mniejsza niż trzy pełne miesiące kalendarzowe to podstawa wynagrodzenia chorobowego obecnej nieobecności będzie taka sama jak wyliczona i przyjęta dla poprzedniej choroby (od tej reguły istnieją jednak wyjątki!)." & vbNewLine & vbNewLine & "Obecnie można:" & vbNewLine & "1. kontynuować dalsze wyliczenia (np. w sytuacji konieczności przeliczenia wynagrodzenia w związku ze zmianą etatu," & vbNewLine & "2. zakończyć wyliczenia i przyjąć za podstawę wynagrodzenia chorobowego taką samą podstawę jak przy poprzedniej chorobie.")
         Else
         End If
     End Sub

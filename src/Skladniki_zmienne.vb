@@ -23,18 +23,16 @@ Partial Public Class frmSkładnikiZmienne
         Call SumaZmienne()
         Double.TryParse(txtZmienneWynagrodzenieMiesiąc3.Text, dblZmienneWynagrodzenieMiesiąc3)
         If dblZmienneWynagrodzenieMiesiąc3 > 0 Then
-            ' The rate is read only for positive variable pay. Otherwise it stays 0, so both this
-            ' deduction and the one on actual pay further down come out 0. The Decimal Value is
-            ' turned into text and parsed back.
+            ' The rate is read only for positive variable pay. Otherwise it stays 0, so this
+            ' deduction comes out 0; the one on actual pay further down reads it again. The
+            ' Decimal Value is turned into text and parsed back.
             Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc3.Value, dblUbezpieczenieMiesiąc3)
         End If
         ' Employee insurance share is pay / 100 × rate. Example: 3000 at 13,71 gives 411,30.
         dblZmienneUbezpieczenieMiesiąc3 = dblZmienneWynagrodzenieMiesiąc3 / 100
         dblZmienneUbezpieczenieMiesiąc3 = dblZmienneUbezpieczenieMiesiąc3 * dblUbezpieczenieMiesiąc3
         Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc3.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc3)
-        ' When nothing here is positive, the label keeps its earlier text.
-        ' dblZmiennePodstawaWynagrodzenieMiesiąc3 also keeps its earlier value, and that value
-        ' still drives the colour set below.
+        ' When nothing here is positive, the Else below shows a base of 0,00.
         If dblZmienneWynagrodzenieMiesiąc3 > 0 Or dblZmienneFaktyczneWynagrodzenieMiesiąc3 > 0 Or dblZmienneUbezpieczenieMiesiąc3 > 0 Then
             Dim dblStałeWynagrodzenieMiesiąc3 As Double
             Double.TryParse(frmSkładnikiMiesięczne.txtStałeWynagrodzenieMiesiąc3.Text, dblStałeWynagrodzenieMiesiąc3)
@@ -77,6 +75,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
             ' Parses the same box as before the block, so the value is unchanged here.
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc3.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc3)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc3.Value, dblUbezpieczenieMiesiąc3)
             ' Rounds the deduction to two decimals by formatting and letting Option Strict Off
             ' turn the text back into a Double under the current culture. Example: 1234,56 at
             ' 13,71 gives 169,258176, stored as 169,26.
@@ -86,6 +85,7 @@ Partial Public Class frmSkładnikiZmienne
             ' scaled by days.
             dblZmiennePodstawaWynagrodzenieMiesiąc3 = dblZmiennePodstawaWynagrodzenieMiesiąc3 + dblZmienneFaktyczneWynagrodzenieMiesiąc3
             lblZmienneWynagrodzenieMiesiąc3.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc3, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc3.Text = "0,00"
         End If
         ' Red marks a negative base; it is checked even when the block above did not run.
         If dblZmiennePodstawaWynagrodzenieMiesiąc3 < 0 Then
@@ -165,11 +165,13 @@ Partial Public Class frmSkładnikiZmienne
             Else : dblZmiennePodstawaWynagrodzenieMiesiąc4 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc4.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc4)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc4.Value, dblUbezpieczenieMiesiąc4)
             ' Rounds the deduction to two decimals by going through formatted text.
             Dim dblFaktycznyZakład As Double = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc4 / 100 * dblUbezpieczenieMiesiąc4), "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc4 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc4 - dblFaktycznyZakład), "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc4 = dblZmiennePodstawaWynagrodzenieMiesiąc4 + dblZmienneFaktyczneWynagrodzenieMiesiąc4
             lblZmienneWynagrodzenieMiesiąc4.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc4, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc4.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc4 < 0 Then
             lblZmienneWynagrodzenieMiesiąc4.ForeColor = System.Drawing.Color.Red
@@ -237,10 +239,12 @@ Partial Public Class frmSkładnikiZmienne
             Else : dblZmiennePodstawaWynagrodzenieMiesiąc4 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc4.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc4)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc4.Value, dblUbezpieczenieMiesiąc4)
             Dim dblFaktycznyZakład As Double = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc4 / 100 * dblUbezpieczenieMiesiąc4), "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc4 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc4 - dblFaktycznyZakład), "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc4 = dblZmiennePodstawaWynagrodzenieMiesiąc4 + dblZmienneFaktyczneWynagrodzenieMiesiąc4
             lblZmienneWynagrodzenieMiesiąc4.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc4, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc4.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc4 < 0 Then
             lblZmienneWynagrodzenieMiesiąc4.ForeColor = System.Drawing.Color.Red
@@ -277,8 +281,8 @@ Partial Public Class frmSkładnikiZmienne
         Call SumaZmienne()
         Double.TryParse(txtZmienneWynagrodzenieMiesiąc5.Text, dblZmienneWynagrodzenieMiesiąc5)
         If dblZmienneWynagrodzenieMiesiąc5 > 0 Then
-            ' The rate is read only for positive pay, so otherwise the actual-pay deduction below
-            ' is also 0.
+            ' The rate is read only for positive pay; the actual-pay deduction below reads it
+            ' again.
             Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc5.Value, dblUbezpieczenieMiesiąc5)
         End If
         dblZmienneUbezpieczenieMiesiąc5 = dblZmienneWynagrodzenieMiesiąc5 / 100
@@ -313,10 +317,12 @@ Partial Public Class frmSkładnikiZmienne
             Else : dblZmiennePodstawaWynagrodzenieMiesiąc5 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc5.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc5)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc5.Value, dblUbezpieczenieMiesiąc5)
             Dim dblFaktycznyZakład As Double = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc5 / 100 * dblUbezpieczenieMiesiąc5), "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc5 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc5 - dblFaktycznyZakład), "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc5 = dblZmiennePodstawaWynagrodzenieMiesiąc5 + dblZmienneFaktyczneWynagrodzenieMiesiąc5
             lblZmienneWynagrodzenieMiesiąc5.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc5, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc5.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc5 < 0 Then
             lblZmienneWynagrodzenieMiesiąc5.ForeColor = System.Drawing.Color.Red

@@ -11,10 +11,9 @@ Partial Public Class frmSkładnikiMiesięczne
             ' nested call sees "0", which is numeric, so it skips the message and recalculates
             ' before this call goes on.
             txtStałeZasiłekMiesiąc12.Text = 0
-            If CDbl(txtStałeZasiłekMiesiąc12.Text) > 99999.99 Then
-                MsgBox("Wprowadzona wartość wynagrodzenia jest za duża. Maksymalne wynagrodzenie to 99.999,99 zł")
-                txtStałeZasiłekMiesiąc12.Text = "0,00"
-            End If
+        ElseIf CDbl(txtStałeZasiłekMiesiąc12.Text) > 99999.99 Then
+            MsgBox("Wprowadzona wartość wynagrodzenia jest za duża. Maksymalne wynagrodzenie to 99.999,99 zł")
+            txtStałeZasiłekMiesiąc12.Text = "0,00"
         End If
         ' An empty month-12 salary box is filled with 0 every time the month-12 benefit text
         ' changes.
@@ -47,10 +46,9 @@ Partial Public Class frmSkładnikiMiesięczne
         ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc12.Text) Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc12.Text = 0
-            If CDbl(txtStałeZasiłekMiesiąc12.Text) > 99999.99 Then
-                MsgBox("Wprowadzona wartość wynagrodzenia jest za duża. Maksymalne wynagrodzenie to 99.999,99 zł")
-                txtStałeZasiłekMiesiąc12.Text = "0,00"
-            End If
+        ElseIf CDbl(txtStałeZasiłekMiesiąc12.Text) > 99999.99 Then
+            MsgBox("Wprowadzona wartość wynagrodzenia jest za duża. Maksymalne wynagrodzenie to 99.999,99 zł")
+            txtStałeZasiłekMiesiąc12.Text = "0,00"
         End If
         ' As in the handler, an empty month-12 salary box becomes 0 here.
         If txtStałeWynagrodzenieMiesiąc12.Text = "" Then txtStałeWynagrodzenieMiesiąc12.Text = 0

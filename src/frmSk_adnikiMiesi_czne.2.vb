@@ -519,7 +519,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' The sick count of month 2 is converted to a number for this comparison. Any positive
         ' value shows the sick-day warning.
         If txtChoroba2.Text > 0 Then
-            MsgBox("Za miesiąc " & lblMiesiąc1.Text & " zostały wykazane dni nieobecności spowodowane chorobą!" & vbNewLine & vbNewLine & _
+            MsgBox("Za miesiąc " & lblMiesiąc2.Text & " zostały wykazane dni nieobecności spowodowane chorobą!" & vbNewLine & vbNewLine & _
                     " Jeżeli przerwa między nieobecnościami spowodowanymi chorobą w różnych miesiącach jest mniejsza niż trzy pełne miesiące kalendarzowe to podstawa wynagrodzenia chorobowego obecnej nieobecności będzie taka sama jak wyliczona i przyjęta dla poprzedniej choroby (od tej reguły istnieją jednak wyjątki!)." & vbNewLine & vbNewLine & _
                     "Obecnie można:" & vbNewLine & _
                     "1. kontynuować dalsze wyliczenia (np. w sytuacji konieczności przeliczenia wynagrodzenia w związku ze zmianą etatu," & vbNewLine & _

@@ -21,15 +21,13 @@ Partial Public Class frmSkładnikiZmienne
         SumaZmienneZasiłek()
         Double.TryParse(txtZmienneZasiłekMiesiąc6.Text, dblZmienneZasiłekMiesiąc6)
         ' The percentage is read only for a positive allowance. Otherwise dblProcent stays 0, so
-        ' both the insurance and the invoice deduction below come out as 0.
+        ' the insurance comes out as 0; the invoice deduction below reads it again.
         If dblZmienneZasiłekMiesiąc6 > 0 Then Double.TryParse(CStr(frmSkładnikiMiesięczne.nmrProcentMiesiąc6.Value), dblProcent)                    'Ubezpieczenie
         ' Insurance is the allowance times percent / 100. Example: 2000,00 at 13,71 gives 20 *
         ' 13,71 = 274,20.
         dblZmienneUbezpieczenieMiesiąc6 = dblZmienneZasiłekMiesiąc6 / 100 : dblZmienneUbezpieczenieMiesiąc6 = dblZmienneUbezpieczenieMiesiąc6 * dblProcent
         Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc6.Text, dblZmienneFaktycznyZasiłekMiesiąc6)                                                  'Faktury
-        ' When allowance, invoice and insurance are all zero, this block is skipped. The label and
-        ' dblZmiennePodstawaZasiłekMiesiąc6 then keep the values from the previous run, and the
-        ' colour checks below use them.
+        ' When allowance, invoice and insurance are all zero, the Else below shows a base of 0,00.
         If dblZmienneZasiłekMiesiąc6 > 0 Or dblZmienneFaktycznyZasiłekMiesiąc6 > 0 Or dblZmienneUbezpieczenieMiesiąc6 > 0 Then
             Double.TryParse(frmSkładnikiMiesięczne.txtStałeZasiłekMiesiąc6.Text, dblWypłata)                                      'wyjątek wypłata za urlop za niewykorzystywany
             ' Holiday pay from the monthly form joins the allowance only when the box is ticked
@@ -74,6 +72,7 @@ Partial Public Class frmSkładnikiZmienne
             ' Re-read from the text box, because the next lines overwrite the field with the net
             ' invoice. Each run must start from the amount as typed.
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc6.Text, dblZmienneFaktycznyZasiłekMiesiąc6)
+            Double.TryParse(CStr(frmSkładnikiMiesięczne.nmrProcentMiesiąc6.Value), dblProcent)
             ' The deduction and the net invoice are each rounded to 2 decimals through Format and
             ' CDbl, so this relies on the current culture reading its own formatted number back.
             ' Example: 1000 at 13,71 gives a deduction of 137,10 and a net of 862,90.
@@ -82,9 +81,9 @@ Partial Public Class frmSkładnikiZmienne
             ' The net invoice is added after the day scaling, so invoices are never prorated by
             ' days worked.
             dblZmiennePodstawaZasiłekMiesiąc6 = dblZmiennePodstawaZasiłekMiesiąc6 + dblZmienneFaktycznyZasiłekMiesiąc6                            'Suma podstawy
-            ' The label is written only inside this block, so it can show an older result when the
-            ' amounts are all zero.
             lblZmienneZasiłekMiesiąc6.Text = CStr(Format(dblZmiennePodstawaZasiłekMiesiąc6, "0.00"))
+        Else
+            lblZmienneZasiłekMiesiąc6.Text = "0,00"
         End If
         ' The base can go negative, for example with more unexcused days than due days or a
         ' negative invoice.
@@ -148,10 +147,13 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc7.Text, dblZmienneFaktycznyZasiłekMiesiąc7)
+            Double.TryParse(CStr(frmSkładnikiMiesięczne.nmrProcentMiesiąc7.Value), dblProcent)
             dblFaktura = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc7 / 100 * dblProcent), "0.00"))
             dblZmienneFaktycznyZasiłekMiesiąc7 = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc7 - dblFaktura), "0.00"))
             dblZmiennePodstawaZasiłekMiesiąc7 = dblZmiennePodstawaZasiłekMiesiąc7 + dblZmienneFaktycznyZasiłekMiesiąc7
             lblZmienneZasiłekMiesiąc7.Text = CStr(Format(dblZmiennePodstawaZasiłekMiesiąc7, "0.00"))
+        Else
+            lblZmienneZasiłekMiesiąc7.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc7 < 0 Then                                                                                       'Kolor wypłaty ubezpieczenie
             lblZmienneZasiłekMiesiąc7.ForeColor = Color.Red
@@ -204,10 +206,13 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc7.Text, dblZmienneFaktycznyZasiłekMiesiąc7)
+            Double.TryParse(CStr(frmSkładnikiMiesięczne.nmrProcentMiesiąc7.Value), dblProcent)
             dblFaktura = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc7 / 100 * dblProcent), "0.00"))
             dblZmienneFaktycznyZasiłekMiesiąc7 = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc7 - dblFaktura), "0.00"))
             dblZmiennePodstawaZasiłekMiesiąc7 = dblZmiennePodstawaZasiłekMiesiąc7 + dblZmienneFaktycznyZasiłekMiesiąc7
             lblZmienneZasiłekMiesiąc7.Text = CStr(Format(dblZmiennePodstawaZasiłekMiesiąc7, "0.00"))
+        Else
+            lblZmienneZasiłekMiesiąc7.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc7 < 0 Then
             lblZmienneZasiłekMiesiąc7.ForeColor = Color.Red
@@ -264,10 +269,13 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc8.Text, dblZmienneFaktycznyZasiłekMiesiąc8)
+            Double.TryParse(CStr(frmSkładnikiMiesięczne.nmrProcentMiesiąc8.Value), dblProcent)
             dblFaktura = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc8 / 100 * dblProcent), "0.00"))
             dblZmienneFaktycznyZasiłekMiesiąc8 = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc8 - dblFaktura), "0.00"))
             dblZmiennePodstawaZasiłekMiesiąc8 = dblZmiennePodstawaZasiłekMiesiąc8 + dblZmienneFaktycznyZasiłekMiesiąc8
             lblZmienneZasiłekMiesiąc8.Text = CStr(Format(dblZmiennePodstawaZasiłekMiesiąc8, "0.00"))
+        Else
+            lblZmienneZasiłekMiesiąc8.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc8 < 0 Then
             lblZmienneZasiłekMiesiąc8.ForeColor = Color.Red

@@ -31,7 +31,7 @@ Partial Public Class frmSkładnikiZmienne
 		Double.TryParse(txtZmienneZasiłekMiesiąc8.Text, dblZmienneZasiłekMiesiąc8)
 		If dblZmienneZasiłekMiesiąc8 > dblCONSTMinimalnaKwota Then
 			' The percent is read only when the variable amount is positive. Otherwise it stays 0,
-			' so no insurance is taken and nothing is deducted from the actual benefit.
+			' so no insurance is taken; the actual benefit below reads it again.
 			Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc8.Value, dblProcent)
 		End If
 		' The insurance share is amount / 100 * percent. For example, 1000,00 at 13,71 gives
@@ -39,8 +39,7 @@ Partial Public Class frmSkładnikiZmienne
 		dblZmienneUbezpieczenieMiesiąc8 = dblZmienneZasiłekMiesiąc8 / 100
 		dblZmienneUbezpieczenieMiesiąc8 *= dblProcent
 		Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc8.Text, dblZmienneFaktycznyZasiłekMiesiąc8)
-		' When all three values are zero or less, the label and the stored base keep their values
-		' from the previous run. The colouring below then uses that stored base.
+		' When all three values are zero or less, the Else below shows a base of 0,00.
 		If dblZmienneZasiłekMiesiąc8 > dblCONSTMinimalnaKwota Or dblZmienneFaktycznyZasiłekMiesiąc8 > dblCONSTMinimalnaKwota Or dblZmienneUbezpieczenieMiesiąc8 > dblCONSTMinimalnaKwota Then
 			Double.TryParse(frmSkładnikiMiesięczne.txtStałeZasiłekMiesiąc8.Text, dblStałeZasiłki)
 			If frmSkładnikiMiesięczne.chbUrlop8.Checked = True And dblStałeZasiłki > 0 And dblZmienneZasiłekMiesiąc8 > dblCONSTMinimalnaKwota Then
@@ -80,6 +79,7 @@ Partial Public Class frmSkładnikiZmienne
 			End If
 			' After this step the field holds the net actual benefit, not the entered amount.
 			Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc8.Text, dblZmienneFaktycznyZasiłekMiesiąc8)
+			Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc8.Value, dblProcent)
 			' Format returns text that is converted back to Double, so the deduction and the net
 			' actual benefit are both rounded to two decimals. For example, 500,00 at 13,71 gives
 			' 68,55 deducted and 431,45 added to the base.
@@ -87,6 +87,8 @@ Partial Public Class frmSkładnikiZmienne
 			dblZmienneFaktycznyZasiłekMiesiąc8 = Format(dblZmienneFaktycznyZasiłekMiesiąc8 - dblFaktycznyZasiłek, "0.00")
 			dblZmiennePodstawaZasiłekMiesiąc8 += dblZmienneFaktycznyZasiłekMiesiąc8
 			lblZmienneZasiłekMiesiąc8.Text = Format(dblZmiennePodstawaZasiłekMiesiąc8, "0.00")
+		Else
+			lblZmienneZasiłekMiesiąc8.Text = "0,00"
 		End If
 		' The base goes negative when, for example, unexcused days exceed the required days.
 		If dblZmiennePodstawaZasiłekMiesiąc8 < dblCONSTMinimalnaKwota Then
@@ -175,10 +177,13 @@ Partial Public Class frmSkładnikiZmienne
 				dblZmiennePodstawaZasiłekMiesiąc9 = dblCONSTMinimalnaKwota
 			End If
 			Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc9.Text, dblZmienneFaktycznyZasiłekMiesiąc9)
+			Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc9.Value, dblProcent)
 			dblFaktycznyZasiłek = Format(dblZmienneFaktycznyZasiłekMiesiąc9 / 100 * dblProcent, "0.00")
 			dblZmienneFaktycznyZasiłekMiesiąc9 = Format(dblZmienneFaktycznyZasiłekMiesiąc9 - dblFaktycznyZasiłek, "0.00")
 			dblZmiennePodstawaZasiłekMiesiąc9 += dblZmienneFaktycznyZasiłekMiesiąc9
 			lblZmienneZasiłekMiesiąc9.Text = Format(dblZmiennePodstawaZasiłekMiesiąc9, "0.00")
+		Else
+			lblZmienneZasiłekMiesiąc9.Text = "0,00"
 		End If
 		If dblZmiennePodstawaZasiłekMiesiąc9 < dblCONSTMinimalnaKwota Then
 			lblZmienneZasiłekMiesiąc9.ForeColor = Color.Red
@@ -256,10 +261,13 @@ Partial Public Class frmSkładnikiZmienne
 				dblZmiennePodstawaZasiłekMiesiąc9 = dblCONSTMinimalnaKwota
 			End If
 			Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc9.Text, dblZmienneFaktycznyZasiłekMiesiąc9)
+			Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc9.Value, dblProcent)
 			dblFaktycznyZasiłek = Format(dblZmienneFaktycznyZasiłekMiesiąc9 / 100 * dblProcent, "0.00")
 			dblZmienneFaktycznyZasiłekMiesiąc9 = Format(dblZmienneFaktycznyZasiłekMiesiąc9 - dblFaktycznyZasiłek, "0.00")
 			dblZmiennePodstawaZasiłekMiesiąc9 += dblZmienneFaktycznyZasiłekMiesiąc9
 			lblZmienneZasiłekMiesiąc9.Text = Format(dblZmiennePodstawaZasiłekMiesiąc9, "0.00")
+		Else
+			lblZmienneZasiłekMiesiąc9.Text = "0,00"
 		End If
 		If dblZmiennePodstawaZasiłekMiesiąc9 < dblCONSTMinimalnaKwota Then
 			lblZmienneZasiłekMiesiąc9.ForeColor = Color.Red
@@ -343,10 +351,13 @@ Partial Public Class frmSkładnikiZmienne
 				dblZmiennePodstawaZasiłekMiesiąc10 = dblCONSTMinimalnaKwota
 			End If
 			Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc10.Text, dblZmienneFaktycznyZasiłekMiesiąc10)
+			Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc10.Value, dblProcent)
 			dblFaktycznyZasiłek = Format(dblZmienneFaktycznyZasiłekMiesiąc10 / 100 * dblProcent, "0.00")
 			dblZmienneFaktycznyZasiłekMiesiąc10 = Format(dblZmienneFaktycznyZasiłekMiesiąc10 - dblFaktycznyZasiłek, "0.00")
 			dblZmiennePodstawaZasiłekMiesiąc10 += dblZmienneFaktycznyZasiłekMiesiąc10
 			lblZmienneZasiłekMiesiąc10.Text = Format(dblZmiennePodstawaZasiłekMiesiąc10, "0.00")
+		Else
+			lblZmienneZasiłekMiesiąc10.Text = "0,00"
 		End If
 		If dblZmiennePodstawaZasiłekMiesiąc10 < dblCONSTMinimalnaKwota Then
 			lblZmienneZasiłekMiesiąc10.ForeColor = Color.Red

@@ -43,9 +43,8 @@ Partial Public Class frmSkładnikiZmienne
 
         Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc10.Text, dblZmienneFaktycznyZasiłekMiesiąc10)
 
-        ' Nothing is recomputed when the amount, the actual benefit and the share are all zero.
-        ' The stored base and the label text then keep their earlier values, and only the colours
-        ' below are refreshed.
+        ' Nothing is recomputed when the amount, the actual benefit and the share are all zero;
+        ' the Else below then shows a base of 0,00.
         If dblZmienneZasiłekMiesiąc10 > 0 Or dblZmienneFaktycznyZasiłekMiesiąc10 > 0 Or dblZmienneUbezpieczenieMiesiąc10 > 0 Then
             Dim dblZasiłekStały As Double
             Double.TryParse(frmSkładnikiMiesięczne.txtStałeZasiłekMiesiąc10.Text, dblZasiłekStały)
@@ -91,6 +90,7 @@ Partial Public Class frmSkładnikiZmienne
 
             ' This reads the same box as the earlier parse, so the value it gives is the same.
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc10.Text, dblZmienneFaktycznyZasiłekMiesiąc10)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc10.Value, dblProcent)
 
             ' The amount from the actual-benefit box is netted on its own and is never scaled by
             ' days. Each step is rounded to two places through Format, so 500,00 at 13,71% gives
@@ -100,6 +100,8 @@ Partial Public Class frmSkładnikiZmienne
             dblZmiennePodstawaZasiłekMiesiąc10 += dblZmienneFaktycznyZasiłekMiesiąc10
 
             lblZmienneZasiłekMiesiąc10.Text = Format(dblZmiennePodstawaZasiłekMiesiąc10, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc10.Text = "0,00"
         End If
         ' A base below zero is shown in red. This can come from more unexcused days than planned
         ' days.
@@ -201,12 +203,15 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc11.Text, dblZmienneFaktycznyZasiłekMiesiąc11)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc11.Value, dblProcent)
 
             Dim dblUbezpieczenieZFkatu As Double = Format((dblZmienneFaktycznyZasiłekMiesiąc11 / 100 * dblProcent), "0.00")
             dblZmienneFaktycznyZasiłekMiesiąc11 = Format((dblZmienneFaktycznyZasiłekMiesiąc11 - dblUbezpieczenieZFkatu), "0.00")
             dblZmiennePodstawaZasiłekMiesiąc11 += dblZmienneFaktycznyZasiłekMiesiąc11
             lblZmienneZasiłekMiesiąc11.Text = Format(dblZmiennePodstawaZasiłekMiesiąc11, "0.00")
 
+        Else
+            lblZmienneZasiłekMiesiąc11.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc11 < 0 Then
             lblZmienneZasiłekMiesiąc11.ForeColor = Color.Red
@@ -295,12 +300,15 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc11.Text, dblZmienneFaktycznyZasiłekMiesiąc11)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc11.Value, dblProcent)
 
             Dim dblUbezpieczenieZFkatu As Double = Format((dblZmienneFaktycznyZasiłekMiesiąc11 / 100 * dblProcent), "0.00")
             dblZmienneFaktycznyZasiłekMiesiąc11 = Format((dblZmienneFaktycznyZasiłekMiesiąc11 - dblUbezpieczenieZFkatu), "0.00")
             dblZmiennePodstawaZasiłekMiesiąc11 += dblZmienneFaktycznyZasiłekMiesiąc11
 
             lblZmienneZasiłekMiesiąc11.Text = Format(dblZmiennePodstawaZasiłekMiesiąc11, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc11.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc11 < 0 Then
             lblZmienneZasiłekMiesiąc11.ForeColor = Color.Red
@@ -399,6 +407,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc12.Text, dblZmienneFaktycznyZasiłekMiesiąc12)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc12.Value, dblProcent)
 
             ' The actual benefit is netted and rounded to two places, then added without day
             ' scaling.
@@ -407,6 +416,8 @@ Partial Public Class frmSkładnikiZmienne
             dblZmiennePodstawaZasiłekMiesiąc12 += dblZmienneFaktycznyZasiłekMiesiąc12
             lblZmienneZasiłekMiesiąc12.Text = Format(dblZmiennePodstawaZasiłekMiesiąc12, "0.00")
 
+        Else
+            lblZmienneZasiłekMiesiąc12.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc12 < 0 Then
             lblZmienneZasiłekMiesiąc12.ForeColor = Color.Red

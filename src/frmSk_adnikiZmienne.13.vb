@@ -33,8 +33,8 @@ Partial Public Class frmSkładnikiZmienne
 
         Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc12.Text, dblZmienneFaktycznyZasiłekMiesiąc12)
 
-        ' If everything for the month is zero, nothing below runs. lblZmienneZasiłekMiesiąc12 and
-        ' dblZmiennePodstawaZasiłekMiesiąc12 then keep their previous values.
+        ' If everything for the month is zero, the block is skipped and the Else shows a base of
+        ' 0,00.
         If dblZmienneZasiłekMiesiąc12 > 0 Or dblZmienneFaktycznyZasiłekMiesiąc12 > 0 Or dblZmienneUbezpieczenieMiesiąc12 > 0 Then
 
             Dim UbezpieczenieFaktyczneZmienne12 As Double
@@ -80,6 +80,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc12.Text, dblZmienneFaktycznyZasiłekMiesiąc12)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc12.Value, Procent)
 
             ' The actual allowance is netted separately and added after the day scaling, so it is
             ' never scaled. Each step is rounded to 2 places through Format. Example at 10%:
@@ -95,11 +96,11 @@ Partial Public Class frmSkładnikiZmienne
 
             lblZmienneZasiłekMiesiąc12.Text = Format(dblZmiennePodstawaZasiłekMiesiąc12, "0.00")
 
+        Else
+            lblZmienneZasiłekMiesiąc12.Text = "0,00"
         End If
 
-        ' The base can go negative when unexcused days exceed the planned days. When the block
-        ' above was skipped, this checks the value left from an earlier call, because the label
-        ' was not rewritten.
+        ' The base can go negative when unexcused days exceed the planned days.
         If dblZmiennePodstawaZasiłekMiesiąc12 < 0 Then
             lblZmienneZasiłekMiesiąc12.ForeColor = Color.Red
         Else

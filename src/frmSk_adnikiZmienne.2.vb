@@ -358,6 +358,7 @@ Partial Public Class frmSkładnikiZmienne
             'Ustaw wartosc za kontrolki
 
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc1)
+            Double.TryParse(My.Forms.frmSkładnikiMiesięczne.nmrProcentMiesiąc1.Value, dblProcentMiesiąc)
 
             'Oblicz procent składek z faktycznego wynagrodzenia, nastepnie obniż o niego faktyczne wynagrodzenie
             'Następnie dodaj je do podstawy wynagrodzenia
@@ -369,6 +370,8 @@ Partial Public Class frmSkładnikiZmienne
             'Ustaw wartosc w Label po uwzglednieniu składki ZUS, faktycznych wynagrodzen 
             lblZmienneWynagrodzenieMiesiąc1.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc1, "0.00")
 
+        Else
+            lblZmienneWynagrodzenieMiesiąc1.Text = "0,00"
         End If
 
         'Zmień kolor czcionki jeżeli podstawa wynagrodzenia jest ujemna

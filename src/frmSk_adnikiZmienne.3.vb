@@ -41,8 +41,8 @@ Partial Public Class frmSkładnikiZmienne
         ' run the calculation.
         Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc1)
 
-        ' When variable pay, actual pay and the deduction are all zero, this block is skipped. The
-        ' label and the stored base then keep their values from the previous run.
+        ' When variable pay, actual pay and the deduction are all zero, the Else below shows a
+        ' base of 0,00.
         If dblZmienneWynagrodzenieMiesiąc1 > 0 Or _
             dblZmienneFaktyczneWynagrodzenieMiesiąc1 > 0 Or _
             dblZmienneUbezpieczenieMiesiąc1 > 0 _
@@ -101,12 +101,11 @@ Partial Public Class frmSkładnikiZmienne
             dblZmienneFaktyczneWynagrodzenieMiesiąc1 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc1 - dblFWynagrodzenie, "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc1 = dblZmiennePodstawaWynagrodzenieMiesiąc1 + dblZmienneFaktyczneWynagrodzenieMiesiąc1
 
-            ' The label is updated only inside this block.
             lblZmienneWynagrodzenieMiesiąc1.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc1, "0.00")
+        Else
+            lblZmienneWynagrodzenieMiesiąc1.Text = "0,00"
         End If
 
-        ' This runs even when the block above was skipped, so it colours the label by the base
-        ' left from the previous run.
         If dblZmiennePodstawaWynagrodzenieMiesiąc1 < 0 Then
             lblZmienneWynagrodzenieMiesiąc1.ForeColor = Color.Red
         Else
@@ -212,6 +211,8 @@ Partial Public Class frmSkładnikiZmienne
             dblZmiennePodstawaWynagrodzenieMiesiąc2 = dblZmiennePodstawaWynagrodzenieMiesiąc2 + dblZmienneFaktyczneWynagrodzenieMiesiąc2
 
             lblZmienneWynagrodzenieMiesiąc2.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc2, "0.00")
+        Else
+            lblZmienneWynagrodzenieMiesiąc2.Text = "0,00"
         End If
 
         If dblZmiennePodstawaWynagrodzenieMiesiąc2 < 0 Then
@@ -310,6 +311,8 @@ Partial Public Class frmSkładnikiZmienne
             dblZmienneFaktyczneWynagrodzenieMiesiąc2 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc2 - dblFWynagrodzenie, "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc2 = dblZmiennePodstawaWynagrodzenieMiesiąc2 + dblZmienneFaktyczneWynagrodzenieMiesiąc2
             lblZmienneWynagrodzenieMiesiąc2.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc2, "0.00")
+        Else
+            lblZmienneWynagrodzenieMiesiąc2.Text = "0,00"
         End If
 
         If dblZmiennePodstawaWynagrodzenieMiesiąc2 < 0 Then
@@ -411,6 +414,8 @@ Partial Public Class frmSkładnikiZmienne
             dblZmiennePodstawaWynagrodzenieMiesiąc3 = dblZmiennePodstawaWynagrodzenieMiesiąc3 + dblZmienneFaktyczneWynagrodzenieMiesiąc3
 
             lblZmienneWynagrodzenieMiesiąc3.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc3, "0.00")
+        Else
+            lblZmienneWynagrodzenieMiesiąc3.Text = "0,00"
         End If
 
         If dblZmiennePodstawaWynagrodzenieMiesiąc3 < 0 Then

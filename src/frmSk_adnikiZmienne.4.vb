@@ -28,7 +28,7 @@ Partial Public Class frmSkładnikiZmienne
 
         If dblZmienneWynagrodzenieMiesiąc5 > 0 Then
             ' The rate is read only when the variable pay is positive. Otherwise it stays 0 for
-            ' the whole method, including the deduction from the actual pay below. The Decimal
+            ' the insurance; the deduction from the actual pay below reads it again. The Decimal
             ' Value is converted to text before TryParse reads it.
             Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc5.Value, ProcentMiesiąc)
         End If
@@ -37,8 +37,7 @@ Partial Public Class frmSkładnikiZmienne
         dblZmienneUbezpieczenieMiesiąc5 *= ProcentMiesiąc
 
         Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc5.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc5)
-        ' When none of the three amounts is positive, the label text and the stored base keep
-        ' their previous values. The colour checks below then use those kept values.
+        ' When none of the three amounts is positive, the Else below shows a base of 0,00.
         If dblZmienneWynagrodzenieMiesiąc5 > 0 Or dblZmienneFaktyczneWynagrodzenieMiesiąc5 > 0 Or dblZmienneUbezpieczenieMiesiąc5 > 0 Then
             Double.TryParse(frmSkładnikiMiesięczne.txtStałeWynagrodzenieMiesiąc5.Text, dblStałeWynagrodzenie)
             ' With the checkbox ticked, the fixed pay joins the variable pay and its own base on
@@ -81,6 +80,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
             ' The actual pay is read again here because the branch above does not change it.
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc5.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc5)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc5.Value, ProcentMiesiąc)
             ' Format rounds to two places and VB converts the text back to Double in the current
             ' culture. The actual pay and its deduction are rounded before being added. Unlike the
             ' variable pay, this part is never scaled by days.
@@ -91,6 +91,8 @@ Partial Public Class frmSkładnikiZmienne
             dblZmiennePodstawaWynagrodzenieMiesiąc5 = dblZmiennePodstawaWynagrodzenieMiesiąc5 + dblZmienneFaktyczneWynagrodzenieMiesiąc5
             lblZmienneWynagrodzenieMiesiąc5.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc5, "0.00")
 
+        Else
+            lblZmienneWynagrodzenieMiesiąc5.Text = "0,00"
         End If
         ' A negative base, from unexcused days exceeding days due or a negative actual pay, is
         ' shown in red.
@@ -176,10 +178,13 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc6.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc6)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc6.Value, ProcentMiesiąc)
             Dim FakUbezpieczenieMiesiąc6 As Double = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc6 / 100 * ProcentMiesiąc, "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc6 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc6 - FakUbezpieczenieMiesiąc6, "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc6 = dblZmiennePodstawaWynagrodzenieMiesiąc6 + dblZmienneFaktyczneWynagrodzenieMiesiąc6
             lblZmienneWynagrodzenieMiesiąc6.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc6, "0.00")
+        Else
+            lblZmienneWynagrodzenieMiesiąc6.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc6 < 0 Then
             lblZmienneWynagrodzenieMiesiąc6.ForeColor = Color.Red
@@ -251,10 +256,13 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc6 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc6.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc6)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc6.Value, ProcentMiesiąc)
             Dim FakUbezpieczenieMiesiąc6 As Double = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc6 / 100 * ProcentMiesiąc, "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc6 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc6 - FakUbezpieczenieMiesiąc6, "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc6 = dblZmiennePodstawaWynagrodzenieMiesiąc6 + dblZmienneFaktyczneWynagrodzenieMiesiąc6
             lblZmienneWynagrodzenieMiesiąc6.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc6, "0.00")
+        Else
+            lblZmienneWynagrodzenieMiesiąc6.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc6 < 0 Then
             lblZmienneWynagrodzenieMiesiąc6.ForeColor = Color.Red
@@ -295,8 +303,8 @@ Partial Public Class frmSkładnikiZmienne
         Double.TryParse(txtZmienneWynagrodzenieMiesiąc7.Text, dblZmienneWynagrodzenieMiesiąc7)
 
         If dblZmienneWynagrodzenieMiesiąc7 > 0 Then
-            ' The rate stays 0 unless the variable pay is positive, including for the actual-pay
-            ' deduction.
+            ' The rate stays 0 unless the variable pay is positive; the actual-pay deduction reads
+            ' it again.
             Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc7.Value, ProcentMiesiąc)
         End If
         dblZmienneUbezpieczenieMiesiąc7 = dblZmienneWynagrodzenieMiesiąc7 / 100
@@ -334,6 +342,7 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc7 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc7.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc7)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc7.Value, ProcentMiesiąc)
             ' Both values are rounded to two places through text in the current culture before the
             ' addition.
             Dim FakUbezpieczenieMiesiąc7 As Double = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc7 / 100 * ProcentMiesiąc, "0.00")
@@ -341,6 +350,8 @@ Partial Public Class frmSkładnikiZmienne
             dblZmiennePodstawaWynagrodzenieMiesiąc7 = dblZmiennePodstawaWynagrodzenieMiesiąc7 + dblZmienneFaktyczneWynagrodzenieMiesiąc7
             lblZmienneWynagrodzenieMiesiąc7.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc7, "0.00")
 
+        Else
+            lblZmienneWynagrodzenieMiesiąc7.Text = "0,00"
         End If
 
         If dblZmiennePodstawaWynagrodzenieMiesiąc7 < 0 Then

@@ -25,7 +25,7 @@ Partial Public Class frmSkładnikiZmienne
         Double.TryParse(txtZmienneWynagrodzenieMiesiąc7.Text, dblZmienneWynagrodzenieMiesiąc7)
 
         ' The percentage is read only for a positive wage. Otherwise dblProcent7 stays 0, so the
-        ' insurance here and the deduction from actual pay further down are both 0.
+        ' insurance here is 0; the deduction from actual pay further down reads it again.
         If dblZmienneWynagrodzenieMiesiąc7 > 0 Then
             Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc7.Value, dblProcent7)
         End If
@@ -33,9 +33,7 @@ Partial Public Class frmSkładnikiZmienne
         dblZmienneUbezpieczenieMiesiąc7 = dblZmienneUbezpieczenieMiesiąc7 * dblProcent7
         Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc7.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc7)
 
-        ' When wage, actual pay and insurance are all zero, the label and
-        ' dblZmiennePodstawaWynagrodzenieMiesiąc7 keep what the previous run left. The colouring
-        ' below still runs on that earlier base.
+        ' When wage, actual pay and insurance are all zero, the Else below shows a base of 0,00.
         If dblZmienneWynagrodzenieMiesiąc7 > 0 Or dblZmienneFaktyczneWynagrodzenieMiesiąc7 > 0 Or dblZmienneUbezpieczenieMiesiąc7 > 0 Then
             Dim dblUrlop7, dblFaktyczne7 As Double
             Double.TryParse(frmSkładnikiMiesięczne.txtStałeWynagrodzenieMiesiąc7.Text, dblUrlop7)
@@ -82,6 +80,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc7.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc7)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc7.Value, dblProcent7)
             ' Actual pay loses the same percentage and is rounded to two places. Example: 500 at
             ' 10% gives 50.00, leaving 450.00. Added to the 1620 above, that shows 2070.00. It is
             ' added unscaled by days.
@@ -90,6 +89,8 @@ Partial Public Class frmSkładnikiZmienne
 
             dblZmiennePodstawaWynagrodzenieMiesiąc7 = dblZmiennePodstawaWynagrodzenieMiesiąc7 + dblZmienneFaktyczneWynagrodzenieMiesiąc7
             lblZmienneWynagrodzenieMiesiąc7.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc7, "0.00")
+        Else
+            lblZmienneWynagrodzenieMiesiąc7.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc7 < 0 Then
             lblZmienneWynagrodzenieMiesiąc7.ForeColor = Color.Red
@@ -181,8 +182,8 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc8.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc8)
-            ' Actual pay loses the month's percentage, rounded to two places. With the wage at or
-            ' below zero the percentage is 0, so the amount is added in full.
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc8.Value, dblProcent8)
+            ' Actual pay loses the month's percentage, rounded to two places.
             dblFaktyczne8 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc8 / 100 * dblProcent8, "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc8 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc8 - dblFaktyczne8, "0.00")
 
@@ -190,6 +191,8 @@ Partial Public Class frmSkładnikiZmienne
 
             lblZmienneWynagrodzenieMiesiąc8.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc8, "0.00")
 
+        Else
+            lblZmienneWynagrodzenieMiesiąc8.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc8 < 0 Then
             lblZmienneWynagrodzenieMiesiąc8.ForeColor = Color.Red
@@ -265,11 +268,14 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc8.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc8)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc8.Value, dblProcent8)
             dblFaktyczne8 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc8 / 100 * dblProcent8, "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc8 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc8 - dblFaktyczne8, "0.00")
 
             dblZmiennePodstawaWynagrodzenieMiesiąc8 = dblZmiennePodstawaWynagrodzenieMiesiąc8 + dblZmienneFaktyczneWynagrodzenieMiesiąc8
             lblZmienneWynagrodzenieMiesiąc8.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc8, "0.00")
+        Else
+            lblZmienneWynagrodzenieMiesiąc8.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc8 < 0 Then
             lblZmienneWynagrodzenieMiesiąc8.ForeColor = Color.Red
@@ -352,6 +358,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc9.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc9)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc9.Value, dblProcent9)
             dblFaktyczne9 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc9 / 100 * dblProcent9, "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc9 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc9 - dblFaktyczne9, "0.00")
 
@@ -359,6 +366,8 @@ Partial Public Class frmSkładnikiZmienne
 
             lblZmienneWynagrodzenieMiesiąc9.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc9, "0.00")
 
+        Else
+            lblZmienneWynagrodzenieMiesiąc9.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc9 < 0 Then
             lblZmienneWynagrodzenieMiesiąc9.ForeColor = Color.Red

@@ -26,8 +26,7 @@ Partial Public Class frmSkładnikiZmienne
         dblZmienneUbezpieczenieMiesiąc9 = dblZmienneWynagrodzenieMiesiąc9 / 100
         dblZmienneUbezpieczenieMiesiąc9 = dblZmienneUbezpieczenieMiesiąc9 * dblProcentMiesiąc9
         Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc9.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc9)
-        ' When pay, actual pay and deduction are all zero, this block is skipped. The label and
-        ' the stored base then keep their values from the previous call.
+        ' When pay, actual pay and deduction are all zero, the Else below shows a base of 0,00.
         If dblZmienneWynagrodzenieMiesiąc9 > 0 Or dblZmienneFaktyczneWynagrodzenieMiesiąc9 > 0 Or dblZmienneUbezpieczenieMiesiąc9 > 0 Then
             Dim dblStałeWynagrodzenieMiesiąc9 As Double
             Double.TryParse(frmSkładnikiMiesięczne.txtStałeWynagrodzenieMiesiąc9.Text, dblStałeWynagrodzenieMiesiąc9)
@@ -69,6 +68,7 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc9 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc9.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc9)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc9.Value, dblProcentMiesiąc9)
             Dim dblUbezpieczenieFaktyczneMiesiąc9 As Double
             ' Format followed by assignment to a Double rounds the deduction on actual pay to two
             ' decimal places before it is subtracted.
@@ -78,6 +78,7 @@ Partial Public Class frmSkładnikiZmienne
             ' ratio.
             dblZmiennePodstawaWynagrodzenieMiesiąc9 = dblZmiennePodstawaWynagrodzenieMiesiąc9 + dblZmienneFaktyczneWynagrodzenieMiesiąc9
             lblZmienneWynagrodzenieMiesiąc9.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc9, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc9.Text = "0,00"
         End If
         ' A negative base can still come from negative actual pay or from more unexcused days than
         ' required days. It is shown in red but not changed.
@@ -147,12 +148,14 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc10 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc10.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc10)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc10.Value, dblProcentMiesiąc10)
             Dim dblUbezpieczenieFaktyczneMiesiąc10 As Double
             ' Rounded to two decimal places before subtraction, as for month 9.
             dblUbezpieczenieFaktyczneMiesiąc10 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc10 / 100 * dblProcentMiesiąc10), "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc10 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc10 - dblUbezpieczenieFaktyczneMiesiąc10), "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc10 = dblZmiennePodstawaWynagrodzenieMiesiąc10 + dblZmienneFaktyczneWynagrodzenieMiesiąc10
             lblZmienneWynagrodzenieMiesiąc10.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc10, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc10.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc10 < 0 Then
             lblZmienneWynagrodzenieMiesiąc10.ForeColor = Color.Red
@@ -215,12 +218,14 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc10 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc10.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc10)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc10.Value, dblProcentMiesiąc10)
             Dim dblUbezpieczenieFaktyczneMiesiąc10 As Double
             ' Rounded to two decimal places before subtraction, as for month 9.
             dblUbezpieczenieFaktyczneMiesiąc10 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc10 / 100 * dblProcentMiesiąc10), "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc10 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc10 - dblUbezpieczenieFaktyczneMiesiąc10), "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc10 = dblZmiennePodstawaWynagrodzenieMiesiąc10 + dblZmienneFaktyczneWynagrodzenieMiesiąc10
             lblZmienneWynagrodzenieMiesiąc10.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc10, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc10.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc10 < 0 Then
             lblZmienneWynagrodzenieMiesiąc10.ForeColor = Color.Red
@@ -284,12 +289,14 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc11 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc11.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc11)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc11.Value, dblProcentMiesiąc11)
             Dim dblUbezpieczenieFaktyczneMiesiąc11 As Double
             ' Rounded to two decimal places before subtraction, as for month 9.
             dblUbezpieczenieFaktyczneMiesiąc11 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc11 / 100 * dblProcentMiesiąc11), "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc11 = Format((dblZmienneFaktyczneWynagrodzenieMiesiąc11 - dblUbezpieczenieFaktyczneMiesiąc11), "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc11 = dblZmiennePodstawaWynagrodzenieMiesiąc11 + dblZmienneFaktyczneWynagrodzenieMiesiąc11
             lblZmienneWynagrodzenieMiesiąc11.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc11, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc11.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc11 < 0 Then
             lblZmienneWynagrodzenieMiesiąc11.ForeColor = Color.Red

@@ -31,14 +31,13 @@ Partial Public Class frmSkładnikiZmienne
         ' Parsed after SumaZmienne; empty or unparsable text gives 0.
         Double.TryParse(txtZmienneWynagrodzenieMiesiąc11.Text, dblZmienneWynagrodzenieMiesiąc11)
         ' The percentage is read only for a positive wage. Otherwise it stays 0, so no share is
-        ' deducted anywhere below, including from the actual pay at 54.
+        ' deducted from the wage; the actual pay below reads it again.
         If dblZmienneWynagrodzenieMiesiąc11 > 0 Then Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc11.Value, intProcent)
         ' Employee share as a percentage of the wage: 4000 at 10% gives 400.
         dblZmienneUbezpieczenieMiesiąc11 = dblZmienneWynagrodzenieMiesiąc11 / 100
         dblZmienneUbezpieczenieMiesiąc11 = dblZmienneUbezpieczenieMiesiąc11 * intProcent
         Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc11.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc11)
-        ' When wage and actual pay are both zero this block is skipped. The base field and the
-        ' label keep their last values, and the colour checks below use that old base.
+        ' When wage and actual pay are both zero the Else below shows a base of 0,00.
         If dblZmienneWynagrodzenieMiesiąc11 > 0 Or dblZmienneFaktyczneWynagrodzenieMiesiąc11 > 0 Or dblZmienneUbezpieczenieMiesiąc11 > 0 Then
             Double.TryParse(frmSkładnikiMiesięczne.txtStałeWynagrodzenieMiesiąc11.Text, dblUrlop11)
             ' For holiday pay, the fixed wage from the monthly form is added to this month's
@@ -74,6 +73,7 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc11 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc11.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc11)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc11.Value, intProcent)
             ' Format returns text, so assigning it to a Double rounds the share to two decimals:
             ' 1234.56 at 10% gives 123.456, stored as 123.46. The text is converted back using the
             ' current culture.
@@ -83,6 +83,7 @@ Partial Public Class frmSkładnikiZmienne
             dblZmienneFaktyczneWynagrodzenieMiesiąc11 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc11 - dblZmienneFaktyczneWynagrodzenieMiesiąc11Ubezpieczenie, "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc11 = dblZmiennePodstawaWynagrodzenieMiesiąc11 + dblZmienneFaktyczneWynagrodzenieMiesiąc11
             lblZmienneWynagrodzenieMiesiąc11.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc11, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc11.Text = "0,00"
         End If
         ' A negative base is possible when unexcused days exceed days due or a negative amount was
         ' entered. It is shown in red.
@@ -166,10 +167,12 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc12 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc12.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc12)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc12.Value, intProcent)
             Dim dblZmienneFaktyczneWynagrodzenieMiesiąc12Ubezpieczenie As Double = Format(((dblZmienneFaktyczneWynagrodzenieMiesiąc12 / 100)) * intProcent, "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc12 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc12 - dblZmienneFaktyczneWynagrodzenieMiesiąc12Ubezpieczenie, "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc12 = dblZmiennePodstawaWynagrodzenieMiesiąc12 + dblZmienneFaktyczneWynagrodzenieMiesiąc12
             lblZmienneWynagrodzenieMiesiąc12.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc12, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc12.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc12 < 0 Then
             lblZmienneWynagrodzenieMiesiąc12.ForeColor = System.Drawing.Color.Red
@@ -245,10 +248,12 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaWynagrodzenieMiesiąc12 = 0
             End If
             Double.TryParse(txtZmienneFaktyczneWynagrodzenieMiesiąc12.Text, dblZmienneFaktyczneWynagrodzenieMiesiąc12)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc12.Value, intProcent)
             Dim dblZmienneFaktyczneWynagrodzenieMiesiąc12Ubezpieczenie As Double = Format(((dblZmienneFaktyczneWynagrodzenieMiesiąc12 / 100)) * intProcent, "0.00")
             dblZmienneFaktyczneWynagrodzenieMiesiąc12 = Format(dblZmienneFaktyczneWynagrodzenieMiesiąc12 - dblZmienneFaktyczneWynagrodzenieMiesiąc12Ubezpieczenie, "0.00")
             dblZmiennePodstawaWynagrodzenieMiesiąc12 = dblZmiennePodstawaWynagrodzenieMiesiąc12 + dblZmienneFaktyczneWynagrodzenieMiesiąc12
             lblZmienneWynagrodzenieMiesiąc12.Text = Format(dblZmiennePodstawaWynagrodzenieMiesiąc12, "0.00")
+        Else : lblZmienneWynagrodzenieMiesiąc12.Text = "0,00"
         End If
         If dblZmiennePodstawaWynagrodzenieMiesiąc12 < 0 Then
             lblZmienneWynagrodzenieMiesiąc12.ForeColor = System.Drawing.Color.Red

@@ -136,8 +136,7 @@ Partial Public Class frmSkładnikiZmienne
 
         If dblZmienneZasiłekMiesiąc1 > 0.0 Then
             ' The percentage stays zero unless sick pay is positive. That also makes the insurance
-            ' share zero, and the deduction on the benefit paid at the rounding step below, so the
-            ' benefit is then added in full.
+            ' share zero; the benefit paid reads it again at the rounding step below.
             double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc1.Value, dblProcent)
         End If
 
@@ -148,8 +147,7 @@ Partial Public Class frmSkładnikiZmienne
 
         double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc1.Text, dblZmienneFaktycznyZasiłekMiesiąc1)
 
-        ' When all three are zero, the label and the basis field keep their previous values, and
-        ' the colour checks below act on those.
+        ' When all three are zero, the Else below shows a basis of 0,00.
         If dblZmienneZasiłekMiesiąc1 > 0.0 Or dblZmienneFaktycznyZasiłekMiesiąc1 > 0.0 Or dblZmienneUbezpieczenieMiesiąc1 > 0 Then
             double.TryParse(frmSkładnikiMiesięczne.txtStałeZasiłekMiesiąc1.Text, dblUrlop)
             ' Fixed pay is folded into this basis only when chbUrlop1 is ticked and both amounts
@@ -194,6 +192,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc1.Text, dblZmienneFaktycznyZasiłekMiesiąc1)
+            double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc1.Value, dblProcent)
             ' The share on the benefit paid is rounded to two places before it is subtracted, so
             ' 1000,00 at 13,71 leaves 862,90 to add to the basis. Format returns text, which is
             ' converted back to Double here.
@@ -202,6 +201,8 @@ Partial Public Class frmSkładnikiZmienne
             dblZmiennePodstawaZasiłekMiesiąc1 = dblZmiennePodstawaZasiłekMiesiąc1 + dblZmienneFaktycznyZasiłekMiesiąc1
 
             lblZmienneZasiłekMiesiąc1.Text = Format(dblZmiennePodstawaZasiłekMiesiąc1, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc1.Text = "0,00"
         End If
 
         ' Red flags a negative basis, for example when the benefit paid is negative or unexcused
@@ -306,11 +307,14 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc1.Text, dblZmienneFaktycznyZasiłekMiesiąc1)
+            double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc1.Value, dblProcent)
             dblZaokrąglony = Format((((dblZmienneFaktycznyZasiłekMiesiąc1) / 100.0) * dblProcent), "0.00")
             dblZmienneFaktycznyZasiłekMiesiąc1 = Format(dblZmienneFaktycznyZasiłekMiesiąc1 - dblZaokrąglony, "0.00")
             dblZmiennePodstawaZasiłekMiesiąc1 = dblZmiennePodstawaZasiłekMiesiąc1 + dblZmienneFaktycznyZasiłekMiesiąc1
 
             lblZmienneZasiłekMiesiąc1.Text = Format(dblZmiennePodstawaZasiłekMiesiąc1, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc1.Text = "0,00"
         End If
 
         If dblZmiennePodstawaZasiłekMiesiąc1 < 0.0 Then
@@ -369,8 +373,8 @@ Partial Public Class frmSkładnikiZmienne
         double.TryParse(txtZmienneZasiłekMiesiąc2.Text, dblZmienneZasiłekMiesiąc2)
 
         If dblZmienneZasiłekMiesiąc2 > 0.0 Then
-            ' The percentage stays zero unless month-2 sick pay is positive, so the share and the
-            ' deduction on the benefit paid are then zero too.
+            ' The percentage stays zero unless month-2 sick pay is positive, so the share is then
+            ' zero too.
             double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc2.Value, dblProcent)
         End If
 
@@ -417,12 +421,15 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc2.Text, dblZmienneFaktycznyZasiłekMiesiąc2)
+            double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc2.Value, dblProcent)
             ' Rounded to two places before subtracting, as for month 1.
             dblZaokrąglony = Format((((dblZmienneFaktycznyZasiłekMiesiąc2) / 100.0) * dblProcent), "0.00")
             dblZmienneFaktycznyZasiłekMiesiąc2 = Format(dblZmienneFaktycznyZasiłekMiesiąc2 - dblZaokrąglony, "0.00")
             dblZmiennePodstawaZasiłekMiesiąc2 = dblZmiennePodstawaZasiłekMiesiąc2 + dblZmienneFaktycznyZasiłekMiesiąc2
 
             lblZmienneZasiłekMiesiąc2.Text = Format(dblZmiennePodstawaZasiłekMiesiąc2, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc2.Text = "0,00"
         End If
 
         If dblZmiennePodstawaZasiłekMiesiąc2 < 0.0 Then

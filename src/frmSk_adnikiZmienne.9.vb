@@ -25,16 +25,15 @@ Partial Public Class frmSkładnikiZmienne
         ' the field is set to 0.
         Double.TryParse(txtZmienneZasiłekMiesiąc4.Text, dblZmienneZasiłekMiesiąc4)
         If dblZmienneZasiłekMiesiąc4 > 0 Then
-            ' The percentage is read only when the amount is above 0. Otherwise it stays 0, so
-            ' nothing is deducted from the actual-benefit amount further down either.
+            ' The percentage is read only when the amount is above 0. Otherwise it stays 0 for
+            ' the share; the actual-benefit amount further down reads it again.
             Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc4.Value, dblUbezpieczeniePodstawaMiesiąc)
         End If
         dblZmienneUbezpieczenieMiesiąc4 = dblZmienneZasiłekMiesiąc4 / 100
         dblZmienneUbezpieczenieMiesiąc4 = dblZmienneUbezpieczenieMiesiąc4 * dblUbezpieczeniePodstawaMiesiąc
         Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc4.Text, dblZmienneFaktycznyZasiłekMiesiąc4)
 
-        ' When all three values are 0, the label and dblZmiennePodstawaZasiłekMiesiąc4 keep their
-        ' earlier values, and the colour checks below run on those.
+        ' When all three values are 0, the Else below shows a base of 0,00.
         If dblZmienneZasiłekMiesiąc4 > 0 Or dblZmienneFaktycznyZasiłekMiesiąc4 > 0 Or dblZmienneUbezpieczenieMiesiąc4 > 0 Then
 
             Dim dblStałeZasiłekMiesiąc4 As Double
@@ -79,6 +78,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc4.Text, dblZmienneFaktycznyZasiłekMiesiąc4)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc4.Value, dblUbezpieczeniePodstawaMiesiąc)
             Dim dblUbezpieczenieFaktycznyZasiłekMiesiąc As Double
             ' Format returns text, which converts back to Double, so both values are rounded to
             ' two places. Example: 333.33 at 10 gives 33.333, kept as 33.33, leaving 300.00. Both
@@ -90,6 +90,8 @@ Partial Public Class frmSkładnikiZmienne
             ' change it.
             dblZmiennePodstawaZasiłekMiesiąc4 = dblZmiennePodstawaZasiłekMiesiąc4 + dblZmienneFaktycznyZasiłekMiesiąc4
             lblZmienneZasiłekMiesiąc4.Text = Format(dblZmiennePodstawaZasiłekMiesiąc4, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc4.Text = "0,00"
         End If
 
         ' A negative base shows in red, and anything else in black.
@@ -172,6 +174,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc5.Text, dblZmienneFaktycznyZasiłekMiesiąc5)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc5.Value, dblUbezpieczeniePodstawaMiesiąc)
             Dim dblUbezpieczenieFaktycznyZasiłekMiesiąc As Double
             ' Rounds to two places through Format, as for month 4.
             dblUbezpieczenieFaktycznyZasiłekMiesiąc = Format(dblZmienneFaktycznyZasiłekMiesiąc5 / 100 * dblUbezpieczeniePodstawaMiesiąc, "0.00")
@@ -179,6 +182,8 @@ Partial Public Class frmSkładnikiZmienne
 
             dblZmiennePodstawaZasiłekMiesiąc5 = dblZmiennePodstawaZasiłekMiesiąc5 + dblZmienneFaktycznyZasiłekMiesiąc5
             lblZmienneZasiłekMiesiąc5.Text = Format(dblZmiennePodstawaZasiłekMiesiąc5, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc5.Text = "0,00"
         End If
 
         If dblZmiennePodstawaZasiłekMiesiąc5 < 0 Then
@@ -253,12 +258,15 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc5.Text, dblZmienneFaktycznyZasiłekMiesiąc5)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc5.Value, dblUbezpieczeniePodstawaMiesiąc)
             Dim dblUbezpieczenieFaktycznyZasiłekMiesiąc As Double
             dblUbezpieczenieFaktycznyZasiłekMiesiąc = Format(dblZmienneFaktycznyZasiłekMiesiąc5 / 100 * dblUbezpieczeniePodstawaMiesiąc, "0.00")
             dblZmienneFaktycznyZasiłekMiesiąc5 = Format(dblZmienneFaktycznyZasiłekMiesiąc5 - dblUbezpieczenieFaktycznyZasiłekMiesiąc, "0.00")
 
             dblZmiennePodstawaZasiłekMiesiąc5 = dblZmiennePodstawaZasiłekMiesiąc5 + dblZmienneFaktycznyZasiłekMiesiąc5
             lblZmienneZasiłekMiesiąc5.Text = Format(dblZmiennePodstawaZasiłekMiesiąc5, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc5.Text = "0,00"
         End If
 
         If dblZmiennePodstawaZasiłekMiesiąc5 < 0 Then
@@ -337,6 +345,7 @@ Partial Public Class frmSkładnikiZmienne
             End If
 
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc6.Text, dblZmienneFaktycznyZasiłekMiesiąc6)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc6.Value, dblUbezpieczeniePodstawaMiesiąc)
             Dim dblUbezpieczenieFaktycznyZasiłekMiesiąc As Double
             ' Rounds to two places through Format, as for month 4.
             dblUbezpieczenieFaktycznyZasiłekMiesiąc = Format(dblZmienneFaktycznyZasiłekMiesiąc6 / 100 * dblUbezpieczeniePodstawaMiesiąc, "0.00")
@@ -344,6 +353,8 @@ Partial Public Class frmSkładnikiZmienne
 
             dblZmiennePodstawaZasiłekMiesiąc6 = dblZmiennePodstawaZasiłekMiesiąc6 + dblZmienneFaktycznyZasiłekMiesiąc6
             lblZmienneZasiłekMiesiąc6.Text = Format(dblZmiennePodstawaZasiłekMiesiąc6, "0.00")
+        Else
+            lblZmienneZasiłekMiesiąc6.Text = "0,00"
         End If
 
         If dblZmiennePodstawaZasiłekMiesiąc6 < 0 Then

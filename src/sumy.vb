@@ -30,8 +30,7 @@ Partial Public Class frmSkładnikiZmienne
     Public intDniPracyMiesiąc4 As Integer
 
     ''' <summary>
-    ''' The base shown in the month's label. It is kept from the previous run when no amount is
-    ''' above 0.
+    ''' The base shown in the month's label. It is 0 when no amount is above 0.
     ''' </summary>
     Public dblZmiennePodstawaZasiłekMiesiąc2 As Double
     Public dblZmiennePodstawaZasiłekMiesiąc3 As Double
@@ -79,15 +78,14 @@ Partial Public Class frmSkładnikiZmienne
         Double.TryParse(txtZmienneZasiłekMiesiąc2.Text, dblZmienneZasiłekMiesiąc2)
         If dblZmienneZasiłekMiesiąc2 > 0 Then
             ' The percentage is read only when the variable amount is above 0. Otherwise it stays
-            ' 0, and no insurance is deducted here or from the actual amount below.
+            ' 0 and no insurance is deducted here; the actual amount below reads it again.
             Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc2.Value, dblProcentZmienneFaktycznySkładnik)
         End If
         ' Example: 3000,00 / 100 * 10 = 300,00.
         dblZmienneUbezpieczenieMiesiąc2 = dblZmienneZasiłekMiesiąc2 / 100
         dblZmienneUbezpieczenieMiesiąc2 = dblZmienneUbezpieczenieMiesiąc2 * dblProcentZmienneFaktycznySkładnik
         Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc2.Text, dblZmienneFaktycznyZasiłekMiesiąc2)
-        ' The block runs if any one of the three is above 0. With only an actual amount entered,
-        ' the percentage is 0 and nothing is deducted from it.
+        ' The block runs if any one of the three is above 0; otherwise the base is 0,00.
         If dblZmienneZasiłekMiesiąc2 > 0 Or dblZmienneFaktycznyZasiłekMiesiąc2 > 0 Or dblZmienneUbezpieczenieMiesiąc2 > 0 Then
             ' The fixed pay, the leave box and the day counts come from the default instance of
             ' frmSkładnikiMiesięczne, so that form's current entries are used.
@@ -140,6 +138,7 @@ Partial Public Class frmSkładnikiZmienne
             ' to two decimals before they are added. Example: 1234,56 at 10 % gives 123,46
             ' deducted and 1111,10 added.
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc2.Text, dblZmienneFaktycznyZasiłekMiesiąc2)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc2.Value, dblProcentZmienneFaktycznySkładnik)
             'Od faktycznego zasiłku odjęcie ubezpieczenia i pomnożenie wyniku przez wprowadzony procent składki
             dblZmienneFaktycznyZasiłekMiesiąc2MinusUbezpieczenieMiesiąc2 = Format((dblZmienneFaktycznyZasiłekMiesiąc2 / 100) * dblProcentZmienneFaktycznySkładnik, "0.00")
             'Od faktycznego zasiłku odjęcie ubezpieczenia i pomnożenie wyniku przez wprowadzony procent składki
@@ -148,9 +147,9 @@ Partial Public Class frmSkładnikiZmienne
             ' added even when the base above was set to 0.
             dblZmiennePodstawaZasiłekMiesiąc2 = dblZmiennePodstawaZasiłekMiesiąc2 + dblZmienneFaktycznyZasiłekMiesiąc2
             lblZmienneZasiłekMiesiąc2.Text = Format(dblZmiennePodstawaZasiłekMiesiąc2, "0.00")
+        Else : lblZmienneZasiłekMiesiąc2.Text = "0,00"
         End If
-        ' When none of the three amounts is above 0, the block above is skipped. The label then
-        ' keeps its old text, and this colour is decided by the base left from the previous run.
+        ' When none of the three amounts is above 0, the label shows 0,00 and the base is 0.
         If dblZmiennePodstawaZasiłekMiesiąc2 < 0 = True Then
             lblZmienneZasiłekMiesiąc2.ForeColor = Color.Red
         Else
@@ -238,12 +237,14 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaZasiłekMiesiąc3 = 0
             End If
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc3.Text, dblZmienneFaktycznyZasiłekMiesiąc3)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc3.Value, dblProcentZmienneFaktycznySkładnik)
             'Od faktycznego zasiłku odjęcie ubezpieczenia i pomnożenie wyniku przez wprowadzony procent składki
             dblZmienneFaktycznyZasiłekMiesiąc3MinusUbezpieczenieMiesiąc3 = Format((dblZmienneFaktycznyZasiłekMiesiąc3 / 100) * dblProcentZmienneFaktycznySkładnik, "0.00")
             'Od faktycznego zasiłku odjęcie ubezpieczenia i pomnożenie wyniku przez wprowadzony procent składki
             dblZmienneFaktycznyZasiłekMiesiąc3 = Format(dblZmienneFaktycznyZasiłekMiesiąc3 - dblZmienneFaktycznyZasiłekMiesiąc3MinusUbezpieczenieMiesiąc3, "0.00")
             dblZmiennePodstawaZasiłekMiesiąc3 = dblZmiennePodstawaZasiłekMiesiąc3 + dblZmienneFaktycznyZasiłekMiesiąc3
             lblZmienneZasiłekMiesiąc3.Text = Format(dblZmiennePodstawaZasiłekMiesiąc3, "0.00")
+        Else : lblZmienneZasiłekMiesiąc3.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc3 < 0 = True Then
             lblZmienneZasiłekMiesiąc3.ForeColor = Color.Red
@@ -328,12 +329,14 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaZasiłekMiesiąc3 = 0
             End If
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc3.Text, dblZmienneFaktycznyZasiłekMiesiąc3)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc3.Value, dblProcentZmienneFaktycznySkładnik)
             'Od faktycznego zasiłku odjęcie ubezpieczenia i pomnożenie wyniku przez wprowadzony procent składki
             dblZmienneFaktycznyZasiłekMiesiąc3MinusUbezpieczenieMiesiąc3 = Format((dblZmienneFaktycznyZasiłekMiesiąc3 / 100) * dblProcentZmienneFaktycznySkładnik, "0.00")
             'Od faktycznego zasiłku odjęcie ubezpieczenia i pomnożenie wyniku przez wprowadzony procent składki
             dblZmienneFaktycznyZasiłekMiesiąc3 = Format(dblZmienneFaktycznyZasiłekMiesiąc3 - dblZmienneFaktycznyZasiłekMiesiąc3MinusUbezpieczenieMiesiąc3, "0.00")
             dblZmiennePodstawaZasiłekMiesiąc3 = dblZmiennePodstawaZasiłekMiesiąc3 + dblZmienneFaktycznyZasiłekMiesiąc3
             lblZmienneZasiłekMiesiąc3.Text = Format(dblZmiennePodstawaZasiłekMiesiąc3, "0.00")
+        Else : lblZmienneZasiłekMiesiąc3.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc3 < 0 = True Then
             lblZmienneZasiłekMiesiąc3.ForeColor = Color.Red
@@ -419,12 +422,14 @@ Partial Public Class frmSkładnikiZmienne
                 dblZmiennePodstawaZasiłekMiesiąc4 = 0
             End If
             Double.TryParse(txtZmienneFaktycznyZasiłekMiesiąc4.Text, dblZmienneFaktycznyZasiłekMiesiąc4)
+            Double.TryParse(frmSkładnikiMiesięczne.nmrProcentMiesiąc4.Value, dblProcentZmienneFaktycznySkładnik)
             'Od faktycznego zasiłku odjęcie ubezpieczenia i pomnożenie wyniku przez wprowadzony procent składki
             dblZmienneFaktycznyZasiłekMiesiąc4MinusUbezpieczenieMiesiąc4 = Format((dblZmienneFaktycznyZasiłekMiesiąc4 / 100) * dblProcentZmienneFaktycznySkładnik, "0.00")
             'Od faktycznego zasiłku odjęcie ubezpieczenia i pomnożenie wyniku przez wprowadzony procent składki
             dblZmienneFaktycznyZasiłekMiesiąc4 = Format(dblZmienneFaktycznyZasiłekMiesiąc4 - dblZmienneFaktycznyZasiłekMiesiąc4MinusUbezpieczenieMiesiąc4, "0.00")
             dblZmiennePodstawaZasiłekMiesiąc4 = dblZmiennePodstawaZasiłekMiesiąc4 + dblZmienneFaktycznyZasiłekMiesiąc4
             lblZmienneZasiłekMiesiąc4.Text = Format(dblZmiennePodstawaZasiłekMiesiąc4, "0.00")
+        Else : lblZmienneZasiłekMiesiąc4.Text = "0,00"
         End If
         If dblZmiennePodstawaZasiłekMiesiąc4 < 0 = True Then
             lblZmienneZasiłekMiesiąc4.ForeColor = Color.Red
