@@ -35,8 +35,12 @@ Public Class frmPrzelicz
         Double.TryParse(dblSkładnikKwartalny * intDniKwartału, dblSkładnikKwartalny)
         lblSkładnikPrzeliczony.Text = dblSkładnikKwartalny.ToString("n2")
     End Function
+    ''' <summary>
+    ''' Clears the result, so the caller keeps the amount typed in. Disposing here, inside
+    ''' ShowDialog, left the calling windows disabled under Mono.
+    ''' </summary>
     Private Sub btnAnuluj_Click(sender As Object, e As EventArgs) Handles btnAnuluj.Click
-        Me.Dispose()
+        lblSkładnikPrzeliczony.Text = ""
         Me.Close()
     End Sub
 End Class
