@@ -16,6 +16,14 @@ Partial Public Class frmKalkulatorWynagrodzeń
         If Brutto < 0 Or Brutto > 286934.27 Then
             MsgBox("Wynagrodzenie brutto musi być większe od 0 i mniejsze od 286.934,28")
             Zerowanie()
+            'Etykiety, których Zerowanie nie zna, też od zera - inaczej zostaje netto poprzedniego wyliczenia
+            For Each etykieta As Control In {lblPodstawaEmerytalnoRentowa, lblPodstawaChorobowa, lblPodstawaERPracodawcy, lblPodstawaWypadkowego, lblPodstawaFunduszy, lblWynagrodzenieChoroboweKoszty, txtWynagrodzenieNetto}
+                etykieta.Text = Format(0, "0.00")
+            Next
+            lblKUP.Text = Format(kup, "0.00")
+            For Each wiersz As Control In frmWyliczenieKwotyNetto.GroupBox2.Controls
+                wiersz.Text = Format(0, "0.00")
+            Next
             Exit Sub
         End If
 
