@@ -349,21 +349,21 @@ Partial Public Class frmZwolnienia
             ' month, so period 2 then fails its own month check. Each assignment raises that
             ' picker's TextChanged handler, so the later periods are revalidated in turn
             ' before the next line runs.
-            dtpOd2.Text = dtpDo1.Value.AddDays(1)
-            dtpDo2.Text = dtpOd2.Text
+            dtpOd2.Value = dtpDo1.Value.AddDays(1)
+            dtpDo2.Value = dtpOd2.Value
         End If
         If Month(dtpOd3.Text) <> m Then
-            dtpOd3.Text = dtpDo2.Value.AddDays(1)
-            dtpDo3.Text = dtpOd3.Text
+            dtpOd3.Value = dtpDo2.Value.AddDays(1)
+            dtpDo3.Value = dtpOd3.Value
         End If
         If Month(dtpOd4.Text) <> m Then
-            dtpOd4.Text = dtpDo3.Value.AddDays(1)
-            dtpDo4.Text = dtpOd4.Text
+            dtpOd4.Value = dtpDo3.Value.AddDays(1)
+            dtpDo4.Value = dtpOd4.Value
 
         End If
         If Month(dtpOd5.Text) <> m Then
-            dtpOd5.Text = dtpDo4.Value.AddDays(1)
-            dtpDo5.Text = dtpOd5.Text
+            dtpOd5.Value = dtpDo4.Value.AddDays(1)
+            dtpDo5.Value = dtpOd5.Value
 
         End If
         Zwolnienie1()

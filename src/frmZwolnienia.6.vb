@@ -120,7 +120,7 @@ Partial Public Class frmZwolnienia
         If rdbWynagrodzenie1.Checked = True Or rdbZasiłek1.Checked = True Or rdbOpiekuńczy1.Checked = True Then
 
             ' Saving goes ahead only when every warning label is empty.
-            If lblKomunikat1.Text = "" And lblKomunikat2.Text = "" And lblKomunikat3.Text = "" And lblKomunikat4.Text = "" And lblKomunikat5.Text = "" And lblKomunikatProcent1.Text = "" And lblKomunikatProcent2.Text = "" And lblKomunikat3.Text = "" And lblKomunikat4.Text = "" And lblKomunikat5.Text = "" Then
+            If lblKomunikat1.Text = "" And lblKomunikat2.Text = "" And lblKomunikat3.Text = "" And lblKomunikat4.Text = "" And lblKomunikat5.Text = "" And lblKomunikatProcent1.Text = "" And lblKomunikatProcent2.Text = "" And lblKomunikatProcent3.Text = "" And lblKomunikatProcent4.Text = "" And lblKomunikatProcent5.Text = "" Then
 
                 If rdbWynagrodzenie1.Checked = True Then
 
