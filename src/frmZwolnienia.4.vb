@@ -44,7 +44,7 @@ Partial Public Class frmZwolnienia
         If rdbWynagrodzenie2.Checked = False And rdbZasiłek2.Checked = False And rdbOpiekuńczy2.Checked = False Then
             btnAnuluj2.Enabled = False
 
-            ' Periods 3 to 5 are unchecked before their dates are reset below. The TextChanged
+            ' Periods 3 to 5 are unchecked before their dates are reset below. The ValueChanged
             ' handlers fired by those resets then find no type selected and report zero days
             ' instead of validating leftover dates.
             rdbWynagrodzenie3.Checked = False
@@ -328,7 +328,7 @@ Partial Public Class frmZwolnienia
 
         Zwolnienie5()
     End Sub
-    Private Sub dtpOdDo1_TextChanged(sender As Object, e As EventArgs) Handles dtpOd1.TextChanged, dtpDo1.TextChanged
+    Private Sub dtpOdDo1_TextChanged(sender As Object, e As EventArgs) Handles dtpOd1.ValueChanged, dtpDo1.ValueChanged
 
         ' End may not come before start. This assignment raises this handler again, and the
         ' second pass finds the order valid.
@@ -347,7 +347,7 @@ Partial Public Class frmZwolnienia
         If Month(dtpOd2.Text) <> m Then
             ' If period 1 ends on the last day of the month, the day after falls in the next
             ' month, so period 2 then fails its own month check. Each assignment raises that
-            ' picker's TextChanged handler, so the later periods are revalidated in turn
+            ' picker's ValueChanged handler, so the later periods are revalidated in turn
             ' before the next line runs.
             dtpOd2.Value = dtpDo1.Value.AddDays(1)
             dtpDo2.Value = dtpOd2.Value
@@ -434,7 +434,7 @@ Partial Public Class frmZwolnienia
         End If
 
     End Function
-    Private Sub dtpOdDo2_TextChanged(sender As Object, e As EventArgs) Handles dtpOd2.TextChanged, dtpDo2.TextChanged
+    Private Sub dtpOdDo2_TextChanged(sender As Object, e As EventArgs) Handles dtpOd2.ValueChanged, dtpDo2.ValueChanged
         ' Same end-not-before-start rule as period 1, but with no month correction.
         If dtpDo2.Value < dtpOd2.Value Then dtpDo2.Value = dtpOd2.Value
         Zwolnienie2()
@@ -508,7 +508,7 @@ Partial Public Class frmZwolnienia
 
         End If
     End Function
-    Private Sub dtpOdDo3_TextChanged(sender As Object, e As EventArgs) Handles dtpDo3.TextChanged, dtpOd3.TextChanged
+    Private Sub dtpOdDo3_TextChanged(sender As Object, e As EventArgs) Handles dtpDo3.ValueChanged, dtpOd3.ValueChanged
         If dtpDo3.Value < dtpOd3.Value Then dtpDo3.Value = dtpOd3.Value
         Zwolnienie3()
     End Sub
@@ -569,7 +569,7 @@ Partial Public Class frmZwolnienia
 
         End If
     End Function
-    Private Sub dtpOdDo4_TextChanged(sender As Object, e As EventArgs) Handles dtpDo4.TextChanged, dtpOd4.TextChanged
+    Private Sub dtpOdDo4_TextChanged(sender As Object, e As EventArgs) Handles dtpDo4.ValueChanged, dtpOd4.ValueChanged
         If dtpDo4.Value < dtpOd4.Value Then dtpDo4.Value = dtpOd4.Value
         Zwolnienie4()
     End Sub

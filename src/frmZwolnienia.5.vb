@@ -2,7 +2,7 @@ Partial Public Class frmZwolnienia
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub dtpOdDo5_TextChanged(sender As Object, e As EventArgs) Handles dtpDo5.TextChanged, dtpOd5.TextChanged
+    Private Sub dtpOdDo5_TextChanged(sender As Object, e As EventArgs) Handles dtpDo5.ValueChanged, dtpOd5.ValueChanged
         ' Setting dtpDo5.Value raises this handler again, but by then the range is valid, so the
         ' clamp runs only once.
         If dtpDo5.Value < dtpOd5.Value Then

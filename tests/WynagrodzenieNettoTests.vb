@@ -21,12 +21,6 @@ Public Class WynagrodzenieNettoTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    'Data wybrana w kalendarzu. Mono nie zgłasza TextChanged po zmianie Value, Windows tak, a program liczy dni w TextChanged.
-    Private Shared Sub Data(dtp As DateTimePicker, d As Date)
-        dtp.Value = d
-        GetType(Control).GetMethod("OnTextChanged", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dtp, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Main window, "Dane zwolnień lekarskich": one period at 80% (sick pay, or sickness benefit), saved.</summary>
     Private Shared Sub Zwolnienie(od As Date, dataDo As Date, Optional zasiłek As Boolean = False)
         Dim g = Ui.Okna.frmKalkulatorWynagrodzeń
@@ -35,13 +29,8 @@ Public Class WynagrodzenieNettoTests
         Dim z = Ui.Okna.frmZwolnienia
         If zasiłek Then z.rdbZasiłek1.PerformClick() Else z.rdbWynagrodzenie1.PerformClick()
         z.cmbProcent1.SelectedIndex = If(zasiłek, 1, 0)
-        'Okresy 2-5 (nieużywane) od razu w tym miesiącu. W Windows przesuwa je TextChanged okresu 1 (dtpOd2.Text = data),
-        'czego DateTimePicker Mono nie przyjmuje (FormatException: Text musi mieć długi format daty).
-        For Each p In {z.dtpOd2, z.dtpDo2, z.dtpOd3, z.dtpDo3, z.dtpOd4, z.dtpDo4, z.dtpOd5, z.dtpDo5}
-            p.Value = dataDo
-        Next
-        Data(z.dtpOd1, od)
-        Data(z.dtpDo1, dataDo)
+        z.dtpOd1.Value = od
+        z.dtpDo1.Value = dataDo
         z.btnZapiszZamknij.PerformClick()
     End Sub
 

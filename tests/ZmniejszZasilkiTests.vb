@@ -138,8 +138,6 @@ Public Class ZmniejszZasilkiTests
         g.btnZwolnienia.PerformClick()
         Dim z = Ui.Okna.frmZwolnienia
         For i = 1 To okresy.Length
-            ' Mono's DateTimePicker raises no TextChanged when its date changes, so the dates go in
-            ' first and the kind's click and the percentage work the days out.
             CType(z.Controls.Find("dtpOd" & i, True)(0), DateTimePicker).Value = New Date(2017, 3, okresy(i - 1).Od)
             CType(z.Controls.Find("dtpDo" & i, True)(0), DateTimePicker).Value = New Date(2017, 3, okresy(i - 1).Do_)
             CType(z.Controls.Find("rdb" & okresy(i - 1).Rodzaj & i, True)(0), RadioButton).PerformClick()

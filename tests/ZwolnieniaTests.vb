@@ -9,14 +9,6 @@ Imports System.Reflection
 Public Class ZwolnieniaTests
     Inherits TestOkien
 
-    ''' <summary>
-    ''' Picks a date as a user does. On Windows a new Value raises TextChanged, which the window's
-    ''' checks hang on; Mono's DateTimePicker raises only ValueChanged, so TextChanged is raised here.
-    ''' </summary>
-    Private Shared Sub Data(dtp As DateTimePicker, d As Date)
-        dtp.Value = d
-        Zdarzenie(dtp, "OnTextChanged")
-    End Sub
 
     ''' <summary>Raises a control's event as the user's action does (OnClick, OnLeave, OnTextChanged).</summary>
     Private Shared Sub Zdarzenie(c As Control, metoda As String)
@@ -31,8 +23,8 @@ Public Class ZwolnieniaTests
     ''' <summary>Enters period n: its kind (Wynagrodzenie, Zasiłek, Opiekuńczy), days from-to of the month, its percentage.</summary>
     Private Shared Sub Okres(z As frmZwolnienia, n As Integer, rodzaj As String, od As Integer, doDnia As Integer, procent As String, Optional miesiąc As Integer = 3, Optional rok As Integer = 2019)
         CType(z.Controls.Find("rdb" & rodzaj & n, True)(0), RadioButton).PerformClick()
-        Data(CType(z.Controls.Find("dtpOd" & n, True)(0), DateTimePicker), New Date(rok, miesiąc, od))
-        Data(CType(z.Controls.Find("dtpDo" & n, True)(0), DateTimePicker), New Date(rok, miesiąc, doDnia))
+        CType(z.Controls.Find("dtpOd" & n, True)(0), DateTimePicker).Value = New Date(rok, miesiąc, od)
+        CType(z.Controls.Find("dtpDo" & n, True)(0), DateTimePicker).Value = New Date(rok, miesiąc, doDnia)
         If procent <> "" Then CType(z.Controls.Find("cmbProcent" & n, True)(0), ComboBox).Text = procent
     End Sub
 
@@ -134,7 +126,7 @@ Public Class ZwolnieniaTests
                 z.cmbProcent1.Text = "80%"
                 Assert.Equal("", z.lblKomunikatProcent1.Text)
                 Okres(z, 2, "Zasiłek", 11, 15, "80%")
-                Data(z.dtpOd2, New Date(2019, 3, 10))
+                z.dtpOd2.Value = New Date(2019, 3, 10)
                 Assert.Equal("Okresy zwolnień pokrywają się!", z.lblKomunikat2.Text)
                 Assert.Equal("0", z.lblIlośćDni2.Text)
             End Sub)
@@ -143,9 +135,9 @@ Public Class ZwolnieniaTests
         ' Period 2 ending in the next month.
         Ui.BezKomunikatów(
             Sub()
-                Data(z.dtpOd2, New Date(2019, 3, 11))
+                z.dtpOd2.Value = New Date(2019, 3, 11)
                 Assert.Equal("", z.lblKomunikat2.Text)
-                Data(z.dtpDo2, New Date(2019, 4, 2))
+                z.dtpDo2.Value = New Date(2019, 4, 2)
                 Assert.Equal("Nieprawidłowy miesiąc!", z.lblKomunikat2.Text)
                 Assert.Equal("0", z.lblIlośćDni2.Text)
             End Sub)
@@ -154,7 +146,7 @@ Public Class ZwolnieniaTests
         ' Period 3 without its percentage (periods 3-5 are checked as periods 1 and 2 are).
         Ui.BezKomunikatów(
             Sub()
-                Data(z.dtpDo2, New Date(2019, 3, 15))
+                z.dtpDo2.Value = New Date(2019, 3, 15)
                 Assert.Equal("", z.lblKomunikat2.Text)
                 Okres(z, 3, "Zasiłek", 16, 20, "")
                 Assert.Equal("5", z.lblIlośćDni3.Text)
@@ -292,7 +284,9 @@ Public Class ZwolnieniaTests
         ' The user picks the employment date and leaves the picker.
         Dim zatrudniony = Function(d As Date, sprawdź As Action) Komunikaty(
                               Sub()
-                                  Data(g.dtpDzieńZatrudnienia, d)
+                                  ' The main window reacts to TextChanged, which Mono's DateTimePicker doesn't raise on a new Value.
+                                  g.dtpDzieńZatrudnienia.Value = d
+                                  Zdarzenie(g.dtpDzieńZatrudnienia, "OnTextChanged")
                                   Zdarzenie(g.dtpDzieńZatrudnienia, "OnLeave")
                                   sprawdź()
                               End Sub)
