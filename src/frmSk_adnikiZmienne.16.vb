@@ -76,7 +76,7 @@ Partial Public Class frmSkładnikiZmienne
     End Sub
 
     ''' <summary>
-    ''' Copies month 1 into months 2 to 12 and overwrites whatever those months already hold. The
+    ''' Copies month 1 into the ticked months 2 to 12 and overwrites whatever they already hold. The
     ''' copy is blocked only when both month 1 fields read exactly "0,00"; an empty field, "0" or
     ''' "0.00" passes and is copied as is.
     ''' </summary>
@@ -90,70 +90,70 @@ Partial Public Class frmSkładnikiZmienne
             Exit Sub
         Else
             'Kopiowanie jeżeli okres b (drugi) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc2.Text <> "" Then
-                ' A month counts as present only when the matching label on the default instance
-                ' of frmSkładnikiMiesięczne has any text. That form decides which months get
-                ' filled, and an empty label leaves this month's fields unchanged.
+            If frmSkładnikiMiesięczne.lblMiesiąc2.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc2.Checked Then
+                ' A month is filled only when the matching label on the default instance of
+                ' frmSkładnikiMiesięczne has any text and its box there is ticked, that is the
+                ' month counts in the average. Other months keep their fields unchanged.
                 txtZmienneWynagrodzenieMiesiąc2.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc2.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres c (trzeci) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc3.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc3.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc3.Checked Then
                 txtZmienneWynagrodzenieMiesiąc3.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc3.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres d (czwarty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc4.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc4.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc4.Checked Then
                 txtZmienneWynagrodzenieMiesiąc4.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc4.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres e (piąty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc5.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc5.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc5.Checked Then
                 txtZmienneWynagrodzenieMiesiąc5.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc5.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres f (szósty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc6.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc6.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc6.Checked Then
                 txtZmienneWynagrodzenieMiesiąc6.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc6.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres g (siódmy) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc7.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc7.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc7.Checked Then
                 txtZmienneWynagrodzenieMiesiąc7.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc7.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres h (ósmy) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc8.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc8.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc8.Checked Then
                 txtZmienneWynagrodzenieMiesiąc8.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc8.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres i (dziewiąty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc9.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc9.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc9.Checked Then
                 txtZmienneWynagrodzenieMiesiąc9.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc9.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres j (dziesiąty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc10.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc10.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc10.Checked Then
                 txtZmienneWynagrodzenieMiesiąc10.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc10.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres k (jedenasty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc11.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc11.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc11.Checked Then
                 txtZmienneWynagrodzenieMiesiąc11.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc11.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres l (dwunasty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc12.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc12.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc12.Checked Then
                 txtZmienneWynagrodzenieMiesiąc12.Text = txtZmienneWynagrodzenieMiesiąc1.Text
                 txtZmienneZasiłekMiesiąc12.Text = txtZmienneZasiłekMiesiąc1.Text
             Else
@@ -164,8 +164,8 @@ Partial Public Class frmSkładnikiZmienne
 
     ''' <summary>
     ''' Does the same as the copy for reduced components, but for the actual-amount fields. It
-    ''' checks the same frmSkładnikiMiesięczne labels, so both buttons always fill the same set of
-    ''' months.
+    ''' checks the same frmSkładnikiMiesięczne labels and ticks, so both buttons always fill the same
+    ''' set of months.
     ''' </summary>
     Private Sub btnWypełnijFaktyczne_Click(sender As System.Object, e As System.EventArgs) Handles btnWypełnijFaktyczne.Click
         'Skopiowanie kwot składników zmieniennych przyjmowanych według kwoty faktycznej - w kwotach faktycznych
@@ -176,69 +176,69 @@ Partial Public Class frmSkładnikiZmienne
             Exit Sub
         Else
             'Kopiowanie jeżeli okres b (drugi) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc2.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc2.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc2.Checked Then
                 ' The text is copied as is, with no parsing, so an invalid month 1 entry is copied
-                ' unchanged into every present month.
+                ' unchanged into every month filled.
                 txtZmienneFaktyczneWynagrodzenieMiesiąc2.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc2.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres c (trzeci) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc3.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc3.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc3.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc3.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc3.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres d (czwarty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc4.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc4.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc4.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc4.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc4.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres e (piąty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc5.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc5.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc5.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc5.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc5.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres f (szósty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc6.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc6.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc6.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc6.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc6.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres g (siódmy) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc7.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc7.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc7.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc7.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc7.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres h (ósmy) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc8.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc8.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc8.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc8.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc8.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres i (dziewiąty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc9.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc9.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc9.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc9.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc9.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres j (dziesiąty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc10.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc10.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc10.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc10.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc10.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres k (jedenasty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc11.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc11.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc11.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc11.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc11.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
             End If
             'Kopiowanie jeżeli okres l (dwunasty) występuje w tym roku
-            If frmSkładnikiMiesięczne.lblMiesiąc12.Text <> "" Then
+            If frmSkładnikiMiesięczne.lblMiesiąc12.Text <> "" And frmSkładnikiMiesięczne.chbMiesiąc12.Checked Then
                 txtZmienneFaktyczneWynagrodzenieMiesiąc12.Text = txtZmienneFaktyczneWynagrodzenieMiesiąc1.Text
                 txtZmienneFaktycznyZasiłekMiesiąc12.Text = txtZmienneFaktycznyZasiłekMiesiąc1.Text
             Else
