@@ -76,6 +76,27 @@ Public Class SkladnikiMiesieczneTests
     End Function
 
     <Fact>
+    Public Sub ZamknięteOknaPoPonownymOtwarciuUstawiająMiesiące()
+        Ui.BezKomunikatów(
+            Sub()
+                ' Closing a window by its X disposes it; the new instance has only its own Load to set
+                ' up the rows, as the main window's WpisMiesięcy ran for the old one.
+                Otwórz()
+                Dim m = Ui.Okna.frmSkładnikiMiesięczne
+                m.btnSkładnikiZmienne.PerformClick()
+                Ui.Okna.frmSkładnikiZmienne.Close()
+                m.btnSkładnikiZmienne.PerformClick()
+                Assert.Equal("wrzesień 2019", Ui.Okna.frmSkładnikiZmienne.lblMiesiąc1.Text)
+                Assert.Equal("0,00", Ui.Okna.frmSkładnikiZmienne.txtZmienneWynagrodzenieMiesiąc1.Text)
+                m.Close()
+                Ui.Okna.frmKalkulatorWynagrodzeń.btnSkładnikiMiesięczne.PerformClick()
+                m = Ui.Okna.frmSkładnikiMiesięczne
+                Assert.Equal("wrzesień 2019", m.lblMiesiąc1.Text)
+                Assert.Equal("23", m.txtMiałPrzepracowaćMiesiąc12.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OtwarcieUstawiaMiesiąceAZapiszPrzekazujePodstawęDoOknaGłównego()
         Ui.BezKomunikatów(
             Sub()
