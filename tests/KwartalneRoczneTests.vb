@@ -28,7 +28,7 @@ Public Class KwartalneRoczneTests
         z.cmbProcent2.SelectedIndex = 1
         z.btnZapiszZamknij.PerformClick()
         If zatrudniony.HasValue Then
-            Podnieś("OnClick", główne.chbMiesiącZatrudnienia)
+            Ui.Podnieś("OnClick", główne.chbMiesiącZatrudnienia)
             ZmieńDatęZatrudnienia(zatrudniony.Value)
         End If
         główne.btnWynagrodzenieZaBM.PerformClick()
@@ -49,11 +49,7 @@ Public Class KwartalneRoczneTests
     ''' </summary>
     Private Shared Sub ZmieńDatęZatrudnienia(data As Date)
         Ui.Okna.frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia.Value = data
-        Podnieś("OnTextChanged", Ui.Okna.frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia)
-    End Sub
-
-    Private Shared Sub Podnieś(zdarzenie As String, c As Control)
-        GetType(Control).GetMethod(zdarzenie, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Ui.Podnieś("OnTextChanged", Ui.Okna.frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia)
     End Sub
 
     Private Shared Function Otwórz(Of T As Form)(zakładka As TabPage, przycisk As Button, okno As Func(Of T)) As T
@@ -62,30 +58,6 @@ Public Class KwartalneRoczneTests
         przycisk.PerformClick()
         Return okno()
     End Function
-
-    ''' <summary>
-    ''' Clicks what opens a modal window (ShowDialog) and, once it is up, acts in it as the user does.
-    ''' </summary>
-    Private Shared Sub WOknie(Of T As Form)(okno As Func(Of T), wOknie As Action(Of T), otwórz As Action)
-        Dim błąd As Exception = Nothing
-        Dim zegar As New Timer With {.Interval = 50}
-        AddHandler zegar.Tick,
-            Sub()
-                Dim f = okno()
-                If Not f.Visible Then Return
-                zegar.Stop()
-                Try
-                    wOknie(f)
-                Catch ex As Exception
-                    błąd = ex
-                    f.Close()
-                End Try
-            End Sub
-        zegar.Start()
-        otwórz()
-        zegar.Dispose()
-        If błąd IsNot Nothing Then Throw New Exception("In the modal window: " & błąd.Message, błąd)
-    End Sub
 
     ''' <summary>Amounts as "n2" shows them under pl-PL: a no-break space groups the thousands.</summary>
     Private Shared Function Kw(kwota As String) As String
@@ -157,7 +129,7 @@ Public Class KwartalneRoczneTests
                 k.txtPrzepracował1.Text = "52"
                 k.txtWynagrodzenieUzupełniane1.Text = "4000"
                 k.txtWynagrodzeniePrzyjmowane1.Text = "1000"
-                WOknie(Function() Ui.Okna.frmKwartalnyProcentSkładek,
+                Ui.WOknie(Function() Ui.Okna.frmKwartalnyProcentSkładek,
                        Sub(o)
                            o.btnZapiszZamknij.PerformClick()
                            o.txtPrzychód.Text = "10000"
@@ -244,7 +216,7 @@ Public Class KwartalneRoczneTests
                 ' 3000 / 47 * 61 = 3 893,62, less 13,71% = 3 359,80.
                 k.txtPrzepracował1.Text = "42"
                 k.txtWynagrodzenieUzupełniane1.Text = "3000"
-                WOknie(Function() Ui.Okna.frmPrzelicz,
+                Ui.WOknie(Function() Ui.Okna.frmPrzelicz,
                        Sub(o)
                            Assert.Equal("61", o.txtDniKwartału.Text)
                            Assert.Equal("47", o.txtDniDoKońcaKwartału.Text)
@@ -256,7 +228,7 @@ Public Class KwartalneRoczneTests
                 Assert.Equal(Kw("3 359,80"), k.lblPodstawaWynagrodzenie1.Text)
                 ' "Anuluj" keeps the amount typed in (3000 less 13,71%) and the windows usable.
                 k.txtZasiłekUzupełniane1.Text = "3000"
-                WOknie(Function() Ui.Okna.frmPrzelicz, Sub(o) o.btnAnuluj.PerformClick(),
+                Ui.WOknie(Function() Ui.Okna.frmPrzelicz, Sub(o) o.btnAnuluj.PerformClick(),
                        Sub() k.btnZasiłekPrzelicz1.PerformClick())
                 Assert.Equal("3000", k.txtZasiłekUzupełniane1.Text)
                 Assert.Equal(Kw("2 588,70"), k.lblPodstawaZasiłek1.Text)
@@ -271,7 +243,7 @@ Public Class KwartalneRoczneTests
                 Assert.Equal("21", k.txtMiałPrzepracowaćKwartał1.Text)
                 k.txtPrzepracował1.Text = "21"
                 k.txtZasiłekUzupełniane1.Text = "3000"
-                WOknie(Function() Ui.Okna.frmPrzelicz,
+                Ui.WOknie(Function() Ui.Okna.frmPrzelicz,
                        Sub(o)
                            Assert.Equal("30", o.txtDniKwartału.Text)
                            Assert.Equal("16", o.txtDniDoKońcaKwartału.Text)

@@ -28,42 +28,15 @@ Public Class SkladnikiMiesieczneTests
             ' A user's click on the box (OnClick toggles it and raises Click), then the date; Mono's
             ' DateTimePicker raises no TextChanged on a new Value (Windows does), so it is raised here,
             ' and Leave as the user moves on.
-            Podnieś("OnClick", g.chbMiesiącZatrudnienia)
+            Ui.Podnieś("OnClick", g.chbMiesiącZatrudnienia)
             g.dtpDzieńZatrudnienia.Value = New Date(2019, 10, 1)
-            Podnieś("OnTextChanged", g.dtpDzieńZatrudnienia)
-            Podnieś("OnLeave", g.dtpDzieńZatrudnienia)
+            Ui.Podnieś("OnTextChanged", g.dtpDzieńZatrudnienia)
+            Ui.Podnieś("OnLeave", g.dtpDzieńZatrudnienia)
         End If
         g.btnWynagrodzenieZaBM.PerformClick()
         Ui.Okna.frmWynagrodzenieZaBM.txtWynagrodzeniePotrącane.Text = "4000"
         Ui.Okna.frmWynagrodzenieZaBM.btnZapiszZamknij.PerformClick()
         g.btnSkładnikiMiesięczne.PerformClick()
-    End Sub
-
-    ''' <summary>Raises a protected On... event of a control, as a user's action would.</summary>
-    Private Shared Sub Podnieś(zdarzenie As String, c As Control)
-        GetType(Control).GetMethod(zdarzenie, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Runs <paramref name="wOknie"/> inside a modal window that <paramref name="otwórz"/> shows.</summary>
-    Private Shared Sub WOknie(Of T As Form)(okno As Func(Of T), wOknie As Action(Of T), otwórz As Action)
-        Dim błąd As Exception = Nothing
-        Dim zegar As New Timer With {.Interval = 50}
-        AddHandler zegar.Tick,
-            Sub()
-                Dim f = okno()
-                If Not f.Visible Then Return
-                zegar.Stop()
-                Try
-                    wOknie(f)
-                Catch ex As Exception
-                    błąd = ex
-                    f.Close()
-                End Try
-            End Sub
-        zegar.Start()
-        otwórz()
-        zegar.Dispose()
-        If błąd IsNot Nothing Then Throw New Exception("In the window: " & błąd.Message, błąd)
     End Sub
 
     ''' <summary>An "n2" amount without its group separator.</summary>
@@ -203,12 +176,12 @@ Public Class SkladnikiMiesieczneTests
                 Dim m = Ui.Okna.frmSkładnikiMiesięczne
                 m.txtPrzepracowałMiesiąc2.Text = "16"
                 m.txtChoroba2.Text = "5"
-                Podnieś("OnLeave", m.txtChoroba2)
-                Podnieś("OnLeave", m.txtPrzepracowałMiesiąc2)
+                Ui.Podnieś("OnLeave", m.txtChoroba2)
+                Ui.Podnieś("OnLeave", m.txtPrzepracowałMiesiąc2)
                 m.txtPrzepracowałMiesiąc3.Text = "18"
                 m.txtChoroba3.Text = "5"
-                Podnieś("OnLeave", m.txtChoroba3)
-                Podnieś("OnLeave", m.txtPrzepracowałMiesiąc3)
+                Ui.Podnieś("OnLeave", m.txtChoroba3)
+                Ui.Podnieś("OnLeave", m.txtPrzepracowałMiesiąc3)
             End Sub)
         Assert.Equal(4, msgs.Count)
         Assert.Contains("za miesiąc sierpień 2019 zostały wykazane dni nieobecności spowodowane chorobą", msgs(0))
@@ -232,7 +205,7 @@ Public Class SkladnikiMiesieczneTests
         Dim msgs = Ui.Wykonaj(
             Sub()
                 Dim m = Ui.Okna.frmSkładnikiMiesięczne
-                WOknie(Function() Ui.Okna.frmOblicz,
+                Ui.WOknie(Function() Ui.Okna.frmOblicz,
                        Sub(o)
                            o.txtPrzychód.Text = "2000"
                            o.txtSkładki.Text = "300"

@@ -73,6 +73,36 @@ Public Module Ui
         Assert.True(pokazane.Count = 0, "Unexpected message: " & String.Join(" | ", pokazane))
     End Sub
 
+    ''' <summary>Raises a control's protected On... event (OnClick, OnLeave, ...) as the user's action does.</summary>
+    Public Sub Podnieś(zdarzenie As String, c As Control)
+        c.GetType().GetMethod(zdarzenie, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs <paramref name="otwórz"/>, which shows a modal window (ShowDialog), and once that window
+    ''' is up acts in it by <paramref name="wOknie"/> as the user does.
+    ''' </summary>
+    Public Sub WOknie(Of T As Form)(okno As Func(Of T), wOknie As Action(Of T), otwórz As Action)
+        Dim błąd As Exception = Nothing
+        Dim zegar As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler zegar.Tick,
+            Sub()
+                Dim f = okno()
+                If Not f.Visible Then Return
+                zegar.Stop()
+                Try
+                    wOknie(f)
+                Catch ex As Exception
+                    błąd = ex
+                    f.Close()
+                End Try
+            End Sub
+        zegar.Start()
+        otwórz()
+        zegar.Dispose()
+        If błąd IsNot Nothing Then Throw New Exception("In the modal window: " & błąd.Message, błąd)
+    End Sub
+
     ''' <summary>The program's default instances of its windows (My.Forms), as its code reaches them.</summary>
     Friend ReadOnly Property Okna As MyProject.MyForms
         Get

@@ -16,11 +16,6 @@ Public Class WynagrodzenieNettoTests
         Return c.Text.Replace(ChrW(160), " ")
     End Function
 
-    'Kliknięcie pola wyboru przez użytkownika: CheckBox nie ma PerformClick, jego OnClick przełącza i zgłasza Click.
-    Private Shared Sub Klik(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Main window, "Dane zwolnień lekarskich": one period at 80% (sick pay, or sickness benefit), saved.</summary>
     Private Shared Sub Zwolnienie(od As Date, dataDo As Date, Optional zasiłek As Boolean = False)
         Dim g = Ui.Okna.frmKalkulatorWynagrodzeń
@@ -231,7 +226,7 @@ Public Class WynagrodzenieNettoTests
     <Fact>
     Public Sub WyliczOgraniczenie_PoprzednieMiesiąceOgraniczająPodstawęEmerytalnoRentową()
         Ui.BezKomunikatów(Sub() Zwolnienie(New Date(2019, 3, 11), New Date(2019, 3, 15)))
-        Dim msgs = Ui.Wykonaj(Sub() Klik(Ui.Okna.frmKalkulatorWynagrodzeń.chbOgraniczenie))
+        Dim msgs = Ui.Wykonaj(Sub() Ui.Podnieś("OnClick", Ui.Okna.frmKalkulatorWynagrodzeń.chbOgraniczenie))
         Assert.Equal(1, msgs.Count)
         Assert.Contains("nie zostały jeszcze wprowadzone", msgs(0))
         Ui.BezKomunikatów(
@@ -239,7 +234,7 @@ Public Class WynagrodzenieNettoTests
                 Dim g = Ui.Okna.frmKalkulatorWynagrodzeń
                 Assert.False(g.chbOgraniczenie.Checked)
                 Wynagrodzenie("4000")
-                Klik(g.chbOgraniczenie)
+                Ui.Podnieś("OnClick", g.chbOgraniczenie)
                 Assert.Same(g.tabOgraniczenie, g.tabTab.SelectedTab)
                 g.rdbPracaJedna.PerformClick()
                 g.txtStyczeń.Text = "70000"
@@ -254,7 +249,7 @@ Public Class WynagrodzenieNettoTests
                 Assert.Contains("poprzednich miesiącach", g.lblOgraniczenieMiesięczneTekst.Text)
                 Assert.Equal({"0,00", "0,00", "0,00", "77,00"}, {g.lblPodstawaEmerytalnoRentowa.Text, g.lblEmerytalne.Text, g.lblRentowe.Text, g.lblSumaSpolecznego.Text})
                 ' odznaczenie: pełna podstawa
-                Klik(g.chbOgraniczenie)
+                Ui.Podnieś("OnClick", g.chbOgraniczenie)
                 Assert.False(g.tabTab.TabPages.Contains(g.tabOgraniczenie))
                 Assert.Equal({"3142,87", "306,74", "430,88", ""}, {g.lblPodstawaEmerytalnoRentowa.Text, g.lblEmerytalne.Text, g.lblSumaSpolecznego.Text, g.lblOgraniczoneEmerytRent.Text})
             End Sub)
@@ -276,22 +271,22 @@ Public Class WynagrodzenieNettoTests
                 g.rdbKUPBrak.PerformClick()
                 Assert.Equal({"0,00", "2712", "441,83", "232", "2235,91"}, {g.lblKUP.Text, g.lblDochód.Text, g.lblPodatekDochodowy.Text, g.lblZaliczka.Text, g.txtWynagrodzenieNetto.Text})
                 ' bez PIT2: podatek 488,16; zaliczka 488,16 - 210,18 = 278
-                Klik(g.chbKwotaZmniejszająca)
+                Ui.Podnieś("OnClick", g.chbKwotaZmniejszająca)
                 Assert.Equal({"488,16", "278", "2189,91"}, {g.lblPodatekDochodowy.Text, g.lblZaliczka.Text, g.txtWynagrodzenieNetto.Text})
                 ' 32%: 0,32 × 2712 = 867,84; zaliczka 867,84 - 210,18 = 658
                 g.rdbStawka32.PerformClick()
                 Assert.Equal({"867,84", "658", "1809,91"}, {g.lblPodatekDochodowy.Text, g.lblZaliczka.Text, g.txtWynagrodzenieNetto.Text})
                 ' bez emerytalnego i rentowego: tylko chorobowe 77,00; zdrowotne od 3065,87: 275,93 / 237,60;
                 ' dochód 3066; 981,12 - 237,60 = 744; netto 3142,87 - 77 - 275,93 - 744 = 2045,94
-                Klik(g.chbEmerytalneRentowe)
+                Ui.Podnieś("OnClick", g.chbEmerytalneRentowe)
                 Assert.False(g.chbOgraniczenie.Enabled)
                 Assert.Equal({"0,00", "0,00", "0,00", "77,00", "275,93", "3066", "744", "2045,94"},
                              {g.lblPodstawaEmerytalnoRentowa.Text, g.lblEmerytalne.Text, g.lblRentowe.Text, g.lblSumaSpolecznego.Text, g.lblZdrowotne.Text, g.lblDochód.Text, g.lblZaliczka.Text, g.txtWynagrodzenieNetto.Text})
                 Assert.Equal({"0,00", "0,00", "56,57"}, {g.lblEmerytalnePracod.Text, g.lblRentowePracod.Text, g.lblSumaSpołecznychPracod.Text})
                 ' bez funduszy
-                Klik(g.chbFunduszPracy)
+                Ui.Podnieś("OnClick", g.chbFunduszPracy)
                 Assert.Equal({"0,00", "3,14"}, {g.lblFunduszPracy.Text, g.lblSumaFunduszy.Text})
-                Klik(g.chbFundGwarŚwiadPrac)
+                Ui.Podnieś("OnClick", g.chbFundGwarŚwiadPrac)
                 Assert.Equal({"0,00", "0,00"}, {g.lblFGŚP.Text, g.lblSumaFunduszy.Text})
                 ' wypadkowe 2,50%: 3142,87 × 2,5% = 78,57; koszty 3142,87 + 78,57 = 3221,44
                 g.nmrStopa.Value = 2.5D
@@ -318,7 +313,7 @@ Public Class WynagrodzenieNettoTests
                 Assert.Equal({"2711,99", "212", "2255,91", "2255,91"}, {g.lblPodstawaZdrowotnego.Text, g.lblZaliczka.Text, g.txtWynagrodzenieNetto.Text, g.txtKwotaDoWypłaty.Text})
                 ' w liście płac: zdrowotne od 3142,87 + 258,85 - 430,88 = 2970,84: 267,38 / 230,24; dochód 2970,84 - 111,25 = 2860;
                 ' 514,80 - 46,33 - 230,24 = 238; netto 3142,87 - 430,88 - 267,38 - 238 = 2206,61; do wypłaty + 258,85
-                Klik(g.chbAsygnataZasiłkowa)
+                Ui.Podnieś("OnClick", g.chbAsygnataZasiłkowa)
                 Assert.Equal({"430,88", "2970,84", "267,38", "2860", "238", "2206,61", "2465,46"},
                              {g.lblSumaSpolecznego.Text, g.lblPodstawaZdrowotnego.Text, g.lblZdrowotne.Text, g.lblDochód.Text, g.lblZaliczka.Text, g.txtWynagrodzenieNetto.Text, g.txtKwotaDoWypłaty.Text})
                 Assert.Equal("258,85", Ui.Okna.frmWyliczenieKwotyNetto.lblWartość3.Text)

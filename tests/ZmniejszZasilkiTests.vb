@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' "Zmniejsz zasiłki (-25%)" (frmZmniejszZasiłek) on March 2017: a certificate delivered more than
@@ -60,8 +59,8 @@ Public Class ZmniejszZasilkiTests
                 Dim r = OtwórzZmniejszenie(("Zasiłek", 1, 5), ("Zasiłek", 6, 20), ("Zasiłek", 21, 31))
                 Assert.True(r.chbKontynuacja3.Enabled)
                 Assert.False(r.chbKontynuacja4.Enabled)
-                Kliknij(r.chbKontynuacja2)
-                Kliknij(r.chbKontynuacja3)
+                Ui.Podnieś("OnClick", r.chbKontynuacja2)
+                Ui.Podnieś("OnClick", r.chbKontynuacja3)
                 Assert.False(r.dtpDostarczenie3.Enabled)
 
                 ' Delivered 15 March: 9–15 lie in period 2 (7 days; 7 × 60 + 8 × 80 = 1060,00), none in 1 or 3.
@@ -86,7 +85,7 @@ Public Class ZmniejszZasilkiTests
 
                 ' No longer a continuation: its own issue (21 March) and delivery a week later, in time.
                 g.btnZmniejsz25.PerformClick()
-                Kliknij(r.chbKontynuacja3)
+                Ui.Podnieś("OnClick", r.chbKontynuacja3)
                 Assert.Equal(New Date(2017, 3, 28), r.dtpDostarczenie3.Value)
                 Assert.Equal("0", r.lblOpóźnienie3.Text)
                 Assert.Equal(Zł(400 + 960 + 880), r.lblSumaZasiłekPoZmniejszeniu.Text)
@@ -158,11 +157,6 @@ Public Class ZmniejszZasilkiTests
         g.btnZmniejsz25.PerformClick()
         Return Ui.Okna.frmZmniejszZasiłek
     End Function
-
-    ''' <summary>A user's click on a check box (CheckBox has no PerformClick).</summary>
-    Private Shared Sub Kliknij(c As CheckBox)
-        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
 
     Private Shared Function Zł(kwota As Double) As String
         Return kwota.ToString("n2")

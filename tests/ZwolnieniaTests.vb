@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' "Dane zwolnień lekarskich" (frmZwolnienia) and what the main window works out from it: the day
@@ -9,11 +8,6 @@ Imports System.Reflection
 Public Class ZwolnieniaTests
     Inherits TestOkien
 
-
-    ''' <summary>Raises a control's event as the user's action does (OnClick, OnLeave, OnTextChanged).</summary>
-    Private Shared Sub Zdarzenie(c As Control, metoda As String)
-        GetType(Control).GetMethod(metoda, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
 
     ''' <summary>Runs the action on the UI thread; the texts of its message boxes, group separators as plain spaces.</summary>
     Private Shared Function Komunikaty(akcja As Action) As String()
@@ -286,8 +280,8 @@ Public Class ZwolnieniaTests
                               Sub()
                                   ' The main window reacts to TextChanged, which Mono's DateTimePicker doesn't raise on a new Value.
                                   g.dtpDzieńZatrudnienia.Value = d
-                                  Zdarzenie(g.dtpDzieńZatrudnienia, "OnTextChanged")
-                                  Zdarzenie(g.dtpDzieńZatrudnienia, "OnLeave")
+                                  Ui.Podnieś("OnTextChanged", g.dtpDzieńZatrudnienia)
+                                  Ui.Podnieś("OnLeave", g.dtpDzieńZatrudnienia)
                                   sprawdź()
                               End Sub)
         Ui.BezKomunikatów(
@@ -301,7 +295,7 @@ Public Class ZwolnieniaTests
                 Assert.True(g.chbMiesiącZatrudnienia.Checked)
                 Assert.Equal("Pracownik zatrudniony przed 1 stycznia 2015", g.chbMiesiącZatrudnienia.Text)
                 Assert.False(g.dtpDzieńZatrudnienia.Visible)
-                Zdarzenie(g.chbMiesiącZatrudnienia, "OnClick")
+                Ui.Podnieś("OnClick", g.chbMiesiącZatrudnienia)
                 Assert.False(g.chbMiesiącZatrudnienia.Checked)
                 Assert.True(g.dtpDzieńZatrudnienia.Visible)
                 Assert.Equal(New Date(2014, 12, 31), g.dtpDzieńZatrudnienia.Value)
