@@ -1,4 +1,3 @@
-
 ''' <summary>
 ''' "Zmniejsz zasiłki (-25%)" (frmZmniejszZasiłek) on March 2017: a certificate delivered more than
 ''' 7 days after issue cuts the benefit for the late days to 75%. The base is 3 000,00, so every

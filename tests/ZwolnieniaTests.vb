@@ -1,4 +1,3 @@
-
 ''' <summary>
 ''' "Dane zwolnień lekarskich" (frmZwolnienia) and what the main window works out from it: the day
 ''' counts, the settlement period, sick pay and the benefits with their "Zobacz wyliczenie" windows,
