@@ -11,7 +11,7 @@ Public Class KwartalneRoczneTests
     ''' Sick pay 80% 1-10 October 2019 and sickness benefit 80% 11-20 October, pay 4000 for the
     ''' month, and September's fixed pay and benefit components 4000 each over its 21 working days:
     ''' the monthly bases are 4000 - 548,40 = 3 451,60. With a hire date the user unticks "Pracownik
-    ''' zatrudniony przed ..." and picks the date (a mid-month date is answered with Ui.Odpowiedź).
+    ''' zatrudniony przed ..." and picks the date (a mid-month date is answered Yes).
     ''' </summary>
     Private Shared Sub Wprowadź(Optional zatrudniony As Date? = Nothing)
         Dim główne = Ui.Okna.frmKalkulatorWynagrodzeń
@@ -165,12 +165,7 @@ Public Class KwartalneRoczneTests
                 d.txtMiałPrzepracowaćMiesiąc1.Text = "60"
             End Sub)
         Assert.Contains("Ilość dni musi być liczbą", Assert.Single(komunikaty))
-        Ui.Odpowiedź = DialogResult.No
-        Try
-            komunikaty = Ui.Wykonaj(Sub() d.btnZapiszZamknij.PerformClick())
-        Finally
-            Ui.Odpowiedź = DialogResult.Yes
-        End Try
+        komunikaty = Ui.Wykonaj(Sub() d.btnZapiszZamknij.PerformClick(), DialogResult.No)
         Assert.Contains("Czy na pewno chcesz zastąpić wartości domyślne własnymi?", Assert.Single(komunikaty))
         komunikaty = Ui.Wykonaj(
             Sub()
@@ -338,12 +333,7 @@ Public Class KwartalneRoczneTests
             End Sub)
         Assert.Contains("nie większą od 251", Assert.Single(komunikaty))
 
-        Ui.Odpowiedź = DialogResult.No
-        Try
-            komunikaty = Ui.Wykonaj(Sub() ZmieńDatęZatrudnienia(New Date(2018, 3, 15)))
-        Finally
-            Ui.Odpowiedź = DialogResult.Yes
-        End Try
+        komunikaty = Ui.Wykonaj(Sub() ZmieńDatęZatrudnienia(New Date(2018, 3, 15)), DialogResult.No)
         Assert.Contains("wypada w trakcie miesiąca", Assert.Single(komunikaty))
         Ui.BezKomunikatów(
             Sub()

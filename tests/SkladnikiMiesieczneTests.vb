@@ -271,12 +271,7 @@ Public Class SkladnikiMiesieczneTests
             End Sub)
 
         ' "Przepisz": No keeps the benefit column, Yes copies the wage amounts into it.
-        Ui.Odpowiedź = DialogResult.No
-        Try
-            msgs = Ui.Wykonaj(Sub() Ui.Okna.frmSkładnikiMiesięczne.btnPrzepisz.PerformClick())
-        Finally
-            Ui.Odpowiedź = DialogResult.Yes
-        End Try
+        msgs = Ui.Wykonaj(Sub() Ui.Okna.frmSkładnikiMiesięczne.btnPrzepisz.PerformClick(), DialogResult.No)
         Assert.Contains("Czy chcesz przekopiować", Assert.Single(msgs))
         msgs = Ui.Wykonaj(
             Sub()
@@ -338,12 +333,7 @@ Public Class SkladnikiMiesieczneTests
                 m.nmrProcentMiesiąc3.Value = 10
                 Assert.Equal("8814,50", m.lblPodstawaSumaStałeWynagrodzenieMiesiąc.Text)
             End Sub)
-        Ui.Odpowiedź = DialogResult.No
-        Try
-            msgs = Ui.Wykonaj(Sub() Ui.Okna.frmSkładnikiMiesięczne.btnWyzerujDane.PerformClick())
-        Finally
-            Ui.Odpowiedź = DialogResult.Yes
-        End Try
+        msgs = Ui.Wykonaj(Sub() Ui.Okna.frmSkładnikiMiesięczne.btnWyzerujDane.PerformClick(), DialogResult.No)
         Assert.Contains("Czy na pewno chcesz kontynuować proces zerowania danych?", Assert.Single(msgs))
         msgs = Ui.Wykonaj(
             Sub()

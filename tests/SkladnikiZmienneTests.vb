@@ -101,13 +101,7 @@ Public Class SkladnikiZmienneTests
             End Sub)
 
         ' "Przepisz" asks first; No copies nothing, Yes copies the wage column into the benefit column.
-        Ui.Odpowiedź = DialogResult.No
-        Dim pytania As List(Of String)
-        Try
-            pytania = Ui.Wykonaj(Sub() Ui.Okna.frmSkładnikiZmienne.btnPrzepisz.PerformClick())
-        Finally
-            Ui.Odpowiedź = DialogResult.Yes
-        End Try
+        Dim pytania = Ui.Wykonaj(Sub() Ui.Okna.frmSkładnikiZmienne.btnPrzepisz.PerformClick(), DialogResult.No)
         Assert.Contains("Czy chcesz przekopiować", Assert.Single(pytania))
         pytania = Ui.Wykonaj(
             Sub()

@@ -13,8 +13,8 @@ Public Module Ui
     Private ReadOnly gotowy As New ManualResetEvent(False)
     Private kontekst As SynchronizationContext
     Private ReadOnly komunikaty As New List(Of String)
-    ''' <summary>The button a Yes/No box is answered with.</summary>
-    Public Odpowiedź As DialogResult = DialogResult.Yes
+    ' The button a Yes/No box of the running action is answered with.
+    Private odpowiedźNaPytanie As DialogResult
 
     Private Sub Uruchom()
         Dim t As New Thread(
@@ -40,17 +40,21 @@ Public Module Ui
             If okno.Modal AndAlso okno.GetType().Name.Contains("MessageBox") Then
                 Dim pole = okno.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 komunikaty.Add(If(pole Is Nothing, okno.Text, CStr(pole.GetValue(okno))))
-                okno.DialogResult = Odpowiedź
+                okno.DialogResult = odpowiedźNaPytanie
             End If
         Next
     End Sub
 
-    ''' <summary>Runs the action on the UI thread; returns the texts of the message boxes it showed.</summary>
-    Public Function Wykonaj(akcja As Action) As List(Of String)
+    ''' <summary>
+    ''' Runs the action on the UI thread; returns the texts of the message boxes it showed, each
+    ''' answered with <paramref name="odpowiedź"/> (a Yes/No question) or closed.
+    ''' </summary>
+    Public Function Wykonaj(akcja As Action, Optional odpowiedź As DialogResult = DialogResult.Yes) As List(Of String)
         Dim koniec As New ManualResetEvent(False)
         Dim błąd As Exception = Nothing
         Dim wynik As List(Of String) = Nothing
         If kontekst Is Nothing Then Uruchom()
+        odpowiedźNaPytanie = odpowiedź
         kontekst.Post(
             Sub()
                 komunikaty.Clear()

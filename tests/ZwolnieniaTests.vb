@@ -9,8 +9,8 @@ Public Class ZwolnieniaTests
 
 
     ''' <summary>Runs the action on the UI thread; the texts of its message boxes, group separators as plain spaces.</summary>
-    Private Shared Function Komunikaty(akcja As Action) As String()
-        Return Ui.Wykonaj(akcja).Select(Function(t) t.Replace(ChrW(160), " ")).ToArray()
+    Private Shared Function Komunikaty(akcja As Action, Optional odpowiedź As DialogResult = DialogResult.Yes) As String()
+        Return Ui.Wykonaj(akcja, odpowiedź).Select(Function(t) t.Replace(ChrW(160), " ")).ToArray()
     End Function
 
     ''' <summary>Enters period n: its kind (Wynagrodzenie, Zasiłek, Opiekuńczy), days from-to of the month, its percentage.</summary>
@@ -275,14 +275,14 @@ Public Class ZwolnieniaTests
                            Return String.Join(", ", Teksty(m.lblMiesiąc1, m.lblMiesiąc4, m.lblMiesiąc5, m.lblMiesiąc6, m.lblMiesiąc12))
                        End Function
         ' The user picks the employment date and leaves the picker.
-        Dim zatrudniony = Function(d As Date, sprawdź As Action) Komunikaty(
+        Dim zatrudniony = Function(d As Date, sprawdź As Action, odpowiedź As DialogResult) Komunikaty(
                               Sub()
                                   ' The main window reacts to TextChanged, which Mono's DateTimePicker doesn't raise on a new Value.
                                   g.dtpDzieńZatrudnienia.Value = d
                                   Ui.Podnieś("OnTextChanged", g.dtpDzieńZatrudnienia)
                                   Ui.Podnieś("OnLeave", g.dtpDzieńZatrudnienia)
                                   sprawdź()
-                              End Sub)
+                              End Sub, odpowiedź)
         Ui.BezKomunikatów(
             Sub()
                 Dim z = Zwolnienia(g)
@@ -305,7 +305,7 @@ Public Class ZwolnieniaTests
                                Sub()
                                    Assert.Equal(New Date(2014, 12, 31), g.dtpDzieńZatrudnienia.Value)
                                    Assert.Equal("luty 2016, listopad 2015, październik 2015, wrzesień 2015, marzec 2015", miesiące())
-                               End Sub)
+                               End Sub, DialogResult.Yes)
         Assert.Contains("Wprowadzono błędną datę!", Assert.Single(msgs))
         ' Employed on the first day of the settlement month: no months before it, no quarterly or annual pay.
         Assert.Empty(zatrudniony(New Date(2016, 3, 1),
@@ -314,7 +314,7 @@ Public Class ZwolnieniaTests
                                      Assert.False(g.btnSkładnikiKwartalne.Enabled)
                                      Assert.False(g.btnSkładnikiRoczne.Enabled)
                                      Assert.Equal(", , , , ", miesiące())
-                                 End Sub))
+                                 End Sub, DialogResult.Yes))
         ' Employed on 1 October 2015: October to February, 5 months.
         Assert.Empty(zatrudniony(New Date(2015, 10, 1),
                                  Sub()
@@ -322,14 +322,9 @@ Public Class ZwolnieniaTests
                                      Assert.True(g.btnSkładnikiKwartalne.Enabled)
                                      Assert.True(g.btnSkładnikiRoczne.Enabled)
                                      Assert.Equal("luty 2016, listopad 2015, październik 2015, , ", miesiące())
-                                 End Sub))
+                                 End Sub, DialogResult.Yes))
         ' Employed on 15 October 2015, October not taken as a whole month: November to February.
-        Ui.Odpowiedź = DialogResult.No
-        Try
-            msgs = zatrudniony(New Date(2015, 10, 15), Sub() Assert.Equal("luty 2016, listopad 2015, , , ", miesiące()))
-        Finally
-            Ui.Odpowiedź = DialogResult.Yes
-        End Try
+        msgs = zatrudniony(New Date(2015, 10, 15), Sub() Assert.Equal("luty 2016, listopad 2015, , , ", miesiące()), DialogResult.No)
         Assert.Contains("Dzień zatrudnienia pracownika wypada w trakcie miesiąca!", Assert.Single(msgs))
 
         ' 1000 a month gives 862,90, below the 2016 minimum of the second and later years:
