@@ -851,6 +851,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
         chbMiesiącZatrudnienia.Text = "Pracownik zatrudniony przed 1 stycznia " & CStr(Year(Today) - 1)
         Integer.TryParse(Me.cmbEtatPierwsze.Text, intEtatUp)
         Integer.TryParse(Me.cmbEtatDrugie.Text, intEtatDown)
+        ' The hire date is followed from here on, not while InitializeComponent sets it.
+        AddHandler dtpDzieńZatrudnienia.ValueChanged, AddressOf dtpDzieńZatrudnienia_TextChanged
 
     End Sub
 

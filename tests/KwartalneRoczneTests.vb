@@ -43,13 +43,9 @@ Public Class KwartalneRoczneTests
         m.btnZapiszZamknij.PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Picks the hire date on the main window. The program reacts to the picker's TextChanged,
-    ''' which Windows raises on a new date and Mono's DateTimePicker does not, so it is raised here.
-    ''' </summary>
+    ''' <summary>Picks the hire date on the main window.</summary>
     Private Shared Sub ZmieńDatęZatrudnienia(data As Date)
         Ui.Okna.frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia.Value = data
-        Ui.Podnieś("OnTextChanged", Ui.Okna.frmKalkulatorWynagrodzeń.dtpDzieńZatrudnienia)
     End Sub
 
     Private Shared Function Otwórz(Of T As Form)(zakładka As TabPage, przycisk As Button, okno As Func(Of T)) As T

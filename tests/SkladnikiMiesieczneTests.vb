@@ -25,12 +25,10 @@ Public Class SkladnikiMiesieczneTests
         z.cmbProcent2.SelectedIndex = 0
         z.btnZapiszZamknij.PerformClick()
         If zatrudnionyWMiesiącu Then
-            ' A user's click on the box (OnClick toggles it and raises Click), then the date; Mono's
-            ' DateTimePicker raises no TextChanged on a new Value (Windows does), so it is raised here,
-            ' and Leave as the user moves on.
+            ' A user's click on the box (OnClick toggles it and raises Click), then the date, and
+            ' Leave as the user moves on.
             Ui.Podnieś("OnClick", g.chbMiesiącZatrudnienia)
             g.dtpDzieńZatrudnienia.Value = New Date(2019, 10, 1)
-            Ui.Podnieś("OnTextChanged", g.dtpDzieńZatrudnienia)
             Ui.Podnieś("OnLeave", g.dtpDzieńZatrudnienia)
         End If
         g.btnWynagrodzenieZaBM.PerformClick()

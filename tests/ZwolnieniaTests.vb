@@ -277,9 +277,7 @@ Public Class ZwolnieniaTests
         ' The user picks the employment date and leaves the picker.
         Dim zatrudniony = Function(d As Date, sprawdź As Action, odpowiedź As DialogResult) Komunikaty(
                               Sub()
-                                  ' The main window reacts to TextChanged, which Mono's DateTimePicker doesn't raise on a new Value.
                                   g.dtpDzieńZatrudnienia.Value = d
-                                  Ui.Podnieś("OnTextChanged", g.dtpDzieńZatrudnienia)
                                   Ui.Podnieś("OnLeave", g.dtpDzieńZatrudnienia)
                                   sprawdź()
                               End Sub, odpowiedź)
