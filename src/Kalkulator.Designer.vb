@@ -564,7 +564,7 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.lblZdrowotne.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.lblZdrowotne.Location = New System.Drawing.Point(370, 38)
         Me.lblZdrowotne.Name = "lblZdrowotne"
-        Me.lblZdrowotne.Size = New System.Drawing.Size(80, 13)
+        Me.lblZdrowotne.Size = New System.Drawing.Size(80, 15)
         Me.lblZdrowotne.TabIndex = 15
         Me.lblZdrowotne.Text = "0,00"
         Me.lblZdrowotne.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -721,7 +721,7 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.lblZaliczka.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.lblZaliczka.Location = New System.Drawing.Point(370, 201)
         Me.lblZaliczka.Name = "lblZaliczka"
-        Me.lblZaliczka.Size = New System.Drawing.Size(80, 13)
+        Me.lblZaliczka.Size = New System.Drawing.Size(80, 15)
         Me.lblZaliczka.TabIndex = 70
         Me.lblZaliczka.Text = "0"
         Me.lblZaliczka.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -918,7 +918,7 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.lblSumaSpolecznego.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.lblSumaSpolecznego.Location = New System.Drawing.Point(370, 162)
         Me.lblSumaSpolecznego.Name = "lblSumaSpolecznego"
-        Me.lblSumaSpolecznego.Size = New System.Drawing.Size(80, 13)
+        Me.lblSumaSpolecznego.Size = New System.Drawing.Size(80, 15)
         Me.lblSumaSpolecznego.TabIndex = 8
         Me.lblSumaSpolecznego.Text = "0,00"
         Me.lblSumaSpolecznego.TextAlign = System.Drawing.ContentAlignment.MiddleRight
