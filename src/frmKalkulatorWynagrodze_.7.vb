@@ -482,6 +482,11 @@ Partial Public Class frmKalkulatorWynagrodzeń
         frmWynagrodzenieZaBM.lblOkresRozliczeniowyMiesiąc.Text = lblOkresRozliczeniowyMiesiąc.Text
         ' Only the label texts are copied here, not the parsed Miesiąc or Rok.
         frmWynagrodzenieZaBM.lblOkresRozliczeniowyRok.Text = lblOkresRozliczeniowyRok.Text
+        ' Once that window has loaded, its caption, days and hours follow the new month too.
+        If intPomocniczaOkno = 1 Then
+            frmWynagrodzenieZaBM.lblTekstWynagrodzenie.Text = "Wynagrodzenie za " & lblOkresRozliczeniowyMiesiąc.Text & " " & lblOkresRozliczeniowyRok.Text & " r.:"
+            frmWynagrodzenieZaBM.WprowadźDni()
+        End If
 
         ' The checkbox is usable only when both period labels have text.
         If lblOkresRozliczeniowyMiesiąc.Text = "" Or lblOkresRozliczeniowyRok.Text = "" Then

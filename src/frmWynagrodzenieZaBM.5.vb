@@ -26,12 +26,13 @@ Partial Public Class frmWynagrodzenieZaBM
         dblPotrącenieZasiłkoweInnePotrącane = Math.Min(Część(dblInnePotrącane, 30, intIlośćDniChorobyZasiłekInne), dblInnePotrącane)
         dblPotrącenieZasiłkowe = Math.Round(dblPotrącenieZasiłkoweWynagrodzeniePotrącane + dblPotrącenieZasiłkowePremiaPotrącana + dblPotrącenieZasiłkoweInnePotrącane, 2)
 
-        'Potrącenia niezasiłkowe: kwota ÷ godziny do przepracowania × godziny nieobecności.
-        dblPotrącenieNiezasiłkoweWynagrodzeniePotrącane = Część(dblWynagrodzeniePotrącane, dblLiczbaGodzinDoPrzepracowania, dblLiczbaGodzNieobecności)
-        dblPotrącenieNiezasiłkowePremiaPotrącana = If(Me.chbPremiePotrącane.Checked, Część(dblPremiePotrącane, dblLiczbaGodzinDoPrzepracowania, dblLiczbaGodzNieobecności), 0)
-        dblPotrącenieNiezasiłkowePremiaNiezasiłkowaPotrącana = If(Me.chbPremieNiepotrącane.Checked, Część(dblPremieNiepotrącane, dblLiczbaGodzinDoPrzepracowania, dblLiczbaGodzNieobecności), 0)
-        dblPotrącenieNiezasiłkoweInnePotrącane = If(Me.chbInnePotrącane.Checked, Część(dblInnePotrącane, dblLiczbaGodzinDoPrzepracowania, dblLiczbaGodzNieobecności), 0)
-        dblPotrącenieNiezasiłkoweInneNiezasiłkowePotrącane = If(Me.chbInneNiepotrącane.Checked, Część(dblInneNiepotrącane, dblLiczbaGodzinDoPrzepracowania, dblLiczbaGodzNieobecności), 0)
+        'Potrącenia niezasiłkowe: kwota ÷ godziny do przepracowania × godziny nieobecności, nie więcej niż to, co z kwoty zostało po potrąceniu zasiłkowym.
+        Dim Niezasiłkowe = Function(dblKwota As Double, dblZasiłkowe As Double) Math.Min(Część(dblKwota, dblLiczbaGodzinDoPrzepracowania, dblLiczbaGodzNieobecności), Math.Round(dblKwota - dblZasiłkowe, 2))
+        dblPotrącenieNiezasiłkoweWynagrodzeniePotrącane = Niezasiłkowe(dblWynagrodzeniePotrącane, dblPotrącenieZasiłkoweWynagrodzeniePotrącane)
+        dblPotrącenieNiezasiłkowePremiaPotrącana = If(Me.chbPremiePotrącane.Checked, Niezasiłkowe(dblPremiePotrącane, dblPotrącenieZasiłkowePremiaPotrącana), 0)
+        dblPotrącenieNiezasiłkowePremiaNiezasiłkowaPotrącana = If(Me.chbPremieNiepotrącane.Checked, Niezasiłkowe(dblPremieNiepotrącane, 0), 0)
+        dblPotrącenieNiezasiłkoweInnePotrącane = If(Me.chbInnePotrącane.Checked, Niezasiłkowe(dblInnePotrącane, dblPotrącenieZasiłkoweInnePotrącane), 0)
+        dblPotrącenieNiezasiłkoweInneNiezasiłkowePotrącane = If(Me.chbInneNiepotrącane.Checked, Niezasiłkowe(dblInneNiepotrącane, 0), 0)
         dblPotrącenieNiezasiłkowe = Math.Round(dblPotrącenieNiezasiłkoweWynagrodzeniePotrącane + dblPotrącenieNiezasiłkowePremiaPotrącana + dblPotrącenieNiezasiłkowePremiaNiezasiłkowaPotrącana + dblPotrącenieNiezasiłkoweInnePotrącane + dblPotrącenieNiezasiłkoweInneNiezasiłkowePotrącane, 2)
 
         'Wiersze okna wyliczenia; składniki niepotrącane za czas choroby mają część za dni choroby wyjętą z podstaw składek.

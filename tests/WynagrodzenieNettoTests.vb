@@ -98,12 +98,39 @@ Public Class WynagrodzenieNettoTests
             Sub()
                 Zwolnienie(New Date(2019, 3, 1), New Date(2019, 3, 31))
                 Dim w = Wynagrodzenie("4000")
-                ' 133,33 × 31 dni = 4133,23 > 4000 -> 4000,00; godzinowe 190,48; po potrąceniach 4000 - 4000 - 190,48 -> 0
-                Assert.Equal("4 000,00 | 4 000,00 | 190,48 | 0,00 | 0,00 | 0,00 | 0,00", Wiersz(1))
+                ' 133,33 × 31 dni = 4133,23 > 4000 -> 4000,00; godzinowe 190,48 nie więcej niż zostało: 0; RAZEM się zgadza
+                Assert.Equal("4 000,00 | 4 000,00 | 0,00 | 0,00 | 0,00 | 0,00 | 0,00", Wiersz(1))
+                Assert.Equal("4 000,00 | 4 000,00 | 0,00 | 0,00 | 0,00 | 0,00 | 0,00", Wiersz(11))
                 Assert.Equal("4 000,00", T(w.lblPotrąceniaZasiłkowe))
+                Assert.Equal("0,00", T(w.lblPotrąceniaNiezasiłkowe))
                 Assert.Equal("0,00", T(w.lblWynagrodzenie))
                 Assert.Equal("0,00", T(Ui.Okna.frmKalkulatorWynagrodzeń.lblWynagrodzenieZasadnicze))
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NowyOkresZwolnienia_OknoWynagrodzeniaPokazujeNowyMiesiącJegoDniIGodziny()
+        Ui.BezKomunikatów(
+            Sub()
+                Zwolnienie(New Date(2019, 3, 11), New Date(2019, 3, 15))
+                Dim w = Wynagrodzenie("4000")
+                Assert.Equal("Wynagrodzenie za marzec 2019 r.:", w.lblTekstWynagrodzenie.Text)
+            End Sub)
+        ' 1/2 etatu: lipiec 2019 ma 23 dni i 184 h, czyli 92,00 h.
+        Ui.Wykonaj(Sub() Ui.Okna.frmKalkulatorWynagrodzeń.cmbEtatDrugie.SelectedIndex = 1)
+        Dim msgs = Ui.Wykonaj(
+            Sub()
+                Dim z = Ui.Okna.frmZwolnienia
+                Ui.Okna.frmKalkulatorWynagrodzeń.btnZwolnienia.PerformClick()
+                z.dtpDo1.Value = New Date(2019, 7, 16)
+                z.dtpOd1.Value = New Date(2019, 7, 10)
+                z.btnZapiszZamknij.PerformClick()
+                Dim w = Ui.Okna.frmWynagrodzenieZaBM
+                Assert.Equal("Wynagrodzenie za lipiec 2019 r.:", w.lblTekstWynagrodzenie.Text)
+                Assert.Equal("23", w.lblLiczbaDniDoPrzepracowania.Text)
+                Assert.Equal("92,00", w.txtLiczbaGodzinDoPrzepracowania.Text)
+            End Sub)
+        Assert.StartsWith("Okres rozliczeniowy został zmieniony!", Assert.Single(msgs))
     End Sub
 
     <Fact>
