@@ -122,6 +122,10 @@ Public Module Ui
                     p.SetValue(Okna, Nothing)
                 Next
                 Deklaracje.intFlagaDruga = 0 : Deklaracje.intEtatUp = 0 : Deklaracje.intEtatDown = 0 : Deklaracje.intPomocniczaOkno = 0
+                ' The old windows' fonts are finalized now, while no window draws: with the finalizer
+                ' thread deleting fonts while this thread draws, libgdiplus corrupted its heap and Mono aborted.
+                GC.Collect()
+                GC.WaitForPendingFinalizers()
             End Sub)
     End Sub
 End Module
