@@ -10,7 +10,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' turns it into "0" once focus moves away.
         If txtPrzepracowałMiesiąc6.Text = "" Then
 
-        ElseIf Not IsNumeric(txtPrzepracowałMiesiąc6.Text) Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc6.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             ' Clearing the box raises this handler again with empty text, which takes the empty
             ' branch. This call then goes on with the box blank, so worked days count as 0 below.
@@ -91,19 +91,19 @@ Partial Public Class frmSkładnikiMiesięczne
         ' The six day counts must add up exactly to the required days. For example, 15 worked, 4
         ' sick, 1 childcare and 1 unpaid against 21 required turns everything black. A blank box
         ' or text Int32.TryParse rejects counts as 0.
-        If intDniPrzepracowane + intDniPrzepracowane1 + intProcent + intDniPrzepracowane2 + intDniNieusprawied + intDniMiałPrzepracowaćMiesiąc1 = iDniPrzepracowaćFaktyczne Then
+        If intDniPrzepracowane + intDniPrzepracowane1 + intProcent + intDniPrzepracowane2 + intDniNieusprawied + intDniMiałPrzepracowaćMiesiąc1 = iDniPrzepracowaćFaktyczne OrElse chbMiesiąc6.Checked = False Then
             txtPrzepracowałMiesiąc6.ForeColor = Color.Black
             txtMacierzyński6.ForeColor = Color.Black
             txtChoroba6.ForeColor = Color.Black
             txtOpieka6.ForeColor = Color.Black
             txtBezpłatny6.ForeColor = Color.Black
             txtNieusprawiedliwiona6.ForeColor = Color.Black
-            ' lblKomunikatIlośćDni is shared by both months, so a matching total in one month
-            ' clears a warning raised for the other.
+            ' lblKomunikatIlośćDni is shared by all months. Its TextChanged handler puts the
+            ' warning back while another month is still red.
             lblKomunikatIlośćDni.Text = ""
         Else
-            ' A mismatch is marked only for a counted month. For an unchecked month the colours
-            ' and the message stay as the last handler left them, even if the totals differ.
+            ' A mismatch is marked only for a counted month. An unchecked month is shown in black
+            ' by the branch above, even if the totals differ.
             If chbMiesiąc6.Checked = True Then
                 txtPrzepracowałMiesiąc6.ForeColor = Color.Red
                 txtMacierzyński6.ForeColor = Color.Red
@@ -135,7 +135,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtChoroba6.Text = "" Then
 
-        ElseIf Not IsNumeric(txtChoroba6.Text) Then
+        ElseIf Not JestLiczbąDni(txtChoroba6.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtChoroba6.Text = ""
         End If
@@ -198,7 +198,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtNieusprawiedliwiona6.Text = "" Then
 
-        ElseIf Not IsNumeric(txtNieusprawiedliwiona6.Text) Then
+        ElseIf Not JestLiczbąDni(txtNieusprawiedliwiona6.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtNieusprawiedliwiona6.Text = ""
         End If
@@ -280,7 +280,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtMacierzyński6.Text = "" Then
 
-        ElseIf Not IsNumeric(txtMacierzyński6.Text) Then
+        ElseIf Not JestLiczbąDni(txtMacierzyński6.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMacierzyński6.Text = ""
         End If
@@ -333,7 +333,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtOpieka6.Text = "" Then
 
-        ElseIf Not IsNumeric(txtOpieka6.Text) Then
+        ElseIf Not JestLiczbąDni(txtOpieka6.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtOpieka6.Text = ""
         End If
@@ -386,7 +386,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtBezpłatny6.Text = "" Then
 
-        ElseIf Not IsNumeric(txtBezpłatny6.Text) Then
+        ElseIf Not JestLiczbąDni(txtBezpłatny6.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtBezpłatny6.Text = ""
         End If
@@ -533,7 +533,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtPrzepracowałMiesiąc7.Text = "" Then
 
-        ElseIf Not IsNumeric(txtPrzepracowałMiesiąc7.Text) Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc7.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtPrzepracowałMiesiąc7.Text = ""
         Else
@@ -594,7 +594,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Int32.TryParse(txtNieusprawiedliwiona7.Text, intDniMiałPrzepracowaćMiesiąc1)
         Int32.TryParse(txtMiałPrzepracowaćMiesiąc7.Text, iDniPrzepracowaćFaktyczne)
 
-        If intDniPrzepracowane + intDniPrzepracowane1 + intProcent + intDniPrzepracowane2 + intDniNieusprawied + intDniMiałPrzepracowaćMiesiąc1 = iDniPrzepracowaćFaktyczne Then
+        If intDniPrzepracowane + intDniPrzepracowane1 + intProcent + intDniPrzepracowane2 + intDniNieusprawied + intDniMiałPrzepracowaćMiesiąc1 = iDniPrzepracowaćFaktyczne OrElse chbMiesiąc7.Checked = False Then
             txtPrzepracowałMiesiąc7.ForeColor = Color.Black
             txtMacierzyński7.ForeColor = Color.Black
             txtChoroba7.ForeColor = Color.Black
@@ -632,7 +632,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtChoroba7.Text = "" Then
 
-        ElseIf Not IsNumeric(txtChoroba7.Text) Then
+        ElseIf Not JestLiczbąDni(txtChoroba7.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtChoroba7.Text = ""
         End If
@@ -680,4 +680,9 @@ Partial Public Class frmSkładnikiMiesięczne
         End If
 
     End Sub
+
+    Private Function JestLiczbąDni(tekst As String) As Boolean
+        Dim intDni As Integer
+        Return Int32.TryParse(tekst, intDni) AndAlso intDni >= 0
+    End Function
 End Class
