@@ -10,7 +10,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
     Public intEtatDrugie As Integer
     ''' <summary>
     ''' This holds the last minimum worked out. It is overwritten only when the year falls in one of
-    ''' the listed cases.
+    ''' the listed cases and the denominator is not 0.
     ''' </summary>
     Public dblOgraniczenie As Double
     ''' <summary>
@@ -62,10 +62,10 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' gives 0.
                 Integer.TryParse(cmbEtatPierwsze.Text, intEtatPierwsze)
                 Integer.TryParse(cmbEtatDrugie.Text, intEtatDrugie)
-                ' Only years 2012 to 2019 (cases 0 to 7) have a minimum. For any other year the
-                ' base is left as summed, with no message, and dblOgraniczenie keeps whatever
-                ' value it had before.
-                Select Case intRok - 2012
+                ' Only years 2012 to 2019 (cases 0 to 7) have a minimum. For any other year, or a
+                ' denominator that parses to 0, the base is left as summed, with no message, and
+                ' dblOgraniczenie keeps whatever value it had before.
+                Select Case If(intEtatDrugie <> 0, intRok - 2012, -1)
                     Case 0
                         ' For 2012 to 2016 the first-year amount is 80% of the other branch
                         ' (1200/1500, 1280/1600, 1344/1680, 1400/1750, 1480/1850). From case 5 on,
