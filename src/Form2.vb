@@ -13,10 +13,9 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtNieusprawiedliwiona7.Text = "" Then
         Else
 
-            ' IsNumeric accepts forms that Integer.TryParse rejects, such as 2.5. Those pass here
-            ' and then count as 0 in every sum below. A value too large for Integer also reads as
-            ' 0.
-            If Not IsNumeric(txtNieusprawiedliwiona7.Text) Then
+            ' Only a whole number of 0 or more is accepted, because every sum below reads this box
+            ' with Integer.TryParse.
+            If Not Integer.TryParse(txtNieusprawiedliwiona7.Text, intNieusprawiedliwiona) OrElse intNieusprawiedliwiona < 0 Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 ' Setting Text raises this handler again with an empty string. That nested run
@@ -59,7 +58,8 @@ Partial Public Class frmSkładnikiMiesięczne
         Integer.TryParse(txtMiałPrzepracowaćMiesiąc7.Text, intMiałPrzepracowaćMiesiąc)
 
         ' intOd holds the sick count and intDo the maternity count. A balanced month is always
-        ' shown in black and clears the shared label, whether or not it is ticked.
+        ' shown in black and clears the shared label, whether or not it is ticked. The label's
+        ' TextChanged handler puts the warning back while another month is still red.
         If intPrzepracowałMiesiac + intOd + intDo + intOpieka + intBezpłatny + intNieusprawiedliwiona = intMiałPrzepracowaćMiesiąc Then
             txtPrzepracowałMiesiąc7.ForeColor = Color.Black
             txtMacierzyński7.ForeColor = Color.Black
@@ -106,7 +106,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtMacierzyński7.Text = "" Then
         Else
 
-            If Not IsNumeric(txtMacierzyński7.Text) Then
+            If Not JestLiczbąDni(txtMacierzyński7.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 txtMacierzyński7.Text = ""
@@ -166,7 +166,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtOpieka7.Text = "" Then
         Else
 
-            If Not IsNumeric(txtOpieka7.Text) Then
+            If Not JestLiczbąDni(txtOpieka7.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 txtOpieka7.Text = ""
@@ -225,7 +225,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtBezpłatny7.Text = "" Then
         Else
 
-            If Not IsNumeric(txtBezpłatny7.Text) Then
+            If Not JestLiczbąDni(txtBezpłatny7.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 txtBezpłatny7.Text = ""
@@ -361,7 +361,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtPrzepracowałMiesiąc8.Text = "" Then
         Else
 
-            If Not IsNumeric(txtPrzepracowałMiesiąc8.Text) Then
+            If Not JestLiczbąDni(txtPrzepracowałMiesiąc8.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 txtPrzepracowałMiesiąc8.Text = ""
@@ -424,7 +424,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         ' After a reset the absences are all 0, so the month balances only when worked days equal
         ' the required days.
-        If intPrzepracowałMiesiac + intOd + intDo + intOpieka + intBezpłatny + intNieusprawiedliwiona = intMiałPrzepracowaćMiesiąc Then
+        If intPrzepracowałMiesiac + intOd + intDo + intOpieka + intBezpłatny + intNieusprawiedliwiona = intMiałPrzepracowaćMiesiąc OrElse chbMiesiąc8.Checked = False Then
             txtPrzepracowałMiesiąc8.ForeColor = Color.Black
             txtMacierzyński8.ForeColor = Color.Black
             txtChoroba8.ForeColor = Color.Black
@@ -467,7 +467,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtChoroba8.Text = "" Then
         Else
 
-            If Not IsNumeric(txtChoroba8.Text) Then
+            If Not JestLiczbąDni(txtChoroba8.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 txtChoroba8.Text = ""
@@ -528,7 +528,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtNieusprawiedliwiona8.Text = "" Then
         Else
 
-            If Not IsNumeric(txtNieusprawiedliwiona8.Text) Then
+            If Not JestLiczbąDni(txtNieusprawiedliwiona8.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 txtNieusprawiedliwiona8.Text = ""
@@ -602,7 +602,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtMacierzyński8.Text = "" Then
         Else
 
-            If Not IsNumeric(txtMacierzyński8.Text) Then
+            If Not JestLiczbąDni(txtMacierzyński8.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 txtMacierzyński8.Text = ""
@@ -661,7 +661,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtOpieka8.Text = "" Then
         Else
 
-            If Not IsNumeric(txtOpieka8.Text) Then
+            If Not JestLiczbąDni(txtOpieka8.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 txtOpieka8.Text = ""

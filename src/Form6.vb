@@ -19,7 +19,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' later turns it into "0".
         If txtChoroba2.Text = "" Then
         Else
-            If IsNumeric(txtChoroba2.Text) = False Then
+            If Not JestLiczbąDni(txtChoroba2.Text) Then
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
                 ' Clearing the text raises this handler again. The inner pass sees "" and skips
                 ' the message box. It runs the sum check with this field as 0, and then the outer
@@ -29,8 +29,7 @@ Partial Public Class frmSkładnikiMiesięczne
             End If
         End If
 
-        ' TryParse leaves 0 when it fails, so empty fields count as 0. So do values that IsNumeric
-        ' accepts but Integer.TryParse does not, such as a fractional number.
+        ' TryParse leaves 0 when it fails, so empty fields count as 0.
         Integer.TryParse(txtPrzepracowałMiesiąc2.Text, iTempPrzepracowałMiesiąc2)
         Integer.TryParse(txtChoroba2.Text, iTempChoroba2)
         Integer.TryParse(txtMacierzyński2.Text, iTempMacierzyński2)
@@ -94,7 +93,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtNieusprawiedliwiona2.Text = "" Then
         Else
-            If IsNumeric(txtNieusprawiedliwiona2.Text) = False Then
+            If Not JestLiczbąDni(txtNieusprawiedliwiona2.Text) Then
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
                 txtNieusprawiedliwiona2.Text = ""
             End If
@@ -177,7 +176,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtMacierzyński2.Text = "" Then
         Else
-            If IsNumeric(txtMacierzyński2.Text) = False Then
+            If Not JestLiczbąDni(txtMacierzyński2.Text) Then
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
                 txtMacierzyński2.Text = ""
             End If
@@ -230,7 +229,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtOpieka2.Text = "" Then
         Else
-            If IsNumeric(txtOpieka2.Text) = False Then
+            If Not JestLiczbąDni(txtOpieka2.Text) Then
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
                 txtOpieka2.Text = ""
             End If
@@ -283,7 +282,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtBezpłatny2.Text = "" Then
         Else
-            If IsNumeric(txtBezpłatny2.Text) = False Then
+            If Not JestLiczbąDni(txtBezpłatny2.Text) Then
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
                 txtBezpłatny2.Text = ""
             End If
@@ -418,7 +417,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtPrzepracowałMiesiąc3.Text = "" Then
         Else
-            If IsNumeric(txtPrzepracowałMiesiąc3.Text) = False Then
+            If Not JestLiczbąDni(txtPrzepracowałMiesiąc3.Text) Then
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
                 ' Clearing the text raises this handler again with "". That pass skips validation
                 ' and the reset, and it runs the checkbox and sum steps with worked days as 0.
@@ -480,14 +479,15 @@ Partial Public Class frmSkładnikiMiesięczne
 
         ' Exact-sum rule for month 3. Example: required 20, worked 16, sickness 4 matches. Worked
         ' 16 alone does not, and is marked red if the month is ticked.
-        If iTempPrzepracowałMiesiąc3 + iTempChoroba3 + iTempMacierzyński3 + iTempOpieka3 + iTempBezpłatny3 + iTempNieusprawiedliwiona3 = iTempMiałPrzepracowaćMiesiąc3 Then
+        If iTempPrzepracowałMiesiąc3 + iTempChoroba3 + iTempMacierzyński3 + iTempOpieka3 + iTempBezpłatny3 + iTempNieusprawiedliwiona3 = iTempMiałPrzepracowaćMiesiąc3 OrElse chbMiesiąc3.Checked = False Then
             txtPrzepracowałMiesiąc3.ForeColor = System.Drawing.Color.Black
             txtMacierzyński3.ForeColor = System.Drawing.Color.Black
             txtChoroba3.ForeColor = System.Drawing.Color.Black
             txtOpieka3.ForeColor = System.Drawing.Color.Black
             txtBezpłatny3.ForeColor = System.Drawing.Color.Black
             txtNieusprawiedliwiona3.ForeColor = System.Drawing.Color.Black
-            ' Clearing the shared label here also hides a month-2 mismatch message.
+            ' The shared label's TextChanged handler puts the message back while another month
+            ' is still red.
             lblKomunikatIlośćDni.Text = ""
         Else
             If chbMiesiąc3.Checked = True Then
@@ -531,7 +531,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         If txtChoroba3.Text = "" Then
         Else
-            If IsNumeric(txtChoroba3.Text) = False Then
+            If Not JestLiczbąDni(txtChoroba3.Text) Then
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
                 ' Clearing the text re-enters this handler with "", which skips the message box
                 ' and runs the sum check with sickness as 0.

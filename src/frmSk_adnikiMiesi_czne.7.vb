@@ -20,9 +20,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtBezpłatny12.Text = "" Then
             'nie uzupełniony
         Else
-            ' Text that IsNumeric accepts but Int32.TryParse rejects, such as a decimal with a
-            ' comma, is counted as 0 in the sum below.
-            If Not IsNumeric(txtBezpłatny12.Text) Then
+            If Not JestLiczbąDni(txtBezpłatny12.Text) Then
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
                 ' Clearing the text raises this handler again. The nested call sees an empty box,
                 ' skips the message and checks the sum with unpaid days as 0, and then this call
