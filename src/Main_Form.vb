@@ -32,9 +32,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtBezpłatny4.Text = "" Then
             GoTo Koniec
         End If
-        ' A fractional entry passes IsNumeric but fails Integer.TryParse, so it stays in the field
-        ' and counts as 0 in the sum below.
-        If Not IsNumeric(txtBezpłatny4.Text) Then
+        If Not JestLiczbąDni(txtBezpłatny4.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             ' Clearing the field fires this handler again from inside itself. The nested call
             ' takes the empty branch and runs the sum check. This call then continues at Koniec
@@ -183,7 +181,7 @@ ChorobaJestPusta:
         If txtPrzepracowałMiesiąc5.Text = "" Then
             GoTo Koniec
         End If
-        If Not IsNumeric(txtPrzepracowałMiesiąc5.Text) Then
+        If Not Integer.TryParse(txtPrzepracowałMiesiąc5.Text, Przepracował) OrElse Przepracował < 0 Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtPrzepracowałMiesiąc5.Text = ""
         Else
@@ -237,7 +235,7 @@ Koniec:
         Integer.TryParse(txtMiałPrzepracowaćMiesiąc5.Text, MiałPrzepracować)
         ' Runs after the checkbox is set for the same reason: a mismatch is shown only when the
         ' month is ticked.
-        If Przepracował + Choroba + Macierzyński + Opieka + Bezpłatny + Nieusprawiedliwiona = MiałPrzepracować Then
+        If Przepracował + Choroba + Macierzyński + Opieka + Bezpłatny + Nieusprawiedliwiona = MiałPrzepracować OrElse chbMiesiąc5.Checked = False Then
             txtPrzepracowałMiesiąc5.ForeColor = Color.Black
             txtMacierzyński5.ForeColor = Color.Black
             txtChoroba5.ForeColor = Color.Black
@@ -281,7 +279,7 @@ Koniec:
         If txtChoroba5.Text = "" Then
             GoTo Koniec
         End If
-        If Not IsNumeric(txtChoroba5.Text) Then
+        If Not JestLiczbąDni(txtChoroba5.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtChoroba5.Text = ""
         Else
@@ -339,7 +337,7 @@ Koniec:
         If txtNieusprawiedliwiona5.Text = "" Then
             GoTo Koniec
         End If
-        If Not IsNumeric(txtNieusprawiedliwiona5.Text) Then
+        If Not JestLiczbąDni(txtNieusprawiedliwiona5.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtNieusprawiedliwiona5.Text = ""
         End If
@@ -413,7 +411,7 @@ Koniec:
         If txtMacierzyński5.Text = "" Then
             GoTo Koniec
         End If
-        If Not IsNumeric(txtMacierzyński5.Text) Then
+        If Not JestLiczbąDni(txtMacierzyński5.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMacierzyński5.Text = ""
         End If
@@ -468,7 +466,7 @@ Koniec:
         If txtOpieka5.Text = "" Then
             GoTo Koniec
         End If
-        If Not IsNumeric(txtOpieka5.Text) Then
+        If Not JestLiczbąDni(txtOpieka5.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtOpieka5.Text = ""
         End If
@@ -523,7 +521,7 @@ Koniec:
         If txtBezpłatny5.Text = "" Then
             GoTo Koniec
         End If
-        If Not IsNumeric(txtBezpłatny5.Text) Then
+        If Not JestLiczbąDni(txtBezpłatny5.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtBezpłatny5.Text = ""
         End If
@@ -636,4 +634,14 @@ ChorobaJestPusta:
 
     End Sub
 #End Region
+
+    ''' <summary>
+    ''' The label is shared by all twelve months: a month that balances clears it, so the warning
+    ''' is put back while another month is still marked red.
+    ''' </summary>
+    Private Sub lblKomunikatIlośćDni_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblKomunikatIlośćDni.TextChanged
+        If lblKomunikatIlośćDni.Text = "" AndAlso {txtPrzepracowałMiesiąc1, txtPrzepracowałMiesiąc2, txtPrzepracowałMiesiąc3, txtPrzepracowałMiesiąc4, txtPrzepracowałMiesiąc5, txtPrzepracowałMiesiąc6, txtPrzepracowałMiesiąc7, txtPrzepracowałMiesiąc8, txtPrzepracowałMiesiąc9, txtPrzepracowałMiesiąc10, txtPrzepracowałMiesiąc11, txtPrzepracowałMiesiąc12}.Any(Function(t) t.ForeColor = Color.Red) Then
+            lblKomunikatIlośćDni.Text = "Suma ilości dni przepracowanych i nieobecności nie równa się ilości dni zobowiązanych do przepracowania!"
+        End If
+    End Sub
 End Class

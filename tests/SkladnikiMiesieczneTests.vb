@@ -155,6 +155,7 @@ Public Class SkladnikiMiesieczneTests
                 m.txtPrzepracowałMiesiąc1.Text = "5"
                 Assert.Equal("0", m.txtChoroba1.Text)
                 Assert.False(m.chbMiesiąc1.Checked)
+                Assert.NotEqual(Drawing.Color.Red, m.txtPrzepracowałMiesiąc1.ForeColor)
                 m.txtNieusprawiedliwiona1.Text = "6"
                 Assert.True(m.chbMiesiąc1.Checked)
                 Assert.Equal(Drawing.Color.Red, m.txtNieusprawiedliwiona1.ForeColor)
@@ -163,6 +164,15 @@ Public Class SkladnikiMiesieczneTests
                 m.btnZapiszZamknij.PerformClick()
                 Assert.False(m.Visible)
             End Sub)
+
+        ' Days are whole numbers of 0 or more: "-1" and "2,5" are refused and cleared.
+        msgs = Ui.Wykonaj(
+            Sub()
+                Ui.Okna.frmSkładnikiMiesięczne.txtChoroba2.Text = "-1"
+                Ui.Okna.frmSkładnikiMiesięczne.txtOpieka9.Text = "2,5"
+                Assert.Equal("", Ui.Okna.frmSkładnikiMiesięczne.txtOpieka9.Text)
+            End Sub)
+        Assert.Equal(2, msgs.Count)
     End Sub
 
     <Fact>
