@@ -219,15 +219,15 @@ Partial Public Class frmSkładnikiMiesięczne
         'opcja wyliczeń dla pracownika świeżo zatrudnionego
         If frmKalkulatorWynagrodzeń.lblPracownikNowoZatrudnionyText.Visible = True Then
             ' This check runs after the one for chbMiesiącZatrudnienia, so a visible label wins
-            ' and the count ends as 0 even when the box is also ticked. With a count of 0 the
-            ' whole row block below is skipped. The month names stay blank from the clearing
-            ' above, but the checkboxes and text fields keep whatever enabled state and contents
-            ' they already had.
+            ' and the count ends as 0 even when the box is also ticked. With a count of 0 every
+            ' row below takes its Else branch. The month names stay blank from the clearing
+            ' above, the checkboxes and worked-day fields are disabled, and the worked-day and
+            ' amount fields are cleared.
             frmKalkulatorWynagrodzeń.Różnica = 0
         End If
 
         'dla 0 okresy rozliczeniowe == daty od zatrudnienia
-        If frmKalkulatorWynagrodzeń.Różnica > 0 Then
+        If frmKalkulatorWynagrodzeń.Różnica >= 0 Then
 
             'wyliczamy daty początkowe
             If frmKalkulatorWynagrodzeń.Różnica >= 1 Then
