@@ -35,7 +35,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                 ' The sum is rounded to two decimals so it compares cleanly with the limit, which
                 ' is also rounded to two decimals. A sum of 1725.7999999 becomes 1725.80, equals a
-                ' 1725.80 limit, and then triggers neither reduction.
+                ' 1725.80 limit, and then caps a larger base at that amount.
                 Double.TryParse(Format(dblWynagrodzenie, "0.00"), dblWynagrodzenie)
 
                 ' Only 2012 through 2019 have cases. For any other year nothing matches, and the
@@ -78,14 +78,14 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                                 ' This test and the one above cannot both hold: that one needs the
                                 ' limit above the summed components, and this one needs the
-                                ' components above the limit. So at most one reduction runs. When
-                                ' the components equal the limit exactly, neither runs and the
-                                ' base keeps its value. Together with the raise above, the
+                                ' components at or above the limit. So at most one reduction runs.
+                                ' When the components equal the limit exactly, this one lowers a
+                                ' larger base to them. Together with the raise above, the
                                 ' first-year base ends up as the larger of the limit and the
                                 ' smaller of base and components. Example: with a limit of
                                 ' 1725.80, components of 1900.00 and a base of 2100.00, the base
                                 ' becomes 1900.00.
-                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaWynagrodzenie = dblWynagrodzenie
 
                                     MsgBox("Podstawa wynagrodzenia chorobowego została automatycznie zmniejszona do wy" &
@@ -137,7 +137,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaWynagrodzenie.ToString("n2") & " zł.", , "Podstawa wynagrodzeń chorobowych")
                                 End If
 
-                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaWynagrodzenie = dblWynagrodzenie
 
                                     MsgBox("Podstawa wynagrodzenia chorobowego została automatycznie zmniejszona do wy" &
@@ -184,7 +184,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaWynagrodzenie.ToString("n2") & " zł.", , "Podstawa wynagrodzeń chorobowych")
                                 End If
 
-                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaWynagrodzenie = dblWynagrodzenie
 
                                     MsgBox("Podstawa wynagrodzenia chorobowego została automatycznie zmniejszona do wy" &
@@ -231,7 +231,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaWynagrodzenie.ToString("n2") & " zł.", , "Podstawa wynagrodzeń chorobowych")
                                 End If
 
-                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaWynagrodzenie = dblWynagrodzenie
 
                                     MsgBox("Podstawa wynagrodzenia chorobowego została automatycznie zmniejszona do wy" &
@@ -276,7 +276,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaWynagrodzenie.ToString("n2") & " zł.", , "Podstawa wynagrodzeń chorobowych")
                                 End If
 
-                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaWynagrodzenie = dblWynagrodzenie
 
                                     MsgBox("Podstawa wynagrodzenia chorobowego została automatycznie zmniejszona do wy" &
@@ -330,7 +330,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     " roku czyli kwoty " & dblPodstawaWynagrodzenie.ToString("n2") & " zł.", , "Podstawa wynagrodzeń chorobowych")
                                 End If
 
-                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaWynagrodzenie = dblWynagrodzenie
 
                                     MsgBox("Podstawa wynagrodzenia chorobowego została automatycznie zmniejszona do wy" &
@@ -380,7 +380,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     " roku czyli kwoty " & dblPodstawaWynagrodzenie.ToString("n2") & " zł.", , "Podstawa wynagrodzeń chorobowych")
                                 End If
 
-                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaWynagrodzenie = dblWynagrodzenie
 
                                     MsgBox("Podstawa wynagrodzenia chorobowego została automatycznie zmniejszona do wy" &
@@ -425,7 +425,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     " roku czyli kwoty " & dblPodstawaWynagrodzenie.ToString("n2") & " zł.", , "Podstawa wynagrodzeń chorobowych")
                                 End If
 
-                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaWynagrodzenie > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaWynagrodzenie = dblWynagrodzenie
 
                                     MsgBox("Podstawa wynagrodzenia chorobowego została automatycznie zmniejszona do wy" &
@@ -512,7 +512,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ' reason as in the wage section. The benefit base ends up no lower
                                 ' than the limit and, above it, no higher than the summed benefit
                                 ' components.
-                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaZasiłek = dblWynagrodzenie
 
                                     MsgBox("Podstawa zasiłku chorobowego została automatycznie zmniejszona do wyliczon" &
@@ -557,7 +557,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaZasiłek.ToString("n2") & " zł.", , "Podstawa zasiłków chorobowych")
                                 End If
 
-                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaZasiłek = dblWynagrodzenie
 
                                     MsgBox("Podstawa zasiłku chorobowego została automatycznie zmniejszona do wyliczon" &
@@ -600,7 +600,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaZasiłek.ToString("n2") & " zł.", , "Podstawa zasiłków chorobowych")
                                 End If
 
-                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaZasiłek = dblWynagrodzenie
 
                                     MsgBox("Podstawa zasiłku chorobowego została automatycznie zmniejszona do wyliczon" &
@@ -643,7 +643,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaZasiłek.ToString("n2") & " zł.", , "Podstawa zasiłków chorobowych")
                                 End If
 
-                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaZasiłek = dblWynagrodzenie
 
                                     MsgBox("Podstawa zasiłku chorobowego została automatycznie zmniejszona do wyliczon" &
@@ -686,7 +686,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaZasiłek.ToString("n2") & " zł.", , "Podstawa zasiłków chorobowych")
                                 End If
 
-                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaZasiłek = dblWynagrodzenie
 
                                     MsgBox("Podstawa zasiłku chorobowego została automatycznie zmniejszona do wyliczon" &
@@ -733,7 +733,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaZasiłek.ToString("n2") & " zł.", , "Podstawa zasiłków chorobowych")
                                 End If
 
-                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaZasiłek = dblWynagrodzenie
 
                                     MsgBox("Podstawa zasiłku chorobowego została automatycznie zmniejszona do wyliczon" &
@@ -779,7 +779,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaZasiłek.ToString("n2") & " zł.", , "Podstawa zasiłków chorobowych")
                                 End If
 
-                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaZasiłek = dblWynagrodzenie
 
                                     MsgBox("Podstawa zasiłku chorobowego została automatycznie zmniejszona do wyliczon" &
@@ -823,7 +823,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                     "ty " & dblPodstawaZasiłek.ToString("n2") & " zł.", , "Podstawa zasiłków chorobowych")
                                 End If
 
-                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie > dblOgraniczenie Then
+                                If dblPodstawaZasiłek > dblWynagrodzenie And dblWynagrodzenie >= dblOgraniczenie Then
                                     dblPodstawaZasiłek = dblWynagrodzenie
 
                                     MsgBox("Podstawa zasiłku chorobowego została automatycznie zmniejszona do wyliczon" &

@@ -343,5 +343,14 @@ Public Class ZwolnieniaTests
             End Sub)
         Assert.Equal(2, msgs.Length)
         Assert.All(msgs, Sub(t) Assert.Contains("dla 2016 roku dla pracowników w pierwszym roku pracy czyli kwoty 1 277,09 zł.", t))
+        ' 1480 a month gives exactly the first-year minimum, 1277,09: raised to 1596,36 for later
+        ' years, then, in the first year, capped at that computed base again.
+        Komunikaty(
+            Sub()
+                g.chbPierwszyRokPracy.Checked = False
+                SkładnikiMiesięczne(g, "1480")
+                g.chbPierwszyRokPracy.Checked = True
+                Assert.Equal("1 277,09 / 1 277,09 / 170,30 / 170,30", kwoty())
+            End Sub)
     End Sub
 End Class
