@@ -69,7 +69,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaWynagrodzenie > dblMinimalnaPodstawa And dblMinimalnaPodstawa >= dblOgraniczenie Then
                                     MsgBox("Podstawa wynagrodzenia chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblMinimalnaPodstawa
-                                ElseIf dblPodstawaWynagrodzenie < dblOgraniczenie Then
+                                ElseIf dblPodstawaWynagrodzenie > dblOgraniczenie And dblMinimalnaPodstawa < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy wynagrodzenia chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawa < dblOgraniczenie Then
@@ -122,7 +122,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaWynagrodzenie > dblMinimalnaPodstawa And dblMinimalnaPodstawa >= dblOgraniczenie Then
                                     MsgBox("Podstawa wynagrodzenia chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblMinimalnaPodstawa
-                                ElseIf dblPodstawaWynagrodzenie < dblOgraniczenie Then
+                                ElseIf dblPodstawaWynagrodzenie > dblOgraniczenie And dblMinimalnaPodstawa < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy wynagrodzenia chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawa < dblOgraniczenie Then
@@ -162,7 +162,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaWynagrodzenie > dblMinimalnaPodstawa And dblMinimalnaPodstawa >= dblOgraniczenie Then
                                     MsgBox("Podstawa wynagrodzenia chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblMinimalnaPodstawa
-                                ElseIf dblPodstawaWynagrodzenie < dblOgraniczenie Then
+                                ElseIf dblPodstawaWynagrodzenie > dblOgraniczenie And dblMinimalnaPodstawa < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy wynagrodzenia chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawa < dblOgraniczenie Then
@@ -200,7 +200,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaWynagrodzenie > dblMinimalnaPodstawa And dblMinimalnaPodstawa >= dblOgraniczenie Then
                                     MsgBox("Podstawa wynagrodzenia chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblMinimalnaPodstawa
-                                ElseIf dblPodstawaWynagrodzenie < dblOgraniczenie Then
+                                ElseIf dblPodstawaWynagrodzenie > dblOgraniczenie And dblMinimalnaPodstawa < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy wynagrodzenia chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawa < dblOgraniczenie Then
@@ -238,7 +238,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaWynagrodzenie > dblMinimalnaPodstawa And dblMinimalnaPodstawa >= dblOgraniczenie Then
                                     MsgBox("Podstawa wynagrodzenia chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblMinimalnaPodstawa
-                                ElseIf dblPodstawaWynagrodzenie < dblOgraniczenie Then
+                                ElseIf dblPodstawaWynagrodzenie > dblOgraniczenie And dblMinimalnaPodstawa < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy wynagrodzenia chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawa < dblOgraniczenie Then
@@ -279,7 +279,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaWynagrodzenie > dblMinimalnaPodstawa And dblMinimalnaPodstawa >= dblOgraniczenie Then
                                     MsgBox("Podstawa wynagrodzenia chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblMinimalnaPodstawa
-                                ElseIf dblPodstawaWynagrodzenie < dblOgraniczenie Then
+                                ElseIf dblPodstawaWynagrodzenie > dblOgraniczenie And dblMinimalnaPodstawa < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy wynagrodzenia chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawa < dblOgraniczenie Then
@@ -317,7 +317,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaWynagrodzenie > dblMinimalnaPodstawa And dblMinimalnaPodstawa >= dblOgraniczenie Then
                                     MsgBox("Podstawa wynagrodzenia chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblMinimalnaPodstawa
-                                ElseIf dblPodstawaWynagrodzenie < dblOgraniczenie Then
+                                ElseIf dblPodstawaWynagrodzenie > dblOgraniczenie And dblMinimalnaPodstawa < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy wynagrodzenia chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawa < dblOgraniczenie Then
@@ -353,7 +353,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaWynagrodzenie > dblMinimalnaPodstawa And dblMinimalnaPodstawa >= dblOgraniczenie Then
                                     MsgBox("Podstawa wynagrodzenia chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblMinimalnaPodstawa
-                                ElseIf dblPodstawaWynagrodzenie < dblOgraniczenie Then
+                                ElseIf dblPodstawaWynagrodzenie > dblOgraniczenie And dblMinimalnaPodstawa < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy wynagrodzenia chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa wynagrodzeń chorobowych")
                                     dblPodstawaWynagrodzenie = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawa < dblOgraniczenie Then
@@ -417,7 +417,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaZasiłek > dblMinimalnaPodstawaZasiłek And dblMinimalnaPodstawaZasiłek >= dblOgraniczenie Then
                                     MsgBox("Podstawa zasiłku chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblMinimalnaPodstawaZasiłek
-                                ElseIf dblPodstawaZasiłek < dblOgraniczenie Then
+                                ElseIf dblPodstawaZasiłek > dblOgraniczenie And dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy zasiłku chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
@@ -459,7 +459,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaZasiłek > dblMinimalnaPodstawaZasiłek And dblMinimalnaPodstawaZasiłek >= dblOgraniczenie Then
                                     MsgBox("Podstawa zasiłku chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblMinimalnaPodstawaZasiłek
-                                ElseIf dblPodstawaZasiłek < dblOgraniczenie Then
+                                ElseIf dblPodstawaZasiłek > dblOgraniczenie And dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy zasiłku chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
@@ -497,7 +497,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaZasiłek > dblMinimalnaPodstawaZasiłek And dblMinimalnaPodstawaZasiłek >= dblOgraniczenie Then
                                     MsgBox("Podstawa zasiłku chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblMinimalnaPodstawaZasiłek
-                                ElseIf dblPodstawaZasiłek < dblOgraniczenie Then
+                                ElseIf dblPodstawaZasiłek > dblOgraniczenie And dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy zasiłku chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
@@ -535,7 +535,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaZasiłek > dblMinimalnaPodstawaZasiłek And dblMinimalnaPodstawaZasiłek >= dblOgraniczenie Then
                                     MsgBox("Podstawa zasiłku chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblMinimalnaPodstawaZasiłek
-                                ElseIf dblPodstawaZasiłek < dblOgraniczenie Then
+                                ElseIf dblPodstawaZasiłek > dblOgraniczenie And dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy zasiłku chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
@@ -573,7 +573,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaZasiłek > dblMinimalnaPodstawaZasiłek And dblMinimalnaPodstawaZasiłek >= dblOgraniczenie Then
                                     MsgBox("Podstawa zasiłku chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy dla pracowników w pierwszym roku pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblMinimalnaPodstawaZasiłek
-                                ElseIf dblPodstawaZasiłek < dblOgraniczenie Then
+                                ElseIf dblPodstawaZasiłek > dblOgraniczenie And dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy zasiłku chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
@@ -611,7 +611,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaZasiłek > dblMinimalnaPodstawaZasiłek And dblMinimalnaPodstawaZasiłek >= dblOgraniczenie Then
                                     MsgBox("Podstawa zasiłku chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblMinimalnaPodstawaZasiłek
-                                ElseIf dblPodstawaZasiłek < dblOgraniczenie Then
+                                ElseIf dblPodstawaZasiłek > dblOgraniczenie And dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy zasiłku chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
@@ -647,7 +647,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaZasiłek > dblMinimalnaPodstawaZasiłek And dblMinimalnaPodstawaZasiłek >= dblOgraniczenie Then
                                     MsgBox("Podstawa zasiłku chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblMinimalnaPodstawaZasiłek
-                                ElseIf dblPodstawaZasiłek < dblOgraniczenie Then
+                                ElseIf dblPodstawaZasiłek > dblOgraniczenie And dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy zasiłku chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
@@ -686,7 +686,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                                 ElseIf dblPodstawaZasiłek > dblMinimalnaPodstawaZasiłek And dblMinimalnaPodstawaZasiłek >= dblOgraniczenie Then
                                     MsgBox("Podstawa zasiłku chorobowego została obniżona do rzeczywistej, wyliczonej podstawy, która jest większa niż kwota minimalnej podstawy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblMinimalnaPodstawaZasiłek
-                                ElseIf dblPodstawaZasiłek < dblOgraniczenie Then
+                                ElseIf dblPodstawaZasiłek > dblOgraniczenie And dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
                                     MsgBox("Wymiar etatu został zmieniony. Wartość podstawy zasiłku chorobowego została obniżona do ograniczenia podstawy świadczeń chorobowych obowiązującego dla tego wymiaru czasu pracy.", MsgBoxStyle.OkOnly, "Podstawa zasiłków chorobowych")
                                     dblPodstawaZasiłek = dblOgraniczenie
                                 ElseIf dblMinimalnaPodstawaZasiłek < dblOgraniczenie Then
