@@ -64,6 +64,10 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 Miesiąc = 12
         End Select
 
+        If Miesiąc = 0 Then
+            Exit Sub
+        End If
+
         'Pierwszy Skład
         Integer.TryParse(lblOkresRozliczeniowyRok.Text, Rok)
         ' The year and month are joined into a date string and converted to Date, and the month is
