@@ -143,7 +143,7 @@ Partial Public Class frmKalkulatorWynagrodzeń : Inherits System.Windows.Forms.F
         ' happened before the settlement year, and are cleared otherwise. If the year label does
         ' not parse, Rok is 0.
         If Not Rok1 = Rok Then
-            btnSkładnikiRoczne.Enabled = True
+            btnSkładnikiRoczne.Enabled = Różnica > 0
         Else
             btnSkładnikiRoczne.Enabled = False
             My.Forms.frmSkładnkiRoczne.txtWynagrodzeniePrzyjmowane1.Text = ""
