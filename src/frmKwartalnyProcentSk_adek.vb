@@ -13,7 +13,7 @@ Public Class frmKwartalnyProcentSkładek
             MsgBox("Dane niekompletne lub wprowadzone niepoprawnie! Jeżeli chcesz zamknąć okno bez zapisywania danych naciśnij przycisk 'Anuluj'.")
         ElseIf lblProcent.Text > 13.71 Then
             MsgBox("Niepoprawna wartość procentu składek - nie może być większy niż 13,71%! Popraw wprowadzone dane lub zamknij okno bez zapisywania przyciskiem 'Anuluj'!")
-        ElseIf txtPrzychód.Text = "" Or txtSkładki.Text = "" Then
+        ElseIf txtPrzychód.Text = "" Or txtSkładki.Text = "" Or dblPrzychód = 0 Then
             MsgBox("Dane nie zostały wprowadzone poprawnie! Pola wartości przychodu i składek ubezpieczeń społecznych nie mogą być puste. Popraw wprowadzone dane lub zamknij bez zapisywania przyciskiem 'Anuluj'.")
         Else
             ' Recomputed from the fields and rounded to two decimals, e.g. 1371 / 10000 * 100 =
@@ -35,6 +35,9 @@ Public Class frmKwartalnyProcentSkładek
             MsgBox("Niepoprawne dane! Wprowadzona wartość musi być liczbą!")
             ' Clearing the text raises TextChanged again, which takes the empty branch and sets
             ' the amount to zero.
+            txtSkładki.Text = ""
+        ElseIf CDbl(txtSkładki.Text) < 0 Then
+            MsgBox("Niepoprawne dane! Wartość składek nie może być ujemna!")
             txtSkładki.Text = ""
         Else
             dblSkładki = Convert.ToDouble(txtSkładki.Text)
@@ -72,7 +75,7 @@ Public Class frmKwartalnyProcentSkładek
             txtSkładki.Enabled = True
         End If
 
-        If txtSkładki.Text = "" Or txtSkładki.Text = "0,00" Then
+        If txtSkładki.Text = "" Or txtSkładki.Text = "0,00" Or txtPrzychód.Text = "" Then
 
         Else
             dblSkładki = Convert.ToDouble(txtSkładki.Text)

@@ -133,14 +133,17 @@ Public Class KwartalneRoczneTests
                            Assert.Equal("15,00", o.lblProcent.Text)
                            o.btnZapiszZamknij.PerformClick()
                            otwartePoOdmowie = o.Visible
+                           o.txtSkładki.Text = "-100"
+                           Assert.Equal("", o.txtSkładki.Text)
                            o.txtSkładki.Text = "1000"
                            o.btnZapiszZamknij.PerformClick()
                        End Sub,
                        Sub() k.btnObliczMiesiąc1.PerformClick())
             End Sub)
-        Assert.Equal(2, komunikaty.Count)
+        Assert.Equal(3, komunikaty.Count)
         Assert.Contains("Dane niekompletne", komunikaty(0))
         Assert.Contains("nie może być większy niż 13,71%", komunikaty(1))
+        Assert.Contains("nie może być ujemna", komunikaty(2))
         Assert.True(otwartePoOdmowie)
         ' 10%: 5000 less 500 = 4500 plus 1000 less 100 = 900.
         Ui.BezKomunikatów(
@@ -242,8 +245,12 @@ Public Class KwartalneRoczneTests
                        End Sub,
                        Sub() k.btnZasiłekPrzelicz1.PerformClick())
                 Assert.Equal(Kw("5 625,00"), k.txtZasiłekUzupełniane1.Text)
+                ' A refused paid benefit leaves 5 625,00 less 13,71% taken once.
+                k.txtZasiłekPrzyjmowane1.Text = "x"
+                Assert.Equal(Kw("4 853,81"), k.lblPodstawaZasiłek1.Text)
             End Sub)
-        Assert.Equal(3, komunikaty.Count)
+        Assert.Equal(4, komunikaty.Count)
+        Assert.Contains("musi być liczbą", komunikaty(3))
         Assert.Contains("wypada w trakcie miesiąca", komunikaty(0))
         Assert.Contains("Wprowadź najpierw kwotę składnika kwartalnego do przeliczenia!", komunikaty(1))
         Assert.Contains("wypada w trakcie miesiąca", komunikaty(2))
