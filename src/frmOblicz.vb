@@ -22,7 +22,7 @@ Public Class frmOblicz
         ElseIf lblProcent.Text > 13.71 Then
             'jeżeli wartość procentu skladek jest po wyliczeniach nieprawidłowa, pozwala jedynie na zamknięcie okna bez zapisywania wyników.
             MsgBox("Niepoprawna wartość procentu składek - nie może być większy niż 13,71%! Popraw wprowadzone dane lub zamknij okno bez zapisywania przyciskiem 'Anuluj'!")
-        ElseIf txtPrzychód.Text = "" Or txtSkładki.Text = "" Then
+        ElseIf txtPrzychód.Text = "" Or txtSkładki.Text = "" Or dblPrzychód = 0 Then
             'jeżeli pola kwot (przychodu lub składek)są puste
             MsgBox("Dane nie zostały wprowadzone poprawnie! Pola wartości przychodu i składek ubezpieczeń społecznych nie mogą być puste." & _
                                   " Popraw wprowadzone dane lub zamknij bez zapisywania przyciskiem 'Anuluj'.")
@@ -53,6 +53,10 @@ Public Class frmOblicz
             MsgBox("Niepoprawne dane! Wprowadzona wartość musi być liczbą!")
             ' Clearing the field raises TextChanged again, and that nested call sets dblSkładki to
             ' 0.
+            txtSkładki.Text = ""
+        ElseIf CDbl(txtSkładki.Text) < 0 Then
+            'jeżeli wprowadzona wartość jest ujemna
+            MsgBox("Niepoprawne dane! Wartość składek nie może być ujemna!")
             txtSkładki.Text = ""
         Else
             dblSkładki = Convert.ToDouble(txtSkładki.Text) 'jeżeli jest ok przypisanie zmiennej podanej wartości
@@ -86,12 +90,14 @@ Public Class frmOblicz
             ' The contributions field is also disabled in the designer, so income must always be
             ' entered first.
             txtSkładki.Enabled = False 'zablokowanie wprowadzania wartości w pole składki dopóki pole przychodu jest puste
+            Exit Sub
         ElseIf IsNumeric(txtPrzychód.Text) = False Then
             'jeżeli wprowadzone wartości nie są liczbowe
             MsgBox("Niepoprawne dane! Wprowadzona wartość musi być liczbą!")
             ' The nested TextChanged for the empty text resets dblPrzychód to 0 and disables the
             ' contributions field.
             txtPrzychód.Text = ""
+            Exit Sub
         ElseIf CDbl(txtPrzychód.Text) > 99999.99 Then
             'jeżeli liczba jest za duża
             MsgBox("Wartość wynagrodzenia przekracza kwotę 99.999,99 zł! Program nie obsługuje wartości powyżej tej kwoty!")

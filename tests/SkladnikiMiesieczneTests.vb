@@ -220,6 +220,8 @@ Public Class SkladnikiMiesieczneTests
                            Assert.Equal("15,00", o.lblProcent.Text)
                            o.btnZapiszZamknij.PerformClick()
                            Assert.True(o.Visible)
+                           o.txtSkładki.Text = "-200"
+                           Assert.Equal("", o.txtSkładki.Text)
                            o.txtSkładki.Text = "200"
                            o.btnZapiszZamknij.PerformClick()
                        End Sub,
@@ -227,7 +229,9 @@ Public Class SkladnikiMiesieczneTests
                 Assert.Equal(10D, m.nmrProcentMiesiąc1.Value)
                 Assert.Equal("4500,00", m.lblPodstawaStałeWynagrodzenieMiesiąc1.Text)
             End Sub)
-        Assert.Contains("nie może być większy niż 13,71%", Assert.Single(msgs))
+        Assert.Equal(2, msgs.Count)
+        Assert.Contains("nie może być większy niż 13,71%", msgs(0))
+        Assert.Contains("nie może być ujemna", msgs(1))
 
         ' 150000 in month 12's benefit is refused with the message of months 1-11 and set to 0,00.
         Dim miesiąc1 = Ui.Wykonaj(Sub() Ui.Okna.frmSkładnikiMiesięczne.txtStałeZasiłekMiesiąc1.Text = "150000")
