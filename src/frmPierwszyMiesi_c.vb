@@ -634,6 +634,7 @@ Public Class frmPierwszyMiesiąc
             If dblWynagrodzenieStanowisko < 0 Or dblWynagrodzenieStanowisko > 99999.99 Then
                 MsgBox("Bład danych! Wartość wynagrodzenia musi być liczbą z przedziału od 0,00 do 99.999,99 zł")
                 txtStanowiskoPodobne.Text = ""
+                Exit Sub
             Else
                 ' Any accepted entry here, including 0, resets the hourly and variable inputs to
                 ' "0,00". Each reset fires that box's TextChanged and recomputes its component. An
