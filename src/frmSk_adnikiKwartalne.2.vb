@@ -56,9 +56,10 @@ Partial Public Class frmSkładnikiKwartalne
         WpiszKwartal()
 
         ' strTextKwartał and intDniPracy are shared fields that WpiszKwartal overwrites, so they
-        ' are copied to this quarter's controls before the next call.
+        ' are copied to this quarter's controls before the next call. 0 means the year has no
+        ' table: the box is left empty, which frmZmianaDniPracyKwartału keeps editable.
         lblKwartał1.Text = strTextKwartał
-        txtMiałPrzepracowaćKwartał1.Text = intDniPracy
+        txtMiałPrzepracowaćKwartał1.Text = If(intDniPracy = 0, "", CStr(intDniPracy))
         ' Every quarter is counted as a full three months here; the hire date is not consulted.
         lblMiesięcy1.Text = "3"
 
@@ -69,7 +70,7 @@ Partial Public Class frmSkładnikiKwartalne
         WpiszKwartal()
 
         lblKwartał2.Text = strTextKwartał
-        txtMiałPrzepracowaćKwartał2.Text = intDniPracy
+        txtMiałPrzepracowaćKwartał2.Text = If(intDniPracy = 0, "", CStr(intDniPracy))
         lblMiesięcy2.Text = "3"
 
 
@@ -77,7 +78,7 @@ Partial Public Class frmSkładnikiKwartalne
         WpiszKwartal()
 
         lblKwartał3.Text = strTextKwartał
-        txtMiałPrzepracowaćKwartał3.Text = intDniPracy
+        txtMiałPrzepracowaćKwartał3.Text = If(intDniPracy = 0, "", CStr(intDniPracy))
         lblMiesięcy3.Text = "3"
 
 
@@ -85,7 +86,7 @@ Partial Public Class frmSkładnikiKwartalne
         WpiszKwartal()
 
         lblKwartał4.Text = strTextKwartał
-        txtMiałPrzepracowaćKwartał4.Text = intDniPracy
+        txtMiałPrzepracowaćKwartał4.Text = If(intDniPracy = 0, "", CStr(intDniPracy))
         lblMiesięcy4.Text = "3"
 
 
@@ -107,6 +108,8 @@ Partial Public Class frmSkładnikiKwartalne
         Dim aryIV_7 As Integer() = {63, 61, 64, 63}
         Dim aryIV_8 As Integer() = {63, 61, 65, 62}
         Dim uaIV, ubIV, ucIV, udIV, ueIV, ufIV, ugIV As Integer
+
+        intDniPracy = 0
 
 
         Select Case dblKwartałRozliczeniowy
@@ -446,9 +449,9 @@ Partial Public Class frmSkładnikiKwartalne
 
 
         ' Written out now because the next quarter's block reuses the same shared strTextKwartał
-        ' and intDniPracy.
+        ' and intDniPracy. 0 days in a quarter with months is a year with no table: left empty.
         lblKwartał1.Text = strTextKwartał
-        txtMiałPrzepracowaćKwartał1.Text = intDniPracy
+        txtMiałPrzepracowaćKwartał1.Text = If(intDniPracy = 0 And lblMiesięcy1.Text <> "0", "", CStr(intDniPracy))
 
         '--(Miesiąc 2)
         '-----------------------------------------------------------------------------------------------------
@@ -517,7 +520,7 @@ Partial Public Class frmSkładnikiKwartalne
         End If
 
         lblKwartał2.Text = strTextKwartał
-        txtMiałPrzepracowaćKwartał2.Text = intDniPracy
+        txtMiałPrzepracowaćKwartał2.Text = If(intDniPracy = 0 And lblMiesięcy2.Text <> "0", "", CStr(intDniPracy))
 
         '--(Miesiąc 3)
         '-----------------------------------------------------------------------------------------------------
@@ -584,7 +587,7 @@ Partial Public Class frmSkładnikiKwartalne
         End If
 
         lblKwartał3.Text = strTextKwartał
-        txtMiałPrzepracowaćKwartał3.Text = intDniPracy
+        txtMiałPrzepracowaćKwartał3.Text = If(intDniPracy = 0 And lblMiesięcy3.Text <> "0", "", CStr(intDniPracy))
 
         '--(Miesiąc 4)
         '-----------------------------------------------------------------------------------------------------
@@ -651,7 +654,7 @@ Partial Public Class frmSkładnikiKwartalne
         End If
 
         lblKwartał4.Text = strTextKwartał
-        txtMiałPrzepracowaćKwartał4.Text = intDniPracy
+        txtMiałPrzepracowaćKwartał4.Text = If(intDniPracy = 0 And lblMiesięcy4.Text <> "0", "", CStr(intDniPracy))
 
         ' Checked only after all four quarters are filled, so a zero Różnica blanks their names
         ' and worked-day boxes and locks those boxes. The expected-day boxes and lblMiesięcy1 to 4
