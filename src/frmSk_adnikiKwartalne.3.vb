@@ -31,8 +31,12 @@ Partial Public Class frmSkładnikiKwartalne
         Dim dni2019() As Integer = {21, 20, 22, 20, 20, 21, 22, 22, 20, 23, 21, 19}
         Dim dni2020() As Integer = {22, 20, 21, 21, 21, 19, 23, 21, 21, 23, 19, 20}
 
+        ' A year with no table leaves the three day counts at 0.
+        intDniPracy = 0
+        intDnieMiesięczne1 = 0
+        intDniMiesięczne2 = 0
         ' Matching is by equality on a Double. A fractional value, or one outside -3 to 3, matches
-        ' no case, and every field keeps its earlier value.
+        ' no case, and every other field keeps its earlier value.
         Select Case dblKwartałRozliczeniowy
             Case 3
                 strTextKwartał = "III kwartał " & intRokRozliczeniowyCyfrowo
@@ -46,7 +50,7 @@ Partial Public Class frmSkładnikiKwartalne
                 ' The year tables are picked one ahead of the case value: Case 2011 reads the 2012
                 ' arrays, up to Case 2019 reading the 2020 ones. There is no Case Else. A year
                 ' outside 2011 to 2019 leaves intDniPracy, intDnieMiesięczne1 and
-                ' intDniMiesięczne2 unchanged, while the label and dates above are still set.
+                ' intDniMiesięczne2 at 0, while the label and dates above are still set.
                 Select Case intRokRozliczeniowyCyfrowo
                     Case 2011
                         ' Quarter index 2 is the III quarter. Month indexes 6 and 7 are July and
@@ -455,14 +459,19 @@ Partial Public Class frmSkładnikiKwartalne
         If txtWynagrodzenieUzupełniane1.Text = "" Then
             txtWynagrodzenieUzupełniane1.Text = "0,00"
         Else
-            ' Parses with the current culture, and the success flag is not checked. Unparseable
-            ' text sets the field to 0, so the box then shows zero. All four Uzupełniane pay boxes
+            ' Parses with the current culture. Unparseable text leaves the field and the box as
+            ' they were and shows a message. All four Uzupełniane pay boxes
             ' share this field, so it holds only the last box left, not a total.
-            Double.TryParse(txtWynagrodzenieUzupełniane1.Text, dblWynagrodzenieUzupełniane)
-            ' n2 gives two decimals with group separators in the current culture. E.g. 1234,5
-            ' becomes 1 234,50 where a comma marks decimals and a space groups digits. TryParse
-            ' accepts those separators, so leaving the box again gives the same text.
-            txtWynagrodzenieUzupełniane1.Text = dblWynagrodzenieUzupełniane.ToString("n2")
+            Dim dblWartość As Double
+            If Double.TryParse(txtWynagrodzenieUzupełniane1.Text, dblWartość) Then
+                dblWynagrodzenieUzupełniane = dblWartość
+                ' n2 gives two decimals with group separators in the current culture. E.g. 1234,5
+                ' becomes 1 234,50 where a comma marks decimals and a space groups digits. TryParse
+                ' accepts those separators, so leaving the box again gives the same text.
+                txtWynagrodzenieUzupełniane1.Text = dblWynagrodzenieUzupełniane.ToString("n2")
+            Else
+                MessageBox.Show("Nieprawidłowa kwota: " & txtWynagrodzenieUzupełniane1.Text)
+            End If
         End If
     End Sub
 
@@ -471,7 +480,7 @@ Partial Public Class frmSkładnikiKwartalne
             txtWynagrodzenieUzupełniane2.Text = "0,00"
         Else
             ' Same rules as box 1, writing the same shared field.
-            Double.TryParse(txtWynagrodzenieUzupełniane2.Text, dblWynagrodzenieUzupełniane)
+            If Not Double.TryParse(txtWynagrodzenieUzupełniane2.Text, dblWynagrodzenieUzupełniane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtWynagrodzenieUzupełniane2.Text) : Exit Sub
             txtWynagrodzenieUzupełniane2.Text = dblWynagrodzenieUzupełniane.ToString("n2")
         End If
     End Sub
@@ -480,7 +489,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtWynagrodzenieUzupełniane3.Text = "" Then
             txtWynagrodzenieUzupełniane3.Text = "0,00"
         Else
-            Double.TryParse(txtWynagrodzenieUzupełniane3.Text, dblWynagrodzenieUzupełniane)
+            If Not Double.TryParse(txtWynagrodzenieUzupełniane3.Text, dblWynagrodzenieUzupełniane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtWynagrodzenieUzupełniane3.Text) : Exit Sub
             txtWynagrodzenieUzupełniane3.Text = dblWynagrodzenieUzupełniane.ToString("n2")
         End If
     End Sub
@@ -489,7 +498,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtWynagrodzenieUzupełniane4.Text = "" Then
             txtWynagrodzenieUzupełniane4.Text = "0,00"
         Else
-            Double.TryParse(txtWynagrodzenieUzupełniane4.Text, dblWynagrodzenieUzupełniane)
+            If Not Double.TryParse(txtWynagrodzenieUzupełniane4.Text, dblWynagrodzenieUzupełniane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtWynagrodzenieUzupełniane4.Text) : Exit Sub
             txtWynagrodzenieUzupełniane4.Text = dblWynagrodzenieUzupełniane.ToString("n2")
         End If
     End Sub
@@ -502,7 +511,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtWynagrodzeniePrzyjmowane1.Text = "" Then
             txtWynagrodzeniePrzyjmowane1.Text = "0,00"
         Else
-            Double.TryParse(txtWynagrodzeniePrzyjmowane1.Text, dblWynagrodzeniePrzyjmowane)
+            If Not Double.TryParse(txtWynagrodzeniePrzyjmowane1.Text, dblWynagrodzeniePrzyjmowane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtWynagrodzeniePrzyjmowane1.Text) : Exit Sub
             txtWynagrodzeniePrzyjmowane1.Text = dblWynagrodzeniePrzyjmowane.ToString("n2")
         End If
     End Sub
@@ -514,7 +523,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtWynagrodzeniePrzyjmowane2.Text = "" Then
             txtWynagrodzeniePrzyjmowane2.Text = "0,00"
         Else
-            Double.TryParse(txtWynagrodzeniePrzyjmowane2.Text, dblWynagrodzeniePrzyjmowane)
+            If Not Double.TryParse(txtWynagrodzeniePrzyjmowane2.Text, dblWynagrodzeniePrzyjmowane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtWynagrodzeniePrzyjmowane2.Text) : Exit Sub
             txtWynagrodzeniePrzyjmowane2.Text = dblWynagrodzeniePrzyjmowane.ToString("n2")
         End If
     End Sub
@@ -523,7 +532,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtWynagrodzeniePrzyjmowane3.Text = "" Then
             txtWynagrodzeniePrzyjmowane3.Text = "0,00"
         Else
-            Double.TryParse(txtWynagrodzeniePrzyjmowane3.Text, dblWynagrodzeniePrzyjmowane)
+            If Not Double.TryParse(txtWynagrodzeniePrzyjmowane3.Text, dblWynagrodzeniePrzyjmowane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtWynagrodzeniePrzyjmowane3.Text) : Exit Sub
             txtWynagrodzeniePrzyjmowane3.Text = dblWynagrodzeniePrzyjmowane.ToString("n2")
         End If
     End Sub
@@ -532,7 +541,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtWynagrodzeniePrzyjmowane4.Text = "" Then
             txtWynagrodzeniePrzyjmowane4.Text = "0,00"
         Else
-            Double.TryParse(txtWynagrodzeniePrzyjmowane4.Text, dblWynagrodzeniePrzyjmowane)
+            If Not Double.TryParse(txtWynagrodzeniePrzyjmowane4.Text, dblWynagrodzeniePrzyjmowane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtWynagrodzeniePrzyjmowane4.Text) : Exit Sub
             txtWynagrodzeniePrzyjmowane4.Text = dblWynagrodzeniePrzyjmowane.ToString("n2")
         End If
     End Sub
@@ -546,7 +555,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtZasiłekUzupełniane1.Text = "" Then
             txtZasiłekUzupełniane1.Text = "0,00"
         Else
-            Double.TryParse(txtZasiłekUzupełniane1.Text, dblZasiłekUzupełniane)
+            If Not Double.TryParse(txtZasiłekUzupełniane1.Text, dblZasiłekUzupełniane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtZasiłekUzupełniane1.Text) : Exit Sub
             txtZasiłekUzupełniane1.Text = dblZasiłekUzupełniane.ToString("n2")
         End If
     End Sub
