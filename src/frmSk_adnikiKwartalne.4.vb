@@ -9,9 +9,8 @@ Partial Public Class frmSkładnikiKwartalne
         If txtZasiłekUzupełniane2.Text = "" Then
             txtZasiłekUzupełniane2.Text = "0,00"
         Else
-            ' The TryParse result is ignored. Unparseable text leaves the shared field at 0, and
-            ' the box then shows "0,00".
-            Double.TryParse(txtZasiłekUzupełniane2.Text, dblZasiłekUzupełniane)
+            ' Unparseable text shows a message and leaves the box as it was.
+            If Not Double.TryParse(txtZasiłekUzupełniane2.Text, dblZasiłekUzupełniane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtZasiłekUzupełniane2.Text) : Exit Sub
             ' Setting Text raises TextChanged, so the quarter is recalculated from the reformatted
             ' value. The "n2" format adds group separators, and Double.TryParse with its default
             ' number styles reads them back under the current culture.
@@ -23,7 +22,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtZasiłekUzupełniane3.Text = "" Then
             txtZasiłekUzupełniane3.Text = "0,00"
         Else
-            Double.TryParse(txtZasiłekUzupełniane3.Text, dblZasiłekUzupełniane)
+            If Not Double.TryParse(txtZasiłekUzupełniane3.Text, dblZasiłekUzupełniane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtZasiłekUzupełniane3.Text) : Exit Sub
             txtZasiłekUzupełniane3.Text = dblZasiłekUzupełniane.ToString("n2")
         End If
     End Sub
@@ -32,7 +31,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtZasiłekUzupełniane4.Text = "" Then
             txtZasiłekUzupełniane4.Text = "0,00"
         Else
-            Double.TryParse(txtZasiłekUzupełniane4.Text, dblZasiłekUzupełniane)
+            If Not Double.TryParse(txtZasiłekUzupełniane4.Text, dblZasiłekUzupełniane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtZasiłekUzupełniane4.Text) : Exit Sub
             txtZasiłekUzupełniane4.Text = dblZasiłekUzupełniane.ToString("n2")
         End If
     End Sub
@@ -45,7 +44,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtZasiłekPrzyjmowane1.Text = "" Then
             txtZasiłekPrzyjmowane1.Text = "0,00"
         Else
-            Double.TryParse(txtZasiłekPrzyjmowane1.Text, dblZasiłekPrzyjmowane)
+            If Not Double.TryParse(txtZasiłekPrzyjmowane1.Text, dblZasiłekPrzyjmowane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtZasiłekPrzyjmowane1.Text) : Exit Sub
             txtZasiłekPrzyjmowane1.Text = dblZasiłekPrzyjmowane.ToString("n2")
         End If
     End Sub
@@ -54,7 +53,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtZasiłekPrzyjmowane2.Text = "" Then
             txtZasiłekPrzyjmowane2.Text = "0,00"
         Else
-            Double.TryParse(txtZasiłekPrzyjmowane2.Text, dblZasiłekPrzyjmowane)
+            If Not Double.TryParse(txtZasiłekPrzyjmowane2.Text, dblZasiłekPrzyjmowane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtZasiłekPrzyjmowane2.Text) : Exit Sub
             txtZasiłekPrzyjmowane2.Text = dblZasiłekPrzyjmowane.ToString("n2")
         End If
     End Sub
@@ -63,7 +62,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtZasiłekPrzyjmowane3.Text = "" Then
             txtZasiłekPrzyjmowane3.Text = "0,00"
         Else
-            Double.TryParse(txtZasiłekPrzyjmowane3.Text, dblZasiłekPrzyjmowane)
+            If Not Double.TryParse(txtZasiłekPrzyjmowane3.Text, dblZasiłekPrzyjmowane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtZasiłekPrzyjmowane3.Text) : Exit Sub
             txtZasiłekPrzyjmowane3.Text = dblZasiłekPrzyjmowane.ToString("n2")
         End If
     End Sub
@@ -72,7 +71,7 @@ Partial Public Class frmSkładnikiKwartalne
         If txtZasiłekPrzyjmowane4.Text = "" Then
             txtZasiłekPrzyjmowane4.Text = "0,00"
         Else
-            Double.TryParse(txtZasiłekPrzyjmowane4.Text, dblZasiłekPrzyjmowane)
+            If Not Double.TryParse(txtZasiłekPrzyjmowane4.Text, dblZasiłekPrzyjmowane) Then MessageBox.Show("Nieprawidłowa kwota: " & txtZasiłekPrzyjmowane4.Text) : Exit Sub
             txtZasiłekPrzyjmowane4.Text = dblZasiłekPrzyjmowane.ToString("n2")
         End If
     End Sub
@@ -168,6 +167,9 @@ Partial Public Class frmSkładnikiKwartalne
         Integer.TryParse(txtPrzepracował1.Text, intDniPrzepracowane)
         ' The Decimal percentage is converted through text into the shared Double field.
         Double.TryParse(nmrProcent1.Value, dblSkładkaUbezpieczenia)
+        ' A reset of a box above re-enters this method, which rescales the shared field, so it is
+        ' read again from the box here.
+        Double.TryParse(txtWynagrodzenieUzupełniane1.Text, dblWynagrodzenieUzupełniane)
         ' Must run after both amounts, both day counts and the percentage are loaded above,
         ' because it reads them from the shared fields.
         WyliczWynagrodzenieUzupełniane()
@@ -234,6 +236,7 @@ Partial Public Class frmSkładnikiKwartalne
         Integer.TryParse(txtMiałPrzepracowaćKwartał2.Text, intDniPracy)
         Integer.TryParse(txtPrzepracował2.Text, intDniPrzepracowane)
         Double.TryParse(nmrProcent2.Value, dblSkładkaUbezpieczenia)
+        Double.TryParse(txtWynagrodzenieUzupełniane2.Text, dblWynagrodzenieUzupełniane)
         WyliczWynagrodzenieUzupełniane()
         WyliczWynagrodzeniePrzyjmowane()
         Podstawa = dblWynagrodzeniePrzyjmowane + dblWynagrodzenieUzupełniane
@@ -293,6 +296,7 @@ Partial Public Class frmSkładnikiKwartalne
         Integer.TryParse(txtMiałPrzepracowaćKwartał3.Text, intDniPracy)
         Integer.TryParse(txtPrzepracował3.Text, intDniPrzepracowane)
         Double.TryParse(nmrProcent3.Value, dblSkładkaUbezpieczenia)
+        Double.TryParse(txtWynagrodzenieUzupełniane3.Text, dblWynagrodzenieUzupełniane)
         WyliczWynagrodzenieUzupełniane()
         WyliczWynagrodzeniePrzyjmowane()
         Podstawa = dblWynagrodzeniePrzyjmowane + dblWynagrodzenieUzupełniane
@@ -352,6 +356,7 @@ Partial Public Class frmSkładnikiKwartalne
         Integer.TryParse(txtMiałPrzepracowaćKwartał4.Text, intDniPracy)
         Integer.TryParse(txtPrzepracował4.Text, intDniPrzepracowane)
         Double.TryParse(nmrProcent4.Value, dblSkładkaUbezpieczenia)
+        Double.TryParse(txtWynagrodzenieUzupełniane4.Text, dblWynagrodzenieUzupełniane)
         WyliczWynagrodzenieUzupełniane()
         WyliczWynagrodzeniePrzyjmowane()
         Podstawa = dblWynagrodzeniePrzyjmowane + dblWynagrodzenieUzupełniane
@@ -464,6 +469,9 @@ Partial Public Class frmSkładnikiKwartalne
         Integer.TryParse(txtMiałPrzepracowaćKwartał1.Text, intDniPracy)
         Integer.TryParse(txtPrzepracował1.Text, intDniPrzepracowane)
         Double.TryParse(nmrProcent1.Value, dblSkładkaUbezpieczenia)
+        ' A reset of a box above re-enters this method, which rescales the shared field, so it is
+        ' read again from the box here.
+        Double.TryParse(txtZasiłekUzupełniane1.Text, dblZasiłekUzupełniane)
         WyliczZasiłekUzupełniane()
         WyliczZasiłekPrzyjmowane()
         ' The benefit base combines the deducted accepted amount with the scaled and deducted

@@ -59,7 +59,9 @@ Partial Public Class frmSkładnikiKwartalne
         ' The Decimal value is turned into text and parsed back under the current culture.
         Double.TryParse(nmrProcent2.Value, dblSkładkaUbezpieczenia)
 
-        ' The shared fields must be loaded for this quarter before these two calls.
+        ' The shared fields must be loaded for this quarter before these two calls. A reset of a
+        ' box above re-enters this method and rescales the shared field, so it is read again here.
+        Double.TryParse(txtZasiłekUzupełniane2.Text, dblZasiłekUzupełniane)
         WyliczZasiłekUzupełniane()
         WyliczZasiłekPrzyjmowane()
 
@@ -133,6 +135,7 @@ Partial Public Class frmSkładnikiKwartalne
         Integer.TryParse(txtPrzepracował3.Text, intDniPrzepracowane)
 
         Double.TryParse(nmrProcent3.Value, dblSkładkaUbezpieczenia)
+        Double.TryParse(txtZasiłekUzupełniane3.Text, dblZasiłekUzupełniane)
 
         WyliczZasiłekUzupełniane()
         WyliczZasiłekPrzyjmowane()
@@ -204,6 +207,7 @@ Partial Public Class frmSkładnikiKwartalne
         Integer.TryParse(txtPrzepracował4.Text, intDniPrzepracowane)
 
         Double.TryParse(nmrProcent4.Value, dblSkładkaUbezpieczenia)
+        Double.TryParse(txtZasiłekUzupełniane4.Text, dblZasiłekUzupełniane)
 
         WyliczZasiłekUzupełniane()
         WyliczZasiłekPrzyjmowane()
@@ -442,9 +446,9 @@ Partial Public Class frmSkładnikiKwartalne
             txtZasiłekPrzyjmowane1.Text = "0,00"
             txtZasiłekPrzyjmowane1.Enabled = False
         Else
-            ' Non-numeric text is cleared and the method exits. The nested run started by the
+            ' Text that is not a whole number is cleared and the method exits. The nested run started by the
             ' clearing has already zeroed the amounts and recalculated.
-            If IsNumeric(txtPrzepracował1.Text) = False Then
+            If Integer.TryParse(txtPrzepracował1.Text, intDniPrzepracowane) = False Then
                 txtPrzepracował1.Text = ""
                 MsgBox("Błąd danych! Liczba dni musi być liczbą!")
                 Exit Sub
