@@ -20,7 +20,7 @@ Partial Public Class frmSkładnikiKwartalne
 
             'jeżeli przekształcenie tekstu "Przepracował" na zmienną przyniesie wartość False program
             'czyści pole "Przepracował" i kończy procedurę
-            If IsNumeric(txtPrzepracował2.Text) = False Then
+            If Integer.TryParse(txtPrzepracował2.Text, intDniPrzepracowane) = False Then
                 ' Clearing the field raises this handler again. The empty branch then zeroes and
                 ' locks the four amount fields and runs both recalculations, so Exit Sub stops a
                 ' second pass through the rest of this call.
@@ -166,7 +166,7 @@ Partial Public Class frmSkładnikiKwartalne
 
             'jeżeli przekształcenie tekstu "Przepracował" na zmienną przyniesie wartość False program
             'czyści pole "Przepracował" i kończy procedurę
-            If IsNumeric(txtPrzepracował3.Text) = False Then
+            If Integer.TryParse(txtPrzepracował3.Text, intDniPrzepracowane) = False Then
                 txtPrzepracował3.Text = ""
                 MsgBox("Błąd danych! Liczba dni musi być liczbą!")
                 Exit Sub
@@ -280,7 +280,7 @@ Partial Public Class frmSkładnikiKwartalne
 
             'jeżeli przekształcenie tekstu "Przepracował" na zmienną przyniesie wartość False program
             'czyści pole "Przepracował" i kończy procedurę
-            If IsNumeric(txtPrzepracował4.Text) = False Then
+            If Integer.TryParse(txtPrzepracował4.Text, intDniPrzepracowane) = False Then
                 txtPrzepracował4.Text = ""
                 MsgBox("Błąd danych! Liczba dni musi być liczbą!")
                 Exit Sub
@@ -471,7 +471,7 @@ Partial Public Class frmSkładnikiKwartalne
         End If
 
         'przypisanie zmiennym: przeliczanego składnika kwartalnego, ilości miesięcy pracownika przepracowanych w kwartale
-        Double.TryParse(txtWynagrodzenieUzupełniane1.Text, dblSkładnikKwartalny)
+        If Not Double.TryParse(txtWynagrodzenieUzupełniane1.Text, dblSkładnikKwartalny) Then MsgBox("Wprowadzona kwota składnika kwartalnego jest nieprawidłowa!") : Exit Sub
         ' A missing or non-numeric month label parses as 0, which gives the single-month day
         ' count.
         Integer.TryParse(lblMiesięcy1.Text, intIlośćMiesięcyPrzepracowanych)
@@ -516,7 +516,7 @@ Partial Public Class frmSkładnikiKwartalne
         End If
 
         'przypisanie zmiennym: przeliczanego składnika kwartalnego, ilości miesięcy pracownika przepracowanych w kwartale
-        Double.TryParse(txtWynagrodzenieUzupełniane2.Text, dblSkładnikKwartalny)
+        If Not Double.TryParse(txtWynagrodzenieUzupełniane2.Text, dblSkładnikKwartalny) Then MsgBox("Wprowadzona kwota składnika kwartalnego jest nieprawidłowa!") : Exit Sub
         Integer.TryParse(lblMiesięcy2.Text, intIlośćMiesięcyPrzepracowanych)
 
         strKwartałZnaki = lblKwartał2.Text
@@ -551,7 +551,7 @@ Partial Public Class frmSkładnikiKwartalne
         End If
 
         'przypisanie zmiennym: przeliczanego składnika kwartalnego, ilości miesięcy pracownika przepracowanych w kwartale
-        Double.TryParse(txtWynagrodzenieUzupełniane3.Text, dblSkładnikKwartalny)
+        If Not Double.TryParse(txtWynagrodzenieUzupełniane3.Text, dblSkładnikKwartalny) Then MsgBox("Wprowadzona kwota składnika kwartalnego jest nieprawidłowa!") : Exit Sub
         Integer.TryParse(lblMiesięcy3.Text, intIlośćMiesięcyPrzepracowanych)
 
         strKwartałZnaki = lblKwartał3.Text
@@ -586,7 +586,7 @@ Partial Public Class frmSkładnikiKwartalne
         End If
 
         'przypisanie zmiennym: przeliczanego składnika kwartalnego, ilości miesięcy pracownika przepracowanych w kwartale
-        Double.TryParse(txtWynagrodzenieUzupełniane4.Text, dblSkładnikKwartalny)
+        If Not Double.TryParse(txtWynagrodzenieUzupełniane4.Text, dblSkładnikKwartalny) Then MsgBox("Wprowadzona kwota składnika kwartalnego jest nieprawidłowa!") : Exit Sub
         Integer.TryParse(lblMiesięcy4.Text, intIlośćMiesięcyPrzepracowanych)
 
         strKwartałZnaki = lblKwartał4.Text
