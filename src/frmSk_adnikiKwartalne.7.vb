@@ -16,8 +16,11 @@ Partial Public Class frmSkładnikiKwartalne
             Exit Sub
         Else
             ' The parse uses the current culture, which must accept a comma as the decimal
-            ' separator. If the parse fails, the field is set to 0 and no message is shown.
-            Double.TryParse(txtZasiłekUzupełniane1.Text, dblSkładnikKwartalny)
+            ' separator. If the parse fails, a message is shown and nothing is recalculated.
+            If Not Double.TryParse(txtZasiłekUzupełniane1.Text, dblSkładnikKwartalny) Then
+                MsgBox("Wprowadzona kwota składnika kwartalnego jest nieprawidłowa!")
+                Exit Sub
+            End If
             ' If the label is not a whole number, TryParse leaves 0 months.
             Int32.TryParse(lblMiesięcy1.Text, intIlośćMiesięcyPrzepracowanych)
             strKwartałZnaki = lblKwartał1.Text
@@ -81,7 +84,7 @@ Partial Public Class frmSkładnikiKwartalne
             MsgBox("Wprowadź najpierw kwotę składnika kwartalnego do przeliczenia!")
             Exit Sub
         Else
-            Double.TryParse(txtZasiłekUzupełniane2.Text, dblSkładnikKwartalny)
+            If Not Double.TryParse(txtZasiłekUzupełniane2.Text, dblSkładnikKwartalny) Then MsgBox("Wprowadzona kwota składnika kwartalnego jest nieprawidłowa!") : Exit Sub
             Int32.TryParse(lblMiesięcy2.Text, intIlośćMiesięcyPrzepracowanych)
             strKwartałZnaki = lblKwartał2.Text
             strKwartałZnaki = Mid(strKwartałZnaki, 1, 3)
@@ -108,7 +111,7 @@ Partial Public Class frmSkładnikiKwartalne
             MsgBox("Wprowadź najpierw kwotę składnika kwartalnego do przeliczenia!")
             Exit Sub
         Else
-            Double.TryParse(txtZasiłekUzupełniane3.Text, dblSkładnikKwartalny)
+            If Not Double.TryParse(txtZasiłekUzupełniane3.Text, dblSkładnikKwartalny) Then MsgBox("Wprowadzona kwota składnika kwartalnego jest nieprawidłowa!") : Exit Sub
             Int32.TryParse(lblMiesięcy3.Text, intIlośćMiesięcyPrzepracowanych)
             strKwartałZnaki = lblKwartał3.Text
             strKwartałZnaki = Mid(strKwartałZnaki, 1, 3)
@@ -139,7 +142,7 @@ Partial Public Class frmSkładnikiKwartalne
             MsgBox("Wprowadź najpierw kwotę składnika kwartalnego do przeliczenia!")
             Exit Sub
         Else
-            Double.TryParse(txtZasiłekUzupełniane4.Text, dblSkładnikKwartalny)
+            If Not Double.TryParse(txtZasiłekUzupełniane4.Text, dblSkładnikKwartalny) Then MsgBox("Wprowadzona kwota składnika kwartalnego jest nieprawidłowa!") : Exit Sub
             Int32.TryParse(lblMiesięcy4.Text, intIlośćMiesięcyPrzepracowanych)
             strKwartałZnaki = lblKwartał4.Text
             strKwartałZnaki = Mid(strKwartałZnaki, 1, 3)
