@@ -14,14 +14,14 @@ Partial Public Class frmSkładnikiMiesięczne
         Else
             ' Empty text skips every check. Clearing the box on click therefore shows no message
             ' and leaves the text empty rather than "0".
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc8.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc8.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc8.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 ' Assigning Text raises TextChanged again whenever the new value differs. The
                 ' nested call checks "0", runs SumaStałe and sets the base label. This call then
                 ' carries on and does the same work a second time with the same text.
                 txtStałeWynagrodzenieMiesiąc8.Text = "0"
             Else
-                ' Only the upper bound is checked here. 99999.99 itself is accepted, while
+                ' The upper bound is checked here. 99999.99 itself is accepted, while
                 ' 99999.991 and 100000 are rejected. The comparison is made on the Double that
                 ' CDbl reads with the current culture.
                 If CDbl(txtStałeWynagrodzenieMiesiąc8.Text) > 99999.99 Then
@@ -49,7 +49,7 @@ Partial Public Class frmSkładnikiMiesięczne
             ' dblWynagrodzenieBrutto and dblProcent are not declared in this method, and every
             ' month's handler overwrites them. After any call they hold the values of whichever
             ' month ran last, so read them straight after they are set.
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc8.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc8.Text)
         End If
 
         ' NumericUpDown.Value is a Decimal. It is turned into a Double so the base can be worked
@@ -74,7 +74,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc8.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc8.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc8.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc8.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 ' Assigning Text raises the month 8 TextChanged handler, which runs the same
                 ' checks and totals before this function carries on.
@@ -102,7 +102,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc8.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc8.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc8.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc8.Value)
@@ -121,7 +121,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc9.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc9.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc9.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc9.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 txtStałeWynagrodzenieMiesiąc9.Text = "0"
             Else
@@ -145,7 +145,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc9.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc9.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc9.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc9.Value)
@@ -163,7 +163,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc9.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc9.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc9.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc9.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 txtStałeWynagrodzenieMiesiąc9.Text = "0"
             Else
@@ -187,7 +187,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc9.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc9.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc9.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc9.Value)
@@ -204,7 +204,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc10.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc10.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc10.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc10.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 txtStałeWynagrodzenieMiesiąc10.Text = "0"
             Else
@@ -228,7 +228,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc10.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc10.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc10.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc10.Value)
@@ -246,7 +246,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc10.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc10.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc10.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc10.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 txtStałeWynagrodzenieMiesiąc10.Text = "0"
             Else
@@ -270,7 +270,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc10.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc10.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc10.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc10.Value)
@@ -287,7 +287,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc11.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc11.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc11.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc11.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 txtStałeWynagrodzenieMiesiąc11.Text = "0"
             Else
@@ -311,7 +311,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc11.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc11.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc11.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc11.Value)
@@ -329,7 +329,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc11.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc11.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc11.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc11.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 txtStałeWynagrodzenieMiesiąc11.Text = "0"
             Else
@@ -353,7 +353,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc11.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc11.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc11.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc11.Value)
@@ -370,7 +370,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc12.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc12.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc12.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc12.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 txtStałeWynagrodzenieMiesiąc12.Text = "0"
             Else
@@ -394,7 +394,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc12.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc12.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc12.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc12.Value)
@@ -412,7 +412,7 @@ Partial Public Class frmSkładnikiMiesięczne
         '**************************************************************************************
         If txtStałeWynagrodzenieMiesiąc12.Text = "" Then
         Else
-            If IsNumeric(txtStałeWynagrodzenieMiesiąc12.Text) = False Then
+            If IsNumeric(txtStałeWynagrodzenieMiesiąc12.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc12.Text) < 0 Then
                 MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
                 txtStałeWynagrodzenieMiesiąc12.Text = "0"
             Else
@@ -436,7 +436,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc12.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc12.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc12.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc12.Value)

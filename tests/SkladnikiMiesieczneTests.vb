@@ -246,6 +246,17 @@ Public Class SkladnikiMiesieczneTests
             End Sub)
         Assert.Contains(ZaDuża, Assert.Single(miesiąc1))
         Assert.Equal(miesiąc1, miesiąc12)
+
+        ' A negative amount is refused like a non-number; a pasted "5000 zł" counts as 5000.
+        Dim ujemna = Ui.Wykonaj(Sub() Ui.Okna.frmSkładnikiMiesięczne.txtStałeWynagrodzenieMiesiąc12.Text = "-5000")
+        Assert.Contains("musi być liczbą wiekszą od 0,00 zł", Assert.Single(ujemna))
+        Ui.BezKomunikatów(
+            Sub()
+                Dim m = Ui.Okna.frmSkładnikiMiesięczne
+                Assert.Equal("0", m.txtStałeWynagrodzenieMiesiąc12.Text)
+                m.txtStałeZasiłekMiesiąc5.Text = "5000 zł"
+                Assert.Equal("4314,50", m.lblPodstawaStałeZasiłekMiesiąc5.Text)
+            End Sub)
     End Sub
 
     <Fact>
