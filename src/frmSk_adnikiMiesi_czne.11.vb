@@ -23,62 +23,62 @@ Partial Public Class frmSkładnikiMiesięczne
         Else
             ' Non-empty text is parsed with the current culture, so the decimal separator typed
             ' must match it.
-            dblStałeWynagrodzenieMiesiąc1 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc1.Text)
+            dblStałeWynagrodzenieMiesiąc1 = CDbl(txtStałeWynagrodzenieMiesiąc1.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc2.Text = "" Then
             dblStałeWynagrodzenieMiesiąc2 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc2 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc2.Text)
+            dblStałeWynagrodzenieMiesiąc2 = CDbl(txtStałeWynagrodzenieMiesiąc2.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc3.Text = "" Then
             dblStałeWynagrodzenieMiesiąc3 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc3 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc3.Text)
+            dblStałeWynagrodzenieMiesiąc3 = CDbl(txtStałeWynagrodzenieMiesiąc3.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc4.Text = "" Then
             dblStałeWynagrodzenieMiesiąc4 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc4 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc4.Text)
+            dblStałeWynagrodzenieMiesiąc4 = CDbl(txtStałeWynagrodzenieMiesiąc4.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc5.Text = "" Then
             dblStałeWynagrodzenieMiesiąc5 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc5 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc5.Text)
+            dblStałeWynagrodzenieMiesiąc5 = CDbl(txtStałeWynagrodzenieMiesiąc5.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc6.Text = "" Then
             dblStałeWynagrodzenieMiesiąc6 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc6 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc6.Text)
+            dblStałeWynagrodzenieMiesiąc6 = CDbl(txtStałeWynagrodzenieMiesiąc6.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc7.Text = "" Then
             dblStałeWynagrodzenieMiesiąc7 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc7 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc7.Text)
+            dblStałeWynagrodzenieMiesiąc7 = CDbl(txtStałeWynagrodzenieMiesiąc7.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc8.Text = "" Then
             dblStałeWynagrodzenieMiesiąc8 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc8 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc8.Text)
+            dblStałeWynagrodzenieMiesiąc8 = CDbl(txtStałeWynagrodzenieMiesiąc8.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc9.Text = "" Then
             dblStałeWynagrodzenieMiesiąc9 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc9 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc9.Text)
+            dblStałeWynagrodzenieMiesiąc9 = CDbl(txtStałeWynagrodzenieMiesiąc9.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc10.Text = "" Then
             dblStałeWynagrodzenieMiesiąc10 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc10 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc10.Text)
+            dblStałeWynagrodzenieMiesiąc10 = CDbl(txtStałeWynagrodzenieMiesiąc10.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc11.Text = "" Then
             dblStałeWynagrodzenieMiesiąc11 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc11 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc11.Text)
+            dblStałeWynagrodzenieMiesiąc11 = CDbl(txtStałeWynagrodzenieMiesiąc11.Text)
         End If
         If txtStałeWynagrodzenieMiesiąc12.Text = "" Then
             dblStałeWynagrodzenieMiesiąc12 = 0
         Else
-            dblStałeWynagrodzenieMiesiąc12 = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc12.Text)
+            dblStałeWynagrodzenieMiesiąc12 = CDbl(txtStałeWynagrodzenieMiesiąc12.Text)
         End If
         ' The total is shown with two decimals. For example, twelve months of 3000 show as
         ' 36000,00.
@@ -171,7 +171,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' An empty box is accepted without a message, so the user can clear it while typing. The
         ' base below is then computed from 0.
         If txtStałeZasiłekMiesiąc1.Text = "" Then
-        ElseIf IsNumeric(txtStałeZasiłekMiesiąc1.Text) = False Then
+        ElseIf IsNumeric(txtStałeZasiłekMiesiąc1.Text) = False OrElse CDbl(txtStałeZasiłekMiesiąc1.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Setting Text raises TextChanged again before this call continues. The nested run
             ' sees "0" and computes the base, and then this run finishes with the same text.
@@ -190,7 +190,7 @@ Partial Public Class frmSkładnikiMiesięczne
         SumaStałeZasiłek()
         ' dblWynagrodzenieBrutto and dblProcent are form-level fields shared by every month. After
         ' this call they hold month 1's values.
-        If txtStałeZasiłekMiesiąc1.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc1.Text)
+        If txtStałeZasiłekMiesiąc1.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc1.Text)
         ' The NumericUpDown value is a Decimal, so it is converted here to Double for the
         ' arithmetic.
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc1.Value)
@@ -204,11 +204,11 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Function ZasiłekMiesiąc1()
         If txtStałeZasiłekMiesiąc1.Text = "" Then
-        ElseIf IsNumeric(txtStałeZasiłekMiesiąc1.Text) = False Then
+        ElseIf IsNumeric(txtStałeZasiłekMiesiąc1.Text) = False OrElse CDbl(txtStałeZasiłekMiesiąc1.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc1.Text = "0"
         Else
-            ' As in the handler, only the upper limit is checked. The reset to "0,00" raises
+            ' As in the handler, this branch checks only the upper limit. The reset to "0,00" raises
             ' TextChanged on the box.
             If txtStałeZasiłekMiesiąc1.Text > 99999.99 Then
                 MsgBox("Wprowadzona wartość wynagrodzenia jest za duża. Maksymalne wynagrodzenie to 99.999,99 zł")
@@ -217,7 +217,7 @@ Partial Public Class frmSkładnikiMiesięczne
         End If
         If txtStałeWynagrodzenieMiesiąc1.Text = "" Then txtStałeWynagrodzenieMiesiąc1.Text = "0"
         SumaStałeZasiłek()
-        If txtStałeZasiłekMiesiąc1.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc1.Text)
+        If txtStałeZasiłekMiesiąc1.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc1.Text)
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc1.Value)
         lblPodstawaStałeZasiłekMiesiąc1.Text = Format(dblWynagrodzenieBrutto - (dblWynagrodzenieBrutto / 100) * dblProcent, "0.00")
     End Function
@@ -227,7 +227,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtStałeZasiłekMiesiąc2_TextChanged(sender As Object, e As EventArgs) Handles txtStałeZasiłekMiesiąc2.TextChanged
         If txtStałeZasiłekMiesiąc2.Text = "" Then
-        ElseIf IsNumeric(txtStałeZasiłekMiesiąc2.Text) = False Then
+        ElseIf IsNumeric(txtStałeZasiłekMiesiąc2.Text) = False OrElse CDbl(txtStałeZasiłekMiesiąc2.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc2.Text = "0"
         Else
@@ -240,7 +240,7 @@ Partial Public Class frmSkładnikiMiesięczne
         End If
         If txtStałeWynagrodzenieMiesiąc2.Text = "" Then txtStałeWynagrodzenieMiesiąc2.Text = "0"
         SumaStałeZasiłek()
-        If txtStałeZasiłekMiesiąc2.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc2.Text)
+        If txtStałeZasiłekMiesiąc2.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc2.Text)
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc2.Value)
         ' The shared fields now hold month 2's amount and percentage. For example, 2000 at 10
         ' gives 1800,00.
@@ -252,7 +252,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Function ZasiłekMiesiąc2()
         If txtStałeZasiłekMiesiąc2.Text = "" Then
-        ElseIf IsNumeric(txtStałeZasiłekMiesiąc2.Text) = False Then
+        ElseIf IsNumeric(txtStałeZasiłekMiesiąc2.Text) = False OrElse CDbl(txtStałeZasiłekMiesiąc2.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc2.Text = "0"
         Else
@@ -263,7 +263,7 @@ Partial Public Class frmSkładnikiMiesięczne
         End If
         If txtStałeWynagrodzenieMiesiąc2.Text = "" Then txtStałeWynagrodzenieMiesiąc2.Text = "0"
         SumaStałeZasiłek()
-        If txtStałeZasiłekMiesiąc2.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc2.Text)
+        If txtStałeZasiłekMiesiąc2.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc2.Text)
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc2.Value)
         lblPodstawaStałeZasiłekMiesiąc2.Text = Format(dblWynagrodzenieBrutto - (dblWynagrodzenieBrutto / 100) * dblProcent, "0.00")
     End Function
@@ -273,7 +273,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtStałeZasiłekMiesiąc3_TextChanged(sender As Object, e As EventArgs) Handles txtStałeZasiłekMiesiąc3.TextChanged
         If txtStałeZasiłekMiesiąc3.Text = "" Then
-        ElseIf IsNumeric(txtStałeZasiłekMiesiąc3.Text) = False Then
+        ElseIf IsNumeric(txtStałeZasiłekMiesiąc3.Text) = False OrElse CDbl(txtStałeZasiłekMiesiąc3.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc3.Text = "0"
         Else
@@ -286,7 +286,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' refreshed.
         If txtStałeWynagrodzenieMiesiąc3.Text = "" Then txtStałeWynagrodzenieMiesiąc3.Text = "0"
         SumaStałeZasiłek()
-        If txtStałeZasiłekMiesiąc3.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc3.Text)
+        If txtStałeZasiłekMiesiąc3.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc3.Text)
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc3.Value)
         lblPodstawaStałeZasiłekMiesiąc3.Text = Format(dblWynagrodzenieBrutto - (dblWynagrodzenieBrutto / 100) * dblProcent, "0.00")
     End Sub
@@ -296,7 +296,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Function ZasiłekMiesiąc3()
         If txtStałeZasiłekMiesiąc3.Text = "" Then
-        ElseIf IsNumeric(txtStałeZasiłekMiesiąc3.Text) = False Then
+        ElseIf IsNumeric(txtStałeZasiłekMiesiąc3.Text) = False OrElse CDbl(txtStałeZasiłekMiesiąc3.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc3.Text = "0"
         Else
@@ -307,7 +307,7 @@ Partial Public Class frmSkładnikiMiesięczne
         End If
         If txtStałeWynagrodzenieMiesiąc3.Text = "" Then txtStałeWynagrodzenieMiesiąc3.Text = "0"
         SumaStałeZasiłek()
-        If txtStałeZasiłekMiesiąc3.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc3.Text)
+        If txtStałeZasiłekMiesiąc3.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc3.Text)
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc3.Value)
         lblPodstawaStałeZasiłekMiesiąc3.Text = Format(dblWynagrodzenieBrutto - (dblWynagrodzenieBrutto / 100) * dblProcent, "0.00")
     End Function
@@ -317,7 +317,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtStałeZasiłekMiesiąc4_TextChanged(sender As Object, e As EventArgs) Handles txtStałeZasiłekMiesiąc4.TextChanged
         If txtStałeZasiłekMiesiąc4.Text = "" Then
-        ElseIf IsNumeric(txtStałeZasiłekMiesiąc4.Text) = False Then
+        ElseIf IsNumeric(txtStałeZasiłekMiesiąc4.Text) = False OrElse CDbl(txtStałeZasiłekMiesiąc4.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc4.Text = "0"
         Else
@@ -328,7 +328,7 @@ Partial Public Class frmSkładnikiMiesięczne
         End If
         If txtStałeWynagrodzenieMiesiąc4.Text = "" Then txtStałeWynagrodzenieMiesiąc4.Text = "0"
         SumaStałeZasiłek()
-        If txtStałeZasiłekMiesiąc4.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc4.Text)
+        If txtStałeZasiłekMiesiąc4.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc4.Text)
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc4.Value)
         ' The result is rounded for display only. The unrounded difference is not kept anywhere
         ' else.
@@ -340,7 +340,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Function ZasiłekMiesiąc4()
         If txtStałeZasiłekMiesiąc4.Text = "" Then
-        ElseIf IsNumeric(txtStałeZasiłekMiesiąc4.Text) = False Then
+        ElseIf IsNumeric(txtStałeZasiłekMiesiąc4.Text) = False OrElse CDbl(txtStałeZasiłekMiesiąc4.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc4.Text = "0"
         Else
@@ -351,7 +351,7 @@ Partial Public Class frmSkładnikiMiesięczne
         End If
         If txtStałeWynagrodzenieMiesiąc4.Text = "" Then txtStałeWynagrodzenieMiesiąc4.Text = "0"
         SumaStałeZasiłek()
-        If txtStałeZasiłekMiesiąc4.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc4.Text)
+        If txtStałeZasiłekMiesiąc4.Text = "" Then dblWynagrodzenieBrutto = 0 Else dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc4.Text)
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc4.Value)
         lblPodstawaStałeZasiłekMiesiąc4.Text = Format(dblWynagrodzenieBrutto - (dblWynagrodzenieBrutto / 100) * dblProcent, "0.00")
     End Function
