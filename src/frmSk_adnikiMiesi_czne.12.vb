@@ -14,7 +14,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc5.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc5.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc5.Text) OrElse CDbl(txtStałeZasiłekMiesiąc5.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Setting Text here raises TextChanged again. The handler re-enters with "0", passes
             ' the checks and computes a zero base, then the outer call carries on.
@@ -39,7 +39,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Else
             ' By now the text is either one that passed IsNumeric or the zero written by a reset,
             ' because the reset changes Text before this line runs.
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc5.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc5.Text)
         End If
 
         ' The percentage control gives a Decimal. It is turned into Double to match
@@ -63,7 +63,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc5.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc5.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc5.Text) OrElse CDbl(txtStałeZasiłekMiesiąc5.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' A reset here also raises the box's TextChanged, so the month 5 handler runs as well.
             txtStałeZasiłekMiesiąc5.Text = "0"
@@ -79,7 +79,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc5.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc5.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc5.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc5.Value)
@@ -99,7 +99,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc6.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc6.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc6.Text) OrElse CDbl(txtStałeZasiłekMiesiąc6.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc6.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc6.Text > 99999.99 Then
@@ -114,7 +114,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc6.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc6.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc6.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc6.Value)
@@ -131,7 +131,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc6.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc6.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc6.Text) OrElse CDbl(txtStałeZasiłekMiesiąc6.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc6.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc6.Text > 99999.99 Then
@@ -146,7 +146,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc6.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc6.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc6.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc6.Value)
@@ -166,7 +166,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc7.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc7.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc7.Text) OrElse CDbl(txtStałeZasiłekMiesiąc7.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc7.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc7.Text > 99999.99 Then
@@ -181,7 +181,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc7.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc7.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc7.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc7.Value)
@@ -198,7 +198,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc7.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc7.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc7.Text) OrElse CDbl(txtStałeZasiłekMiesiąc7.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc7.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc7.Text > 99999.99 Then
@@ -213,7 +213,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc7.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc7.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc7.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc7.Value)
@@ -233,7 +233,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc8.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc8.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc8.Text) OrElse CDbl(txtStałeZasiłekMiesiąc8.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc8.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc8.Text > 99999.99 Then
@@ -248,7 +248,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc8.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc8.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc8.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc8.Value)
@@ -265,7 +265,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc8.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc8.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc8.Text) OrElse CDbl(txtStałeZasiłekMiesiąc8.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc8.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc8.Text > 99999.99 Then
@@ -280,7 +280,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc8.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc8.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc8.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc8.Value)
@@ -300,7 +300,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc9.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc9.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc9.Text) OrElse CDbl(txtStałeZasiłekMiesiąc9.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc9.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc9.Text > 99999.99 Then
@@ -315,7 +315,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc9.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc9.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc9.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc9.Value)
@@ -332,7 +332,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc9.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc9.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc9.Text) OrElse CDbl(txtStałeZasiłekMiesiąc9.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc9.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc9.Text > 99999.99 Then
@@ -347,7 +347,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc9.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc9.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc9.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc9.Value)
@@ -367,7 +367,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc10.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc10.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc10.Text) OrElse CDbl(txtStałeZasiłekMiesiąc10.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc10.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc10.Text > 99999.99 Then
@@ -382,7 +382,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc10.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc10.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc10.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc10.Value)
@@ -400,7 +400,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc10.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc10.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc10.Text) OrElse CDbl(txtStałeZasiłekMiesiąc10.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc10.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc10.Text > 99999.99 Then
@@ -415,7 +415,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc10.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc10.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc10.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc10.Value)
@@ -435,7 +435,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc11.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc11.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc11.Text) OrElse CDbl(txtStałeZasiłekMiesiąc11.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc11.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc11.Text > 99999.99 Then
@@ -450,7 +450,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc11.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc11.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc11.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc11.Value)
@@ -468,7 +468,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' jeżeli jest to liczba od 99.999,99 zł to pojawi się komunikat
 
         If txtStałeZasiłekMiesiąc11.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc11.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc11.Text) OrElse CDbl(txtStałeZasiłekMiesiąc11.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc11.Text = "0"
         ElseIf txtStałeZasiłekMiesiąc11.Text > 99999.99 Then
@@ -483,7 +483,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc11.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc11.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc11.Text)
         End If
 
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc11.Value)

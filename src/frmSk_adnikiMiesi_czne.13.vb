@@ -5,7 +5,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' An empty box is accepted without a message. It is what a click leaves behind, and it is
         ' counted as 0 further down.
         If txtStałeZasiłekMiesiąc12.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc12.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc12.Text) OrElse CDbl(txtStałeZasiłekMiesiąc12.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Setting Text here raises TextChanged again while this handler is still running. The
             ' nested call sees "0", which is numeric, so it skips the message and recalculates
@@ -25,7 +25,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc12.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc12.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc12.Text)
         End If
         ' NumericUpDown.Value is a Decimal. It is converted so the percentage can be combined with
         ' the Double amount.
@@ -43,7 +43,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Function ZasiłekMiesiąc12()
         If txtStałeZasiłekMiesiąc12.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc12.Text) Then
+        ElseIf Not IsNumeric(txtStałeZasiłekMiesiąc12.Text) OrElse CDbl(txtStałeZasiłekMiesiąc12.Text) < 0 Then
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeZasiłekMiesiąc12.Text = 0
         ElseIf CDbl(txtStałeZasiłekMiesiąc12.Text) > 99999.99 Then
@@ -57,7 +57,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc12.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeZasiłekMiesiąc12.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeZasiłekMiesiąc12.Text)
         End If
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc12.Value)
 
@@ -228,75 +228,75 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeZasiłekMiesiąc1.Text = "" Then
             dblStałeZasiłekMiesiąc1 = 0
         Else
-            dblStałeZasiłekMiesiąc1 = Convert.ToDouble(txtStałeZasiłekMiesiąc1.Text)
+            dblStałeZasiłekMiesiąc1 = CDbl(txtStałeZasiłekMiesiąc1.Text)
         End If
 
         If txtStałeZasiłekMiesiąc2.Text = "" Then
             dblStałeZasiłekMiesiąc2 = 0
         Else
-            dblStałeZasiłekMiesiąc2 = Convert.ToDouble(txtStałeZasiłekMiesiąc2.Text)
+            dblStałeZasiłekMiesiąc2 = CDbl(txtStałeZasiłekMiesiąc2.Text)
         End If
 
         If txtStałeZasiłekMiesiąc3.Text = "" Then
             dblStałeZasiłekMiesiąc3 = 0
         Else
-            dblStałeZasiłekMiesiąc3 = Convert.ToDouble(txtStałeZasiłekMiesiąc3.Text)
+            dblStałeZasiłekMiesiąc3 = CDbl(txtStałeZasiłekMiesiąc3.Text)
         End If
 
         If txtStałeZasiłekMiesiąc4.Text = "" Then
             dblStałeZasiłekMiesiąc4 = 0
         Else
-            dblStałeZasiłekMiesiąc4 = Convert.ToDouble(txtStałeZasiłekMiesiąc4.Text)
+            dblStałeZasiłekMiesiąc4 = CDbl(txtStałeZasiłekMiesiąc4.Text)
         End If
 
         If txtStałeZasiłekMiesiąc5.Text = "" Then
             dblStałeZasiłekMiesiąc5 = 0
         Else
-            dblStałeZasiłekMiesiąc5 = Convert.ToDouble(txtStałeZasiłekMiesiąc5.Text)
+            dblStałeZasiłekMiesiąc5 = CDbl(txtStałeZasiłekMiesiąc5.Text)
         End If
 
 
         If txtStałeZasiłekMiesiąc6.Text = "" Then
             dblStałeZasiłekMiesiąc6 = 0
         Else
-            dblStałeZasiłekMiesiąc6 = Convert.ToDouble(txtStałeZasiłekMiesiąc6.Text)
+            dblStałeZasiłekMiesiąc6 = CDbl(txtStałeZasiłekMiesiąc6.Text)
         End If
 
         If txtStałeZasiłekMiesiąc7.Text = "" Then
             dblStałeZasiłekMiesiąc7 = 0
         Else
-            dblStałeZasiłekMiesiąc7 = Convert.ToDouble(txtStałeZasiłekMiesiąc7.Text)
+            dblStałeZasiłekMiesiąc7 = CDbl(txtStałeZasiłekMiesiąc7.Text)
         End If
 
         If txtStałeZasiłekMiesiąc8.Text = "" Then
             dblStałeZasiłekMiesiąc8 = 0
         Else
-            dblStałeZasiłekMiesiąc8 = Convert.ToDouble(txtStałeZasiłekMiesiąc8.Text)
+            dblStałeZasiłekMiesiąc8 = CDbl(txtStałeZasiłekMiesiąc8.Text)
         End If
 
 
         If txtStałeZasiłekMiesiąc9.Text = "" Then
             dblStałeZasiłekMiesiąc9 = 0
         Else
-            dblStałeZasiłekMiesiąc9 = Convert.ToDouble(txtStałeZasiłekMiesiąc9.Text)
+            dblStałeZasiłekMiesiąc9 = CDbl(txtStałeZasiłekMiesiąc9.Text)
         End If
 
         If txtStałeZasiłekMiesiąc10.Text = "" Then
             dblStałeZasiłekMiesiąc10 = 0
         Else
-            dblStałeZasiłekMiesiąc10 = Convert.ToDouble(txtStałeZasiłekMiesiąc10.Text)
+            dblStałeZasiłekMiesiąc10 = CDbl(txtStałeZasiłekMiesiąc10.Text)
         End If
 
         If txtStałeZasiłekMiesiąc11.Text = "" Then
             dblStałeZasiłekMiesiąc11 = 0
         Else
-            dblStałeZasiłekMiesiąc11 = Convert.ToDouble(txtStałeZasiłekMiesiąc11.Text)
+            dblStałeZasiłekMiesiąc11 = CDbl(txtStałeZasiłekMiesiąc11.Text)
         End If
 
         If txtStałeZasiłekMiesiąc12.Text = "" Then
             dblStałeZasiłekMiesiąc12 = 0
         Else
-            dblStałeZasiłekMiesiąc12 = Convert.ToDouble(txtStałeZasiłekMiesiąc12.Text)
+            dblStałeZasiłekMiesiąc12 = CDbl(txtStałeZasiłekMiesiąc12.Text)
         End If
 
         ' For example, months 1 to 3 at 3000,00 with the rest empty give 9000,00. The result is
