@@ -65,12 +65,12 @@ Partial Public Class frmSkładnikiKwartalne
         txtPrzepracował2.Text = ""
         txtPrzepracował3.Text = ""
         txtPrzepracował4.Text = ""
-        ' The string is converted to Decimal with the current culture, and the resulting value
-        ' must fall within the spinner's Minimum and Maximum.
-        nmrProcent1.Value = "13,71"
-        nmrProcent2.Value = "13,71"
-        nmrProcent3.Value = "13,71"
-        nmrProcent4.Value = "13,71"
+        ' Decimal literals read the same under any regional setting. The value must fall within
+        ' the spinner's Minimum and Maximum.
+        nmrProcent1.Value = 13.71D
+        nmrProcent2.Value = 13.71D
+        nmrProcent3.Value = 13.71D
+        nmrProcent4.Value = 13.71D
         'wywołanie funkcji decyzji
         UstalKwartal()
         Decyzja()

@@ -488,20 +488,19 @@ Partial Public Class frmSkładnikiMiesięczne
         Next
 
         'Ustawianie domyślnych NumericUpdown
-        nmrProcentMiesiąc1.Value = "13,71"
-        ' These strings are converted to Decimal with the current culture, so "13,71" reads as
-        ' 13.71 only where the comma is the decimal separator.
-        nmrProcentMiesiąc2.Value = "13,71"
-        nmrProcentMiesiąc3.Value = "13,71"
-        nmrProcentMiesiąc4.Value = "13,71"
-        nmrProcentMiesiąc5.Value = "13,71"
-        nmrProcentMiesiąc6.Value = "13,71"
-        nmrProcentMiesiąc7.Value = "13,71"
-        nmrProcentMiesiąc8.Value = "13,71"
-        nmrProcentMiesiąc9.Value = "13,71"
-        nmrProcentMiesiąc10.Value = "13,71"
-        nmrProcentMiesiąc11.Value = "13,71"
-        nmrProcentMiesiąc12.Value = "13,71"
+        nmrProcentMiesiąc1.Value = 13.71D
+        ' These are Decimal literals, so 13.71 is read the same under any regional setting.
+        nmrProcentMiesiąc2.Value = 13.71D
+        nmrProcentMiesiąc3.Value = 13.71D
+        nmrProcentMiesiąc4.Value = 13.71D
+        nmrProcentMiesiąc5.Value = 13.71D
+        nmrProcentMiesiąc6.Value = 13.71D
+        nmrProcentMiesiąc7.Value = 13.71D
+        nmrProcentMiesiąc8.Value = 13.71D
+        nmrProcentMiesiąc9.Value = 13.71D
+        nmrProcentMiesiąc10.Value = 13.71D
+        nmrProcentMiesiąc11.Value = 13.71D
+        nmrProcentMiesiąc12.Value = 13.71D
 
         'Zerowanie sumy wynagrodzenia/zasiłku w obu kalkulatorach
         lblSumaStałeWynagrodzenia.Text = "0,00"

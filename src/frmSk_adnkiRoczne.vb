@@ -564,9 +564,9 @@ Public Class frmSkładnkiRoczne
         txtWynagrodzeniePrzyjmowane1.Text = "0,00"
         txtZasiłekUzupełniane1.Text = "0,00"
         txtZasiłekPrzyjmowane1.Text = "0,00"
-        ' The string is converted to Decimal under the current culture. 13.71 is also the designer
+        ' A Decimal literal reads the same under any regional setting. 13.71 is also the designer
         ' default and the Maximum, so the spinner can only lower the percentage.
-        nmrProcent1.Value = "13,71"
+        nmrProcent1.Value = 13.71D
         txtPrzepracował.Text = ""
         ' Resetting also zeroes the month counts on the main form at once, without Zapisz i
         ' zamknij.
