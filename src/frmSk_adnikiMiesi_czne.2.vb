@@ -16,15 +16,14 @@ Partial Public Class frmSkładnikiMiesięczne
         ' Empty text is accepted silently so the box can be cleared while typing. The Leave
         ' handler later writes "0" into it.
         If txtPrzepracowałMiesiąc1.Text = "" Then
-        ElseIf Not (IsNumeric(txtPrzepracowałMiesiąc1.Text)) Then
+        ElseIf Not (IsNumeric(txtPrzepracowałMiesiąc1.Text)) OrElse Not Integer.TryParse(txtPrzepracowałMiesiąc1.Text, PrzepracowałDni) OrElse PrzepracowałDni < 0 Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
             ' Clearing the text inside its own TextChanged handler runs this handler again with
             ' empty text. That nested run takes the empty branch. When control returns here, the
             ' rest of this method also sees the empty text.
             txtPrzepracowałMiesiąc1.Text = ""
         Else
-            ' IsNumeric has already passed, but Integer.TryParse can still fail on text such as a
-            ' fraction. In that case the worked count is read as 0 from here on.
+            ' The check above has already accepted the text only as a whole number of 0 or more.
             Integer.TryParse(txtPrzepracowałMiesiąc1.Text, PrzepracowałDni)
             Integer.TryParse(txtMiałPrzepracowaćMiesiąc1.Text, ZobowiązanyDni)
             If PrzepracowałDni < ZobowiązanyDni Then
@@ -80,15 +79,15 @@ Partial Public Class frmSkładnikiMiesięczne
         ' Balance rule: worked plus all five absence kinds must equal the required days exactly.
         ' For example, 21 required, 15 worked and 6 sick balances and turns the row black. 15
         ' worked and 5 sick does not.
-        If PrzepracowałDni + ChorobaDni + MacierzyńskiDni + OpiekaDni + BezpłatnyDni + NieusprawiedliwionaDni = ZobowiązanyDni Then
+        If PrzepracowałDni + ChorobaDni + MacierzyńskiDni + OpiekaDni + BezpłatnyDni + NieusprawiedliwionaDni = ZobowiązanyDni OrElse chbMiesiąc1.Checked = False Then
             txtPrzepracowałMiesiąc1.ForeColor = Color.Black
             txtMacierzyński1.ForeColor = Color.Black
             txtChoroba1.ForeColor = Color.Black
             txtOpieka1.ForeColor = Color.Black
             txtBezpłatny1.ForeColor = Color.Black
             txtNieusprawiedliwiona1.ForeColor = Color.Black
-            ' lblKomunikatIlośćDni is shared by both months. A balanced month 1 therefore also
-            ' clears a message raised for month 2, and the reverse.
+            ' lblKomunikatIlośćDni is shared by all months. Its TextChanged handler puts the
+            ' message back while another month is still red.
             lblKomunikatIlośćDni.Text = ""
         ElseIf chbMiesiąc1.Checked Then
             txtPrzepracowałMiesiąc1.ForeColor = Color.Red
@@ -127,9 +126,10 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtChoroba1_TextChanged(sender As Object, e As EventArgs) Handles txtChoroba1.TextChanged
         Dim PrzepracowałDni As Integer, ZobowiązanyDni As Integer, ChorobaDni As Integer, MacierzyńskiDni As Integer, OpiekaDni As Integer, BezpłatnyDni As Integer, NieusprawiedliwionaDni As Integer
         Dim Kolor As Color
-        ' Empty and valid text need no action here; only non-numeric text is rejected and cleared.
+        ' Empty and valid text need no action here; only text that is not a whole number of 0 or
+        ' more is rejected and cleared.
         If txtChoroba1.Text = "" Then
-        ElseIf Not (IsNumeric(txtChoroba1.Text)) Then
+        ElseIf Not JestLiczbąDni(txtChoroba1.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
             txtChoroba1.Text = ""
         Else
@@ -187,7 +187,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim PrzepracowałDni As Integer, ZobowiązanyDni As Integer, ChorobaDni As Integer, MacierzyńskiDni As Integer, OpiekaDni As Integer, BezpłatnyDni As Integer, NieusprawiedliwionaDni As Integer
         Dim Kolor As Color
         If txtNieusprawiedliwiona1.Text = "" Then
-        ElseIf Not (IsNumeric(txtNieusprawiedliwiona1.Text)) Then
+        ElseIf Not JestLiczbąDni(txtNieusprawiedliwiona1.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
             txtNieusprawiedliwiona1.Text = ""
         End If
@@ -249,7 +249,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim PrzepracowałDni As Integer, ZobowiązanyDni As Integer, ChorobaDni As Integer, MacierzyńskiDni As Integer, OpiekaDni As Integer, BezpłatnyDni As Integer, NieusprawiedliwionaDni As Integer
         Dim Kolor As Color
         If txtMacierzyński1.Text = "" Then
-        ElseIf Not (IsNumeric(txtMacierzyński1.Text)) Then
+        ElseIf Not JestLiczbąDni(txtMacierzyński1.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
             txtMacierzyński1.Text = ""
         End If
@@ -293,7 +293,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim PrzepracowałDni As Integer, ZobowiązanyDni As Integer, ChorobaDni As Integer, MacierzyńskiDni As Integer, OpiekaDni As Integer, BezpłatnyDni As Integer, NieusprawiedliwionaDni As Integer
         Dim Kolor As Color
         If txtOpieka1.Text = "" Then
-        ElseIf Not (IsNumeric(txtOpieka1.Text)) Then
+        ElseIf Not JestLiczbąDni(txtOpieka1.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
             txtOpieka1.Text = ""
         End If
@@ -337,7 +337,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim PrzepracowałDni As Integer, ZobowiązanyDni As Integer, ChorobaDni As Integer, MacierzyńskiDni As Integer, OpiekaDni As Integer, BezpłatnyDni As Integer, NieusprawiedliwionaDni As Integer
         Dim Kolor As Color
         If txtBezpłatny1.Text = "" Then
-        ElseIf Not (IsNumeric(txtBezpłatny1.Text)) Then
+        ElseIf Not JestLiczbąDni(txtBezpłatny1.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
             txtBezpłatny1.Text = ""
         End If
@@ -443,7 +443,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim PrzepracowałDni As Integer, ZobowiązanyDni As Integer, ChorobaDni As Integer, MacierzyńskiDni As Integer, OpiekaDni As Integer, BezpłatnyDni As Integer, NieusprawiedliwionaDni As Integer
         Dim Kolor As Color
         If txtPrzepracowałMiesiąc2.Text = "" Then
-        ElseIf Not (IsNumeric(txtPrzepracowałMiesiąc2.Text)) Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc2.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
             txtPrzepracowałMiesiąc2.Text = ""
         Else
@@ -490,7 +490,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Integer.TryParse(txtBezpłatny2.Text, BezpłatnyDni)
         Integer.TryParse(txtNieusprawiedliwiona2.Text, NieusprawiedliwionaDni)
         Integer.TryParse(txtMiałPrzepracowaćMiesiąc2.Text, ZobowiązanyDni)
-        If PrzepracowałDni + ChorobaDni + MacierzyńskiDni + OpiekaDni + BezpłatnyDni + NieusprawiedliwionaDni = ZobowiązanyDni Then
+        If PrzepracowałDni + ChorobaDni + MacierzyńskiDni + OpiekaDni + BezpłatnyDni + NieusprawiedliwionaDni = ZobowiązanyDni OrElse chbMiesiąc2.Checked = False Then
             txtPrzepracowałMiesiąc2.ForeColor = Color.Black
             txtMacierzyński2.ForeColor = Color.Black
             txtChoroba2.ForeColor = Color.Black
