@@ -17,9 +17,9 @@ Partial Public Class frmSkładnikiMiesięczne
         ' again, which raises TextChanged once more with empty text. So the checks run in that
         ' nested call and then again in this one.
         If txtNieusprawiedliwiona3.Text = "" Then
-        ElseIf Not IsNumeric(txtNieusprawiedliwiona3.Text) Then
-            ' IsNumeric accepts some text that Integer.TryParse rejects, such as a fractional
-            ' number. Such an entry stays in the box but counts as 0 in every sum.
+        ElseIf Not JestLiczbąDni(txtNieusprawiedliwiona3.Text) Then
+            ' Only whole numbers of 0 or more are accepted, because every sum below parses the box
+            ' with Integer.TryParse.
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtNieusprawiedliwiona3.Text = ""
         End If
@@ -109,7 +109,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtMacierzyński3_TextChanged(sender As Object, e As EventArgs) Handles txtMacierzyński3.TextChanged
         Dim kolor As Drawing.Color
         If txtMacierzyński3.Text = "" Then
-        ElseIf Not IsNumeric(txtMacierzyński3.Text) Then
+        ElseIf Not JestLiczbąDni(txtMacierzyński3.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMacierzyński3.Text = ""
         Else
@@ -160,7 +160,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtOpieka3_TextChanged(sender As Object, e As EventArgs) Handles txtOpieka3.TextChanged
         Dim kolor As Drawing.Color
         If txtOpieka3.Text = "" Then
-        ElseIf Not IsNumeric(txtOpieka3.Text) Then
+        ElseIf Not JestLiczbąDni(txtOpieka3.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtOpieka3.Text = ""
         Else
@@ -207,7 +207,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtBezpłatny3_TextChanged(sender As Object, e As EventArgs) Handles txtBezpłatny3.TextChanged
         Dim kolor As Drawing.Color
         If txtBezpłatny3.Text = "" Then
-        ElseIf Not IsNumeric(txtBezpłatny3.Text) Then
+        ElseIf Not JestLiczbąDni(txtBezpłatny3.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtBezpłatny3.Text = ""
         Else
@@ -345,7 +345,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim dniSumaBezOpieki As Integer
         Dim istotnyDzień As Integer
         If txtPrzepracowałMiesiąc4.Text = "" Then
-        ElseIf Not IsNumeric(txtPrzepracowałMiesiąc4.Text) Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc4.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtPrzepracowałMiesiąc4.Text = ""
         Else
@@ -405,7 +405,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         Integer.TryParse(txtMiałPrzepracowaćMiesiąc4.Text, maxMożliwieOpłacany)
         ' Same sum rule as month III. For example, with 20 required, 18 worked + 2 sick matches.
-        If (istotnyDzień + choroba + macierzyński + opieka + bezpłatny + nieusprawiedliwiona) = maxMożliwieOpłacany Then
+        If (istotnyDzień + choroba + macierzyński + opieka + bezpłatny + nieusprawiedliwiona) = maxMożliwieOpłacany OrElse chbMiesiąc4.Checked = False Then
             txtPrzepracowałMiesiąc4.ForeColor = Drawing.Color.Black
             txtMacierzyński4.ForeColor = Drawing.Color.Black
             txtChoroba4.ForeColor = Drawing.Color.Black
@@ -440,7 +440,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtChoroba4_TextChanged(sender As Object, e As EventArgs) Handles txtChoroba4.TextChanged
         Dim kolor As Drawing.Color
         If txtChoroba4.Text = "" Then
-        ElseIf Not IsNumeric(txtChoroba4.Text) Then
+        ElseIf Not JestLiczbąDni(txtChoroba4.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtChoroba4.Text = ""
         Else
@@ -494,7 +494,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim dniSumaBezOpieki As Integer
         Dim istotnyDzień As Integer
         If txtNieusprawiedliwiona4.Text = "" Then
-        ElseIf Not IsNumeric(txtNieusprawiedliwiona4.Text) Then
+        ElseIf Not JestLiczbąDni(txtNieusprawiedliwiona4.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtNieusprawiedliwiona4.Text = ""
         End If
@@ -566,7 +566,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtMacierzyński4_TextChanged(sender As Object, e As EventArgs) Handles txtMacierzyński4.TextChanged
         Dim kolor As Drawing.Color
         If txtMacierzyński4.Text = "" Then
-        ElseIf Not IsNumeric(txtMacierzyński4.Text) Then
+        ElseIf Not JestLiczbąDni(txtMacierzyński4.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMacierzyński4.Text = ""
         Else
@@ -616,7 +616,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtOpieka4_TextChanged(sender As Object, e As EventArgs) Handles txtOpieka4.TextChanged
         Dim kolor As Drawing.Color
         If txtOpieka4.Text = "" Then
-        ElseIf Not IsNumeric(txtOpieka4.Text) Then
+        ElseIf Not JestLiczbąDni(txtOpieka4.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtOpieka4.Text = ""
         Else
