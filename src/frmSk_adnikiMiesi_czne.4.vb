@@ -23,17 +23,16 @@ Partial Public Class frmSkładnikiMiesięczne
 
         Dim czerwony As Color
 
-        ' Empty text is allowed while typing and counts as 0 below. Non-numeric text is reported
-        ' and cleared. Clearing raises TextChanged again, and the empty branch skips the message.
+        ' Empty text is allowed while typing and counts as 0 below. Text that is not a whole number
+        ' of 0 or more is reported and cleared. Clearing raises TextChanged again, and the empty
+        ' branch skips the message.
         If txtBezpłatny8.Text = "" Then
-        ElseIf Not IsNumeric(txtBezpłatny8.Text) Then
+        ElseIf Not JestLiczbąDni(txtBezpłatny8.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtBezpłatny8.Text = ""
         End If
 
-        ' Int32.TryParse leaves 0 when parsing fails, so empty, fractional or out-of-range text
-        ' adds nothing to the sum. IsNumeric above accepts forms such as "2.5", which still end up
-        ' as 0 here.
+        ' Int32.TryParse leaves 0 when parsing fails, so empty text adds nothing to the sum.
         Int32.TryParse(txtPrzepracowałMiesiąc8.Text, przepracowane)
         Int32.TryParse(txtChoroba8.Text, owolnienie)
         Int32.TryParse(txtMacierzyński8.Text, macierzyński)
@@ -191,7 +190,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim czerwony As Color
 
         If txtPrzepracowałMiesiąc9.Text = "" Then
-        ElseIf Not IsNumeric(txtPrzepracowałMiesiąc9.Text) Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc9.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtPrzepracowałMiesiąc9.Text = ""
         Else
@@ -258,7 +257,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Int32.TryParse(txtNieusprawiedliwiona9.Text, nieusprawiedliwione)
         Int32.TryParse(txtMiałPrzepracowaćMiesiąc9.Text, przepracowaćmiesiąc)
 
-        If przepracowane + owolnienie + macierzyński + opiekalekarska + bezpłatny + nieusprawiedliwione = przepracowaćmiesiąc Then
+        If przepracowane + owolnienie + macierzyński + opiekalekarska + bezpłatny + nieusprawiedliwione = przepracowaćmiesiąc OrElse chbMiesiąc9.Checked = False Then
             txtPrzepracowałMiesiąc9.ForeColor = Color.Black
             txtMacierzyński9.ForeColor = Color.Black
             txtChoroba9.ForeColor = Color.Black
@@ -305,7 +304,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         ' The Else branch is empty, so a valid number goes straight to the sum check.
         If txtChoroba9.Text = "" Then
-        ElseIf Not IsNumeric(txtChoroba9.Text) Then
+        ElseIf Not JestLiczbąDni(txtChoroba9.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtChoroba9.Text = ""
 
@@ -368,7 +367,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim czerwony As Color
 
         If txtNieusprawiedliwiona9.Text = "" Then
-        ElseIf Not IsNumeric(txtNieusprawiedliwiona9.Text) Then
+        ElseIf Not JestLiczbąDni(txtNieusprawiedliwiona9.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtNieusprawiedliwiona9.Text = ""
         End If
@@ -457,7 +456,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim czerwony As Color
 
         If txtMacierzyński9.Text = "" Then
-        ElseIf Not IsNumeric(txtMacierzyński9.Text) Then
+        ElseIf Not JestLiczbąDni(txtMacierzyński9.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMacierzyński9.Text = ""
         End If
@@ -515,7 +514,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim czerwony As Color
 
         If txtOpieka9.Text = "" Then
-        ElseIf Not IsNumeric(txtOpieka9.Text) Then
+        ElseIf Not JestLiczbąDni(txtOpieka9.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtOpieka9.Text = ""
         End If
@@ -574,7 +573,7 @@ Partial Public Class frmSkładnikiMiesięczne
         Dim czerwony As Color
 
         If txtBezpłatny9.Text = "" Then
-        ElseIf Not IsNumeric(txtBezpłatny9.Text) Then
+        ElseIf Not JestLiczbąDni(txtBezpłatny9.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtBezpłatny9.Text = ""
         End If
