@@ -8,7 +8,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtPrzepracowałMiesiąc10_TextChanged(sender As Object, e As EventArgs) Handles txtPrzepracowałMiesiąc10.TextChanged
         If txtPrzepracowałMiesiąc10.Text = "" Then
             'Ok
-        ElseIf IsNumeric(txtPrzepracowałMiesiąc10.Text) = False Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc10.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             ' Clearing the box raises TextChanged again. That nested run takes the empty branch,
             ' so the message appears once, and the rest of this handler then counts the field as
@@ -81,9 +81,9 @@ Partial Public Class frmSkładnikiMiesięczne
 
         Dim ColorRed As System.Drawing.Color = Color.Red, ColorBlack As System.Drawing.Color = Color.Black
 
-        ' The label is shared by every month, so whichever handler runs last sets or clears the
-        ' message, whatever state the other months are in.
-        If AktualnaSuma10 = Grafik Then
+        ' The label is shared by every month. Its TextChanged handler puts a cleared message back
+        ' while another month is still red.
+        If AktualnaSuma10 = Grafik OrElse chbMiesiąc10.Checked = False Then
             txtPrzepracowałMiesiąc10.ForeColor = ColorBlack
             txtMacierzyński10.ForeColor = ColorBlack
             txtChoroba10.ForeColor = ColorBlack
@@ -92,8 +92,8 @@ Partial Public Class frmSkładnikiMiesięczne
             txtNieusprawiedliwiona10.ForeColor = ColorBlack
             lblKomunikatIlośćDni.Text = ""
         Else
-            ' A mismatch is marked only for a month that counts. An unchecked month keeps whatever
-            ' colors it had before.
+            ' A mismatch is marked only for a month that counts. An unchecked month is shown in
+            ' black by the branch above.
             If chbMiesiąc10.Checked = True Then
                 txtPrzepracowałMiesiąc10.ForeColor = ColorRed
                 txtMacierzyński10.ForeColor = ColorRed
@@ -124,7 +124,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtChoroba10_TextChanged(sender As Object, e As EventArgs) Handles txtChoroba10.TextChanged
         If txtChoroba10.Text = "" Then
             'Ok
-        ElseIf IsNumeric(txtChoroba10.Text) = False Then
+        ElseIf Not JestLiczbąDni(txtChoroba10.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtChoroba10.Text = ""
         Else
@@ -177,7 +177,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtNieusprawiedliwiona10_TextChanged(sender As Object, e As EventArgs) Handles txtNieusprawiedliwiona10.TextChanged
         If txtNieusprawiedliwiona10.Text = "" Then
             'Ok
-        ElseIf IsNumeric(txtNieusprawiedliwiona10.Text) = False Then
+        ElseIf Not JestLiczbąDni(txtNieusprawiedliwiona10.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtNieusprawiedliwiona10.Text = ""
         Else
@@ -252,7 +252,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtMacierzyński10_TextChanged(sender As Object, e As EventArgs) Handles txtMacierzyński10.TextChanged
         If txtMacierzyński10.Text = "" Then
             'Ok
-        ElseIf IsNumeric(txtMacierzyński10.Text) = False Then
+        ElseIf Not JestLiczbąDni(txtMacierzyński10.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMacierzyński10.Text = ""
         Else
@@ -304,7 +304,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtOpieka10_TextChanged(sender As Object, e As EventArgs) Handles txtOpieka10.TextChanged
         If txtOpieka10.Text = "" Then
             'Ok
-        ElseIf IsNumeric(txtOpieka10.Text) = False Then
+        ElseIf Not JestLiczbąDni(txtOpieka10.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtOpieka10.Text = ""
         Else
@@ -357,7 +357,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtBezpłatny10_TextChanged(sender As Object, e As EventArgs) Handles txtBezpłatny10.TextChanged
         If txtBezpłatny10.Text = "" Then
             'Ok
-        ElseIf IsNumeric(txtBezpłatny10.Text) = False Then
+        ElseIf Not JestLiczbąDni(txtBezpłatny10.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtBezpłatny10.Text = ""
         Else
@@ -483,7 +483,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtPrzepracowałMiesiąc11_TextChanged(sender As Object, e As EventArgs) Handles txtPrzepracowałMiesiąc11.TextChanged
         If txtPrzepracowałMiesiąc11.Text = "" Then
             'Ok
-        ElseIf IsNumeric(txtPrzepracowałMiesiąc11.Text) = False Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc11.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtPrzepracowałMiesiąc11.Text = ""
         Else
@@ -536,7 +536,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
         Dim ColorRed As System.Drawing.Color = Color.Red, ColorBlack As System.Drawing.Color = Color.Black
 
-        If AktualnaSuma11 = Grafik Then
+        If AktualnaSuma11 = Grafik OrElse chbMiesiąc11.Checked = False Then
             txtPrzepracowałMiesiąc11.ForeColor = ColorBlack
             txtMacierzyński11.ForeColor = ColorBlack
             txtChoroba11.ForeColor = ColorBlack
@@ -571,7 +571,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtChoroba11_TextChanged(sender As Object, e As EventArgs) Handles txtChoroba11.TextChanged
         If txtChoroba11.Text = "" Then
             'Ok
-        ElseIf IsNumeric(txtChoroba11.Text) = False Then
+        ElseIf Not JestLiczbąDni(txtChoroba11.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtChoroba11.Text = ""
         Else
