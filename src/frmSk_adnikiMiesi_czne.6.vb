@@ -7,7 +7,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtNieusprawiedliwiona11_TextChanged(sender As Object, e As EventArgs) Handles txtNieusprawiedliwiona11.TextChanged
         If txtNieusprawiedliwiona11.Text = "" Then
-        ElseIf Not IsNumeric(txtNieusprawiedliwiona11.Text) Then
+        ElseIf Not JestLiczbąDni(txtNieusprawiedliwiona11.Text) Then
             ' Clearing the text below raises this handler again with empty text, and that nested
             ' run finishes before this one resumes. Both runs then read the field as 0.
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
@@ -88,7 +88,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtMacierzyński11_TextChanged(sender As Object, e As EventArgs) Handles txtMacierzyński11.TextChanged
         If txtMacierzyński11.Text = "" Then
-        ElseIf Not IsNumeric(txtMacierzyński11.Text) Then
+        ElseIf Not JestLiczbąDni(txtMacierzyński11.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMacierzyński11.Text = ""
 
@@ -137,7 +137,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtOpieka11_TextChanged(sender As Object, e As EventArgs) Handles txtOpieka11.TextChanged
         If txtOpieka11.Text = "" Then
-        ElseIf Not IsNumeric(txtOpieka11.Text) Then
+        ElseIf Not JestLiczbąDni(txtOpieka11.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtOpieka11.Text = ""
 
@@ -184,7 +184,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtBezpłatny11_TextChanged(sender As Object, e As EventArgs) Handles txtBezpłatny11.TextChanged
         If txtBezpłatny11.Text = "" Then
-        ElseIf Not IsNumeric(txtBezpłatny11.Text) Then
+        ElseIf Not JestLiczbąDni(txtBezpłatny11.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtBezpłatny11.Text = ""
 
@@ -305,15 +305,16 @@ Partial Public Class frmSkładnikiMiesięczne
     End Sub
 
     ''' <summary>
-    ''' Worked days for month 12. A non-numeric entry is cleared after the message. An accepted
-    ''' entry resets every absence field before the half-month and sum checks run.
+    ''' Worked days for month 12. An entry that is not a whole number of 0 or more is cleared after
+    ''' the message. An accepted entry resets every absence field before the half-month and sum
+    ''' checks run.
     ''' </summary>
     Private Sub txtPrzepracowałMiesiąc12_TextChanged(sender As Object, e As EventArgs) Handles txtPrzepracowałMiesiąc12.TextChanged
         Dim IlośćDniPrzepracowanych, IlośćDniMiałWMiesiącu, LiczbaDniChorobowych, LiczbaDniMacierzyński, LiczbaDniOpieka, LiczbaDniBezpłatny, LiczbaDniNieusprawiedliwiona As Integer
         Dim Czerwony As Color
 
         If txtPrzepracowałMiesiąc12.Text = "" Then
-        ElseIf Not IsNumeric(txtPrzepracowałMiesiąc12.Text) Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc12.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtPrzepracowałMiesiąc12.Text = ""
         Else
@@ -385,16 +386,16 @@ Partial Public Class frmSkładnikiMiesięczne
 
         ' The sum must equal the days due exactly; with every field empty or zero and no days due,
         ' 0 = 0 passes. On a mismatch the fields turn red only while the month is checked. An
-        ' unchecked month keeps whatever colours and message it had before.
-        If (IlośćDniPrzepracowanych + LiczbaDniChorobowych + LiczbaDniMacierzyński + LiczbaDniOpieka + LiczbaDniBezpłatny + LiczbaDniNieusprawiedliwiona) = IlośćDniMiałWMiesiącu Then
+        ' unchecked month is shown in black.
+        If (IlośćDniPrzepracowanych + LiczbaDniChorobowych + LiczbaDniMacierzyński + LiczbaDniOpieka + LiczbaDniBezpłatny + LiczbaDniNieusprawiedliwiona) = IlośćDniMiałWMiesiącu OrElse chbMiesiąc12.Checked = False Then
             txtPrzepracowałMiesiąc12.ForeColor = Color.Black
             txtMacierzyński12.ForeColor = Color.Black
             txtChoroba12.ForeColor = Color.Black
             txtOpieka12.ForeColor = Color.Black
             txtBezpłatny12.ForeColor = Color.Black
             txtNieusprawiedliwiona12.ForeColor = Color.Black
-            ' The message label is shared by both months, so a matching sum in month 12 also
-            ' clears a message raised for month 11, and the reverse.
+            ' The message label is shared by all months. Its TextChanged handler puts the message
+            ' back while another month is still red.
             lblKomunikatIlośćDni.Text = ""
         ElseIf chbMiesiąc12.Checked Then
             txtPrzepracowałMiesiąc12.ForeColor = Color.Red
@@ -419,7 +420,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtChoroba12_TextChanged(sender As Object, e As EventArgs) Handles txtChoroba12.TextChanged
         If txtChoroba12.Text = "" Then
-        ElseIf Not IsNumeric(txtChoroba12.Text) Then
+        ElseIf Not JestLiczbąDni(txtChoroba12.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtChoroba12.Text = ""
 
@@ -470,7 +471,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtNieusprawiedliwiona12_TextChanged(sender As Object, e As EventArgs) Handles txtNieusprawiedliwiona12.TextChanged
         If txtNieusprawiedliwiona12.Text = "" Then
 
-        ElseIf Not IsNumeric(txtNieusprawiedliwiona12.Text) Then
+        ElseIf Not JestLiczbąDni(txtNieusprawiedliwiona12.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtNieusprawiedliwiona12.Text = ""
         End If
@@ -542,7 +543,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtMacierzyński12_TextChanged(sender As Object, e As EventArgs) Handles txtMacierzyński12.TextChanged
         If txtMacierzyński12.Text = "" Then
-        ElseIf Not IsNumeric(txtMacierzyński12.Text) Then
+        ElseIf Not JestLiczbąDni(txtMacierzyński12.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMacierzyński12.Text = ""
 
@@ -590,7 +591,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtOpieka12_TextChanged(sender As Object, e As EventArgs) Handles txtOpieka12.TextChanged
         If txtOpieka12.Text = "" Then
-        ElseIf Not IsNumeric(txtOpieka12.Text) Then
+        ElseIf Not JestLiczbąDni(txtOpieka12.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtOpieka12.Text = ""
 
