@@ -274,7 +274,7 @@ Partial Public Class frmSkładnikiMiesięczne
     ''' </summary>
     Private Sub txtStałeWynagrodzenieMiesiąc1_TextChanged(sender As Object, e As EventArgs) Handles txtStałeWynagrodzenieMiesiąc1.TextChanged
         If txtStałeWynagrodzenieMiesiąc1.Text = "" Then
-        ElseIf IsNumeric(txtStałeWynagrodzenieMiesiąc1.Text) = False Then
+        ElseIf IsNumeric(txtStałeWynagrodzenieMiesiąc1.Text) = False OrElse CDbl(txtStałeWynagrodzenieMiesiąc1.Text) < 0 Then
             ' Setting Text inside TextChanged raises this handler again, and the nested call runs
             ' SumaStałe and the label update with "0". This call then carries on and runs them a
             ' second time.
@@ -295,7 +295,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc1.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc1.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc1.Text)
         End If
         ' NumericUpDown.Value is a Decimal and is converted to Double to match
         ' dblWynagrodzenieBrutto.
