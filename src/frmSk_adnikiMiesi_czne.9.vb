@@ -11,7 +11,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Public Function WynagrodzenieMiesiąc1()
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc1.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc1.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc1.Text) OrElse txtStałeWynagrodzenieMiesiąc1.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' A non-numeric entry is replaced by zero after the message, so the conversion further
@@ -37,7 +37,7 @@ Partial Public Class frmSkładnikiMiesięczne
             ' 0.00 while the box stays empty.
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc1.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc1.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc1.Value)
@@ -54,7 +54,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtStałeWynagrodzenieMiesiąc2_TextChanged(sender As Object, e As EventArgs) Handles txtStałeWynagrodzenieMiesiąc2.TextChanged
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc2.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc2.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc2.Text) OrElse txtStałeWynagrodzenieMiesiąc2.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Setting Text here raises TextChanged again. The routine runs in full on the reset
@@ -74,7 +74,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc2.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc2.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc2.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc2.Value)
@@ -89,7 +89,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Public Function WynagrodzenieMiesiąc2()
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc2.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc2.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc2.Text) OrElse txtStałeWynagrodzenieMiesiąc2.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeWynagrodzenieMiesiąc2.Text = "0"
@@ -105,7 +105,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc2.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc2.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc2.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc2.Value)
@@ -119,7 +119,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtStałeWynagrodzenieMiesiąc3_TextChanged(sender As Object, e As EventArgs) Handles txtStałeWynagrodzenieMiesiąc3.TextChanged
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc3.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc3.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc3.Text) OrElse txtStałeWynagrodzenieMiesiąc3.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Raises TextChanged again, so the routine runs once more on "0" before continuing.
@@ -136,7 +136,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc3.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc3.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc3.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc3.Value)
@@ -149,7 +149,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Public Function WynagrodzenieMiesiąc3()
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc3.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc3.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc3.Text) OrElse txtStałeWynagrodzenieMiesiąc3.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeWynagrodzenieMiesiąc3.Text = "0"
@@ -165,7 +165,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc3.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc3.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc3.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc3.Value)
@@ -179,7 +179,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtStałeWynagrodzenieMiesiąc4_TextChanged(sender As Object, e As EventArgs) Handles txtStałeWynagrodzenieMiesiąc4.TextChanged
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc4.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc4.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc4.Text) OrElse txtStałeWynagrodzenieMiesiąc4.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Raises TextChanged again, so the routine runs once more on "0" before continuing.
@@ -196,7 +196,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc4.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc4.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc4.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc4.Value)
@@ -209,7 +209,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Public Function WynagrodzenieMiesiąc4()
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc4.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc4.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc4.Text) OrElse txtStałeWynagrodzenieMiesiąc4.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeWynagrodzenieMiesiąc4.Text = "0"
@@ -225,7 +225,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc4.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc4.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc4.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc4.Value)
@@ -239,7 +239,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtStałeWynagrodzenieMiesiąc5_TextChanged(sender As Object, e As EventArgs) Handles txtStałeWynagrodzenieMiesiąc5.TextChanged
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc5.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc5.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc5.Text) OrElse txtStałeWynagrodzenieMiesiąc5.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Raises TextChanged again, so the routine runs once more on "0" before continuing.
@@ -256,7 +256,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc5.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc5.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc5.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc5.Value)
@@ -269,7 +269,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Public Function WynagrodzenieMiesiąc5()
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc5.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc5.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc5.Text) OrElse txtStałeWynagrodzenieMiesiąc5.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeWynagrodzenieMiesiąc5.Text = "0"
@@ -285,7 +285,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc5.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc5.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc5.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc5.Value)
@@ -299,7 +299,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtStałeWynagrodzenieMiesiąc6_TextChanged(sender As Object, e As EventArgs) Handles txtStałeWynagrodzenieMiesiąc6.TextChanged
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc6.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc6.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc6.Text) OrElse txtStałeWynagrodzenieMiesiąc6.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Raises TextChanged again, so the routine runs once more on "0" before continuing.
@@ -316,7 +316,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc6.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc6.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc6.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc6.Value)
@@ -329,7 +329,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Public Function WynagrodzenieMiesiąc6()
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc6.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc6.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc6.Text) OrElse txtStałeWynagrodzenieMiesiąc6.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeWynagrodzenieMiesiąc6.Text = "0"
@@ -345,7 +345,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc6.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc6.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc6.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc6.Value)
@@ -359,7 +359,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Private Sub txtStałeWynagrodzenieMiesiąc7_TextChanged(sender As Object, e As EventArgs) Handles txtStałeWynagrodzenieMiesiąc7.TextChanged
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc7.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc7.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc7.Text) OrElse txtStałeWynagrodzenieMiesiąc7.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             ' Raises TextChanged again, so the routine runs once more on "0" before continuing.
@@ -378,7 +378,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc7.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc7.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc7.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc7.Value)
@@ -393,7 +393,7 @@ Partial Public Class frmSkładnikiMiesięczne
     Public Function WynagrodzenieMiesiąc7()
         'jeżeli nic nie wpisano to sprawdzenie nie będzie prowadzone
         If txtStałeWynagrodzenieMiesiąc7.Text = "" Then
-        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc7.Text) Then
+        ElseIf Not IsNumeric(txtStałeWynagrodzenieMiesiąc7.Text) OrElse txtStałeWynagrodzenieMiesiąc7.Text < 0 Then
             'zabezpieczenie przed wprowadzeniem innych wartości niż liczby
             MsgBox("Wynagrodzenie musi być liczbą wiekszą od 0,00 zł a mniejszą od 99.999,99 zł")
             txtStałeWynagrodzenieMiesiąc7.Text = "0"
@@ -409,7 +409,7 @@ Partial Public Class frmSkładnikiMiesięczne
         If txtStałeWynagrodzenieMiesiąc7.Text = "" Then
             dblWynagrodzenieBrutto = 0
         Else
-            dblWynagrodzenieBrutto = Convert.ToDouble(txtStałeWynagrodzenieMiesiąc7.Text)
+            dblWynagrodzenieBrutto = CDbl(txtStałeWynagrodzenieMiesiąc7.Text)
         End If
         'Dopisanie odpowiednika liczbowego dla numeric updown
         dblProcent = Convert.ToDouble(nmrProcentMiesiąc7.Value)
