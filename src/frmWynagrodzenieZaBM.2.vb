@@ -191,9 +191,9 @@ Partial Public Class frmWynagrodzenieZaBM
 
             WyliczenieWynagrodzeń()
 
-            ' Only a positive amount triggers the one-day calculation; zero just recalculates the
-            ' totals.
-            If dblWynagrodzeniePotrącane > 0 Then
+            ' A positive amount, or any amount the user enters on the shown window, also refreshes
+            ' the one-day calculation.
+            If dblWynagrodzeniePotrącane > 0 Or Visible Then
                 frmJedenDzieńPracy.Wyliczenie()
             End If
 

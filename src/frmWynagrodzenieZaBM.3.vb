@@ -32,10 +32,10 @@ Partial Public Class frmWynagrodzenieZaBM
                 MsgBox("Nieprawidłowy zakres! Wartość musi być liczbą większą od 0 a mniejszą od 150.000 zł")
                 txtPremiePotrącane.Text = ""
             Else
-                ' The pay recalculation runs first. The one-day calculation is triggered only for
-                ' a positive amount, so entering 0 does not refresh it.
+                ' The pay recalculation runs first. The one-day calculation is triggered for a
+                ' positive amount, and for any amount the user enters on the shown window.
                 WyliczenieWynagrodzeń()
-                If dblPremiePotrącane > 0 Then
+                If dblPremiePotrącane > 0 Or Visible Then
                     frmJedenDzieńPracy.Wyliczenie()
                 End If
             End If
