@@ -4,6 +4,7 @@
 ''' these by the same number 1 to 12.
 ''' </summary>
 Public Class frmZmianaDniPracy
+    Private intDni As Integer
 
     Private Sub btnZapiszZamknij_Click(sender As Object, e As EventArgs) Handles btnZapiszZamknij.Click
 
@@ -13,7 +14,7 @@ Public Class frmZmianaDniPracy
         If Ans <> MsgBoxResult.No Then
 
             ' Empty boxes become "0" so frmSkładnikiMiesięczne never gets empty text. "0" passes
-            ' IsNumeric, so the TextChanged raised here shows no message.
+            ' the check, so the TextChanged raised here shows no message.
             If txtMiałPrzepracowaćMiesiąc1.Text = "" Then
                 txtMiałPrzepracowaćMiesiąc1.Text = "0"
             End If
@@ -197,8 +198,8 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc1.Text = "" Then
             Exit Sub
         End If
-        ' When the text fails IsNumeric, the box is emptied, and a later save turns it into "0".
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc1.Text) Then
+        ' When the text is not a whole number or is below 0, the box is emptied, and a later save turns it into "0".
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc1.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc1.Text = ""
         End If
@@ -210,7 +211,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc2.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc2.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc2.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc2.Text = ""
         End If
@@ -222,7 +223,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc3.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc3.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc3.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc3.Text = ""
         End If
@@ -234,7 +235,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc4.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc4.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc4.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc4.Text = ""
         End If
@@ -246,7 +247,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc5.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc5.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc5.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc5.Text = ""
         End If
@@ -258,7 +259,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc6.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc6.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc6.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc6.Text = ""
         End If
@@ -270,7 +271,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc7.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc7.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc7.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc7.Text = ""
         End If
@@ -282,7 +283,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc8.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc8.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc8.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc8.Text = ""
         End If
@@ -294,7 +295,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc9.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc9.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc9.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc9.Text = ""
         End If
@@ -306,7 +307,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc10.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc10.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc10.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc10.Text = ""
         End If
@@ -318,7 +319,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc11.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc11.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc11.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc11.Text = ""
         End If
@@ -330,7 +331,7 @@ Public Class frmZmianaDniPracy
         If txtMiałPrzepracowaćMiesiąc12.Text = "" Then
             Exit Sub
         End If
-        If Not IsNumeric(txtMiałPrzepracowaćMiesiąc12.Text) Then
+        If Not Integer.TryParse(txtMiałPrzepracowaćMiesiąc12.Text, intDni) OrElse intDni < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc12.Text = ""
         End If
