@@ -84,9 +84,9 @@ Public Class frmZmianaDniPracyKwartału
         ' Empty text is skipped, so clearing a box raises no message. This includes the clear
         ' below, which raises TextChanged again.
         If txtMiałPrzepracowaćMiesiąc1.Text = "" Then Exit Sub
-        ' Only the numeric form is checked, not the range; MaxLength limits typed input to two
-        ' characters.
-        If Not (IsNumeric(txtMiałPrzepracowaćMiesiąc1.Text)) Then
+        ' Only the numeric form and a lower bound of 0 are checked; MaxLength limits typed input
+        ' to two characters.
+        If Not (IsNumeric(txtMiałPrzepracowaćMiesiąc1.Text)) OrElse CDbl(txtMiałPrzepracowaćMiesiąc1.Text) < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc1.Text = ""
             Exit Sub
@@ -97,7 +97,7 @@ Public Class frmZmianaDniPracyKwartału
 
     Private Sub txtPrzepracowałMiesiąc2_TextChanged(sender As Object, e As EventArgs) Handles txtMiałPrzepracowaćMiesiąc2.TextChanged
         If txtMiałPrzepracowaćMiesiąc2.Text = "" Then Exit Sub
-        If Not (IsNumeric(txtMiałPrzepracowaćMiesiąc2.Text)) Then
+        If Not (IsNumeric(txtMiałPrzepracowaćMiesiąc2.Text)) OrElse CDbl(txtMiałPrzepracowaćMiesiąc2.Text) < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc2.Text = ""
             Exit Sub
@@ -108,7 +108,7 @@ Public Class frmZmianaDniPracyKwartału
 
     Private Sub txtPrzepracowałMiesiąc3_TextChanged(sender As Object, e As EventArgs) Handles txtMiałPrzepracowaćMiesiąc3.TextChanged
         If txtMiałPrzepracowaćMiesiąc3.Text = "" Then Exit Sub
-        If Not (IsNumeric(txtMiałPrzepracowaćMiesiąc3.Text)) Then
+        If Not (IsNumeric(txtMiałPrzepracowaćMiesiąc3.Text)) OrElse CDbl(txtMiałPrzepracowaćMiesiąc3.Text) < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc3.Text = ""
             Exit Sub
@@ -119,7 +119,7 @@ Public Class frmZmianaDniPracyKwartału
 
     Private Sub txtPrzepracowałMiesiąc4_TextChanged(sender As Object, e As EventArgs) Handles txtMiałPrzepracowaćMiesiąc4.TextChanged
         If txtMiałPrzepracowaćMiesiąc4.Text = "" Then Exit Sub
-        If Not (IsNumeric(txtMiałPrzepracowaćMiesiąc4.Text)) Then
+        If Not (IsNumeric(txtMiałPrzepracowaćMiesiąc4.Text)) OrElse CDbl(txtMiałPrzepracowaćMiesiąc4.Text) < 0 Then
             MsgBox("Wprowadzona ilość dni jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtMiałPrzepracowaćMiesiąc4.Text = ""
             Exit Sub
