@@ -12,7 +12,9 @@ Partial Public Class frmZobaczWyliczenieWynagrodzeniaZaBM
         lblIlośćDniChoroby.Text = frmKalkulatorWynagrodzeń.lblIlośćDniChoroby.Text.ToString
 
         'Załadowanie godzin nieobecności
-        lblIlośćGodzinNieobecności.Text = Format((Convert.ToDouble(frmWynagrodzenieZaBM.txtLiczbaGodzNieobecności.Text.ToString)), "0.00")
+        Dim dblGodzNieobecności As Double = 0
+        Double.TryParse(frmWynagrodzenieZaBM.txtLiczbaGodzNieobecności.Text.ToString, dblGodzNieobecności)
+        lblIlośćGodzinNieobecności.Text = Format(dblGodzNieobecności, "0.00")
 
     End Sub
 
