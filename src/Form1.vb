@@ -110,8 +110,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
             lblPrzekroczenieRóżnica.Text = Format$(SumaMzBSMsb, "0.00")
 
             'Limit
-            'Jeżeli był przekroczony wcześniej  limit:
-            If SumaRoku > OgraniczenieRok Then
+            'Jeżeli był osiągnięty wcześniej limit:
+            If SumaRoku >= OgraniczenieRok Then
                 Limit = -1
                 lblOgraniczenieMiesięczneTekst.Text = "Przekroczenie limitu rocznego nastąpiło już w poprzednich miesiącach!"
                 lblLimit.Text = ""

@@ -677,10 +677,10 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             lblPrzekroczenieRóżnica.Text = CStr(Format(CDbl(Roznica), "0.00"))
 
-            ' Limit = -1 marks a cap already passed before this month. Otherwise Limit is the room
+            ' Limit = -1 marks a cap already reached before this month. Otherwise Limit is the room
             ' left, 2950 in the example. It is kept only when Brutto exceeds it and set to 0,
             ' meaning no cap, when Brutto does not.
-            If SumaRoku > OgraniczenieRok Then
+            If SumaRoku >= OgraniczenieRok Then
                 Limit = -1
                 lblOgraniczenieMiesięczneTekst.Text = "Przekroczenie limitu rocznego nastąpiło już w poprzednich miesiącach!"
                 lblLimit.Text = ""

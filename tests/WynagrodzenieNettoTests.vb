@@ -275,6 +275,10 @@ Public Class WynagrodzenieNettoTests
                 g.txtLuty.Text = "80000"
                 Assert.Contains("poprzednich miesiącach", g.lblOgraniczenieMiesięczneTekst.Text)
                 Assert.Equal({"0,00", "0,00", "0,00", "77,00"}, {g.lblPodstawaEmerytalnoRentowa.Text, g.lblEmerytalne.Text, g.lblRentowe.Text, g.lblSumaSpolecznego.Text})
+                ' limit osiągnięty równo: 70000 + 72950 = 142950, podstawa też 0
+                g.txtLuty.Text = "72950"
+                Assert.Contains("poprzednich miesiącach", g.lblOgraniczenieMiesięczneTekst.Text)
+                Assert.Equal({"0,00", "77,00"}, {g.lblPodstawaEmerytalnoRentowa.Text, g.lblSumaSpolecznego.Text})
                 ' odznaczenie: pełna podstawa
                 Ui.Podnieś("OnClick", g.chbOgraniczenie)
                 Assert.False(g.tabTab.TabPages.Contains(g.tabOgraniczenie))
