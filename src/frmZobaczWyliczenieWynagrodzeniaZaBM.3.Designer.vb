@@ -1,4 +1,0 @@
-Partial Class frmZobaczWyliczenieWynagrodzeniaZaBM
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmZwolnienia
-    Inherits System.Windows.Forms.Form
-
-End Class
