@@ -47,10 +47,9 @@ Public Class frmJedenDzieńPracy
         ' The required hours are copied from the main form on every recalculation, so a change
         ' there is picked up here.
         txtIlośćGodzinDoPrzepracowania.Text = frmWynagrodzenieZaBM.txtLiczbaGodzinDoPrzepracowania.Text
-        Dim dblIlośćGodzPrzepracowanychLokalna As Double
-        ' This local holds the month's required hours, not the hours worked. If the text is empty
-        ' or does not parse, it stays 0.
-        Double.TryParse(txtIlośćGodzinDoPrzepracowania.Text, dblIlośćGodzPrzepracowanychLokalna)
+        Dim dblIlośćGodzDoPrzepracowania As Double
+        ' If the text is empty or does not parse, it stays 0.
+        Double.TryParse(txtIlośćGodzinDoPrzepracowania.Text, dblIlośćGodzDoPrzepracowania)
 
         'Zgłaszanie błędów:
         If txtIlośćGodzinPrzepracowanych.Text = "" Then Exit Function
@@ -96,14 +95,14 @@ Public Class frmJedenDzieńPracy
         End If
 
         'Wyliczenie wynagrodzienia za jeden dzień pracy:
-        If dblIlośćGodzPrzepracowanychLokalna = 0 Then
+        If dblIlośćGodzDoPrzepracowania = 0 Then
             ' Zero required hours gives a result of 0 instead of a division by zero.
             dblWynagrodzenieZa31Dzień = 0
         Else
             ' The hourly rate is rounded to 2 decimals before it is multiplied, so the result can
             ' differ from rounding only once. Example: 4000 / 160 = 25.00 per hour, × 8 hours =
             ' 200.00.
-            dblWynagrodzenieZa31Dzień = dblWynagrodzenieZa31Dzień / dblIlośćGodzPrzepracowanychLokalna
+            dblWynagrodzenieZa31Dzień = dblWynagrodzenieZa31Dzień / dblIlośćGodzDoPrzepracowania
             dblWynagrodzenieZa31Dzień = Math.Round(dblWynagrodzenieZa31Dzień, 2)
             dblWynagrodzenieZa31Dzień = dblWynagrodzenieZa31Dzień * dblIlośćGodzPrzepracowanych
             dblWynagrodzenieZa31Dzień = Math.Round(dblWynagrodzenieZa31Dzień, 2)

@@ -106,7 +106,7 @@ Partial Public Class frmKalkulatorWynagrodzeń : Inherits System.Windows.Forms.F
         WyliczOpiekuńczy()
     End Sub
 
-    Private Sub dtpDzieńZatrudnienia_TextChanged(sender As Object, e As EventArgs)
+    Private Sub dtpDzieńZatrudnienia_ValueChanged(sender As Object, e As EventArgs)
         Dim data1 As Date = My.Forms.frmZwolnienia.dtpOd1.Value
         Dim dataA As Date = dtpDzieńZatrudnienia.Value
         ' A hiring date after the start of the first sick leave is rejected and reset to the same

@@ -852,7 +852,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         Integer.TryParse(Me.cmbEtatPierwsze.Text, intEtatUp)
         Integer.TryParse(Me.cmbEtatDrugie.Text, intEtatDown)
         ' The hire date is followed from here on, not while InitializeComponent sets it.
-        AddHandler dtpDzieńZatrudnienia.ValueChanged, AddressOf dtpDzieńZatrudnienia_TextChanged
+        AddHandler dtpDzieńZatrudnienia.ValueChanged, AddressOf dtpDzieńZatrudnienia_ValueChanged
 
     End Sub
 
