@@ -27,7 +27,7 @@ Public Class frmJedenDzieńPracy
         If txtIlośćGodzinPrzepracowanych.Text = "" Then
             txtIlośćGodzinPrzepracowanych.Text = "0,00"
         Else
-            txtIlośćGodzinPrzepracowanych.Text = CStr(Format(Convert.ToDouble(txtIlośćGodzinPrzepracowanych.Text), "0.00"))
+            txtIlośćGodzinPrzepracowanych.Text = Format(Convert.ToDouble(txtIlośćGodzinPrzepracowanych.Text), "0.00")
         End If
         'Sprawdzono i załączono 19.12.2020.
     End Sub

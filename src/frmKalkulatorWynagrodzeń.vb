@@ -224,8 +224,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 Emerytalne = CDbl(Format(CDbl(OgraniczenieRok * 0.0976), "0.00"))
             End If
 
-            lblEmerytalne.Text = CStr(Format(CDbl(Emerytalne), "0.00"))
-            lblEmerytalnePracod.Text = CStr(Format(CDbl(Emerytalne), "0.00"))
+            lblEmerytalne.Text = Format(CDbl(Emerytalne), "0.00")
+            lblEmerytalnePracod.Text = Format(CDbl(Emerytalne), "0.00")
 
             Emerytalne = CDbl(lblEmerytalne.Text)
             EmerytalnePracodawcy = CDbl(lblEmerytalnePracod.Text)
@@ -240,8 +240,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 RentowePracodawcy = CDbl(Format(CDbl(OgraniczenieRok * 0.065), "0.00"))
             End If
 
-            lblRentowe.Text = CStr(Format(CDbl(Rentowe), "0.00"))
-            lblRentowePracod.Text = CStr(Format(CDbl(RentowePracodawcy), "0.00"))
+            lblRentowe.Text = Format(CDbl(Rentowe), "0.00")
+            lblRentowePracod.Text = Format(CDbl(RentowePracodawcy), "0.00")
 
             Rentowe = CDbl(lblRentowe.Text)
             RentowePracodawcy = CDbl(lblRentowePracod.Text)
@@ -255,21 +255,21 @@ Partial Public Class frmKalkulatorWynagrodzeń
             Rentowe = 0
             EmerytalnePracodawcy = 0
             RentowePracodawcy = 0
-            lblEmerytalne.Text = CStr(Format(CDbl(Emerytalne), "0.00"))
-            lblRentowe.Text = CStr(Format(CDbl(Rentowe), "0.00"))
-            lblRentowePracod.Text = CStr(Format(CDbl(RentowePracodawcy), "0.00"))
-            lblEmerytalnePracod.Text = CStr(Format(CDbl(EmerytalnePracodawcy), "0.00"))
+            lblEmerytalne.Text = Format(CDbl(Emerytalne), "0.00")
+            lblRentowe.Text = Format(CDbl(Rentowe), "0.00")
+            lblRentowePracod.Text = Format(CDbl(RentowePracodawcy), "0.00")
+            lblEmerytalnePracod.Text = Format(CDbl(EmerytalnePracodawcy), "0.00")
         End If
 
         ' Sickness insurance at 2.45% is employee-only and has no annual cap.
         Dim Chorobowe As Double = CDbl(Format(CDbl(Brutto * 0.0245), "0.00"))
 
-        lblChorobowe.Text = CStr(Format(CDbl(Chorobowe), "0.00"))
+        lblChorobowe.Text = Format(CDbl(Chorobowe), "0.00")
 
         Chorobowe = CDbl(lblChorobowe.Text)
 
         SumaSpolecznego = CDbl(Emerytalne + Rentowe + Chorobowe)
-        lblSumaSpolecznego.Text = CStr(Format(CDbl(SumaSpolecznego), "0.00"))
+        lblSumaSpolecznego.Text = Format(CDbl(SumaSpolecznego), "0.00")
         SumaSpolecznego = CDbl(lblSumaSpolecznego.Text)
 
         Procent = 0
@@ -284,47 +284,47 @@ Partial Public Class frmKalkulatorWynagrodzeń
         ' Stopa is a percentage, e.g. 1.67 on 4000 gives 66.80. This accident insurance goes into
         ' the employer's social total only.
         Wypadkowe = CDbl(Format(CDbl(Brutto * Convert.ToDouble(Stopa) / 100), "0.00"))
-        lblWypadkowe.Text = CStr(Format(CDbl(Wypadkowe), "0.00"))
+        lblWypadkowe.Text = Format(CDbl(Wypadkowe), "0.00")
         Wypadkowe = CDbl(lblWypadkowe.Text)
 
         SumaSpołecznegoPracod = EmerytalnePracodawcy + RentowePracodawcy + Wypadkowe
-        lblSumaSpołecznychPracod.Text = CStr(Format(CDbl(SumaSpołecznegoPracod), "0.00"))
+        lblSumaSpołecznychPracod.Text = Format(CDbl(SumaSpołecznegoPracod), "0.00")
         SumaSpołecznegoPracod = CDbl(lblSumaSpołecznychPracod.Text)
 
         ' The labour fund at 2.45% and FGŚP at 0.1% are employer-only, and each can be switched
         ' off.
         If chbFunduszPracy.Checked = True Then
             FunduszPracy = CDbl(Format(CDbl(Brutto * 0.0245), "0.00"))
-            lblFunduszPracy.Text = CStr(Format(CDbl(FunduszPracy), "0.00"))
+            lblFunduszPracy.Text = Format(CDbl(FunduszPracy), "0.00")
             FunduszPracy = CDbl(lblFunduszPracy.Text)
 
         Else
             FunduszPracy = 0
-            lblFunduszPracy.Text = CStr(Format(CDbl(FunduszPracy), "0.00"))
+            lblFunduszPracy.Text = Format(CDbl(FunduszPracy), "0.00")
             FunduszPracy = CDbl(lblFunduszPracy.Text)
         End If
 
         If chbFundGwarŚwiadPrac.Checked = True Then
             FunduszGwŚwPrac = CDbl(Format(CDbl(Brutto * 0.001), "0.00"))
-            lblFGŚP.Text = CStr(Format(CDbl(FunduszGwŚwPrac), "0.00"))
+            lblFGŚP.Text = Format(CDbl(FunduszGwŚwPrac), "0.00")
             FunduszGwŚwPrac = CDbl(lblFGŚP.Text)
         Else
             FunduszGwŚwPrac = 0
-            lblFGŚP.Text = CStr(Format(CDbl(FunduszGwŚwPrac), "0.00"))
+            lblFGŚP.Text = Format(CDbl(FunduszGwŚwPrac), "0.00")
             FunduszGwŚwPrac = CDbl(lblFGŚP.Text)
         End If
 
         SumaFunduszy = FunduszGwŚwPrac + FunduszPracy
-        lblSumaFunduszy.Text = CStr(Format(CDbl(SumaFunduszy), "0.00"))
+        lblSumaFunduszy.Text = Format(CDbl(SumaFunduszy), "0.00")
         SumaFunduszy = CDbl(lblSumaFunduszy.Text)
 
         ' The health base is gross pay minus the employee's social contributions.
         Dim postawa As Double = CDbl(Brutto - SumaSpolecznego)
-        lblPodstawaZdrowotnego.Text = CStr(Format(CDbl(postawa), "0.00"))
+        lblPodstawaZdrowotnego.Text = Format(CDbl(postawa), "0.00")
         postawa = CDbl(lblPodstawaZdrowotnego.Text)
 
         Dim Zdrowotne As Double = CDbl(Format(CDbl(postawa * 0.09), "0.00"))
-        lblZdrowotne.Text = CStr(Format(CDbl(Zdrowotne), "0.00"))
+        lblZdrowotne.Text = Format(CDbl(Zdrowotne), "0.00")
         Zdrowotne = CDbl(lblZdrowotne.Text)
 
         If rdbMiejscowy.Checked Then
@@ -341,7 +341,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
             Dochód = 0
         Else
         End If
-        lblDochód.Text = CStr(Format(CDbl(Dochód), "0"))
+        lblDochód.Text = Format(CDbl(Dochód), "0")
         Dochód = CDbl(lblDochód.Text)
 
         If chbKwotaZmniejszająca.Checked = True Then
@@ -365,7 +365,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         Else
         End If
 
-        lblPodatekDochodowy.Text = CStr(Format(CDbl(PodatekDochodowy), "0.00"))
+        lblPodatekDochodowy.Text = Format(CDbl(PodatekDochodowy), "0.00")
         PodatekDochodowy = CDbl(lblPodatekDochodowy.Text)
 
         ' 7.75% of the health base is the part deducted from tax, while 9% is the amount actually
@@ -373,7 +373,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         ' PodatekDochodowy.
         Dim ZdrowotneOdliczane As Double = CDbl(Format(CDbl(postawa * 0.0775), "0.00"))
 
-        lblZdrowotneOdliczane.Text = CStr(Format(CDbl(ZdrowotneOdliczane), "0.00"))
+        lblZdrowotneOdliczane.Text = Format(CDbl(ZdrowotneOdliczane), "0.00")
 
         ZdrowotneOdliczane = CDbl(lblZdrowotneOdliczane.Text)
 
@@ -381,20 +381,20 @@ Partial Public Class frmKalkulatorWynagrodzeń
         ' below zero.
         If Zdrowotne > PodatekDochodowy Then
             Zdrowotne = PodatekDochodowy
-            lblZdrowotne.Text = CStr(Format(CDbl(Zdrowotne), "0.00"))
+            lblZdrowotne.Text = Format(CDbl(Zdrowotne), "0.00")
         Else
         End If
 
         If ZdrowotneOdliczane > PodatekDochodowy Then
             ZdrowotneOdliczane = PodatekDochodowy
-            lblZdrowotneOdliczane.Text = CStr(Format(CDbl(ZdrowotneOdliczane), "0.00"))
+            lblZdrowotneOdliczane.Text = Format(CDbl(ZdrowotneOdliczane), "0.00")
         Else
         End If
 
         ' The tax advance is rounded to whole złoty, e.g. 554.87 − 267.50 = 287.37 gives 287.
         Dim Zaliczka As Double = CDbl(Format(CDbl(PodatekDochodowy - ZdrowotneOdliczane), "0"))
 
-        lblZaliczka.Text = CStr(Format(CDbl(Zaliczka), "0"))
+        lblZaliczka.Text = Format(CDbl(Zaliczka), "0")
 
         Zaliczka = CDbl(lblZaliczka.Text)
 
@@ -402,29 +402,29 @@ Partial Public Class frmKalkulatorWynagrodzeń
         ' Net pay is gross minus employee social contributions, the charged health contribution
         ' and the advance. Employer-only charges do not reduce it.
         KwotaDoWypłaty = CDbl(Brutto - SumaSpolecznego - Zdrowotne - Zaliczka)
-        txtKwotaDoWypłaty.Text = CStr(Format(CDbl(KwotaDoWypłaty), "0.00"))
+        txtKwotaDoWypłaty.Text = Format(CDbl(KwotaDoWypłaty), "0.00")
 
         Dim ZUSRazem As Double = CDbl(SumaSpolecznego + SumaSpołecznegoPracod)
-        lblSpoleczneRazem.Text = CStr(Format(CDbl(ZUSRazem), "0.00"))
+        lblSpoleczneRazem.Text = Format(CDbl(ZUSRazem), "0.00")
 
 
-        lblZdrowotneRazem.Text = CStr(Format(CDbl(Zdrowotne), "0.00"))
-        lblFunduszeRazem.Text = CStr(Format(CDbl(SumaFunduszy), "0.00"))
+        lblZdrowotneRazem.Text = Format(CDbl(Zdrowotne), "0.00")
+        lblFunduszeRazem.Text = Format(CDbl(SumaFunduszy), "0.00")
 
         ' ZUSRazem2 is everything payable to ZUS from both sides: social contributions of both,
         ' health, and the funds.
         Dim ZUSRazem2 As Double = CDbl(ZUSRazem + Zdrowotne + SumaFunduszy)
 
-        lblZUSRazem.Text = CStr(Format(CDbl(ZUSRazem2), "0.00"))
-        lblBruttoKoszty.Text = CStr(Format(CDbl(Brutto), "0.00"))
+        lblZUSRazem.Text = Format(CDbl(ZUSRazem2), "0.00")
+        lblBruttoKoszty.Text = Format(CDbl(Brutto), "0.00")
         Dim NarzutRazem As Double = CDbl(SumaFunduszy + SumaSpołecznegoPracod)
-        lblNarzutRazem.Text = CStr(Format(CDbl(NarzutRazem), "0.00"))
+        lblNarzutRazem.Text = Format(CDbl(NarzutRazem), "0.00")
 
         ' Total employer cost is gross pay plus the employer's own charges, meaning social
         ' contributions and funds. Health is not part of it because it comes out of the employee's
         ' gross.
         Dim KosztyRazem As Double = CDbl(Brutto + NarzutRazem)
-        lblKosztyRazem.Text = CStr(Format(CDbl(KosztyRazem), "0.00"))
+        lblKosztyRazem.Text = Format(CDbl(KosztyRazem), "0.00")
     End Function
 
     ''' <summary>
@@ -633,7 +633,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
         End Select
 
-        lblLimitRoczny.Text = CStr(Format(CDbl(OgraniczenieRok), "0.00"))
+        lblLimitRoczny.Text = Format(CDbl(OgraniczenieRok), "0.00")
 
         If rdbPracaJedna.Checked Then
             grpMiesiące.Visible = True
@@ -657,7 +657,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             SumaRoku = styczen + luty + marzec + kwiecien + maj + czerwiec + lipiec + sierpien + wrzesien + pazdziernik + listopad
 
-            lblSumaRoku.Text = CStr(Format(CDbl(SumaRoku), "0.00"))
+            lblSumaRoku.Text = Format(CDbl(SumaRoku), "0.00")
 
 
             Dim Roznica As Double
@@ -675,7 +675,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             End If
 
-            lblPrzekroczenieRóżnica.Text = CStr(Format(CDbl(Roznica), "0.00"))
+            lblPrzekroczenieRóżnica.Text = Format(CDbl(Roznica), "0.00")
 
             ' Limit = -1 marks a cap already reached before this month. Otherwise Limit is the room
             ' left, 2950 in the example. It is kept only when Brutto exceeds it and set to 0,
@@ -697,7 +697,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
             If Limit <= 0 Then
                 lblLimit.Text = ""
             Else
-                lblLimit.Text = CStr(Format(CDbl(Limit), "0.00"))
+                lblLimit.Text = Format(CDbl(Limit), "0.00")
             End If
 
             'End
@@ -718,13 +718,13 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
             If IloczynSumy <= 0 Then
                 lblOgraniczenieMiesięczneTekst.Text = ("Kwota limitu nie została jeszcze przekroczona!")
-                lblPrzekroczenieRóżnica.Text = CStr(Format(0, "0.00"))
+                lblPrzekroczenieRóżnica.Text = Format(0, "0.00")
                 Limit = 0
                 lblLimit.Text = ""
 
 
             Else
-                lblPrzekroczenieRóżnica.Text = CStr(Format(CDbl(IloczynSumy), "0.00"))
+                lblPrzekroczenieRóżnica.Text = Format(CDbl(IloczynSumy), "0.00")
 
                 ' The excess is split between this employer and the second in proportion to their
                 ' pay, and this employer's share is taken off Brutto. E.g. cap 142950, all
@@ -746,7 +746,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                     Else
 
                         lblOgraniczenieMiesięczneTekst.Text = ("Ograniczenie podstawy ubezpieczeń emerytalno-rentowych w b. m. do kwoty:")
-                        lblLimit.Text = CStr(Format(CDbl(Limit), "0.00"))
+                        lblLimit.Text = Format(CDbl(Limit), "0.00")
 
                     End If
                 End If

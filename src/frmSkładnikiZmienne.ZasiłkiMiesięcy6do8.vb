@@ -81,7 +81,7 @@ Partial Public Class frmSkładnikiZmienne
             ' The net invoice is added after the day scaling, so invoices are never prorated by
             ' days worked.
             dblZmiennePodstawaZasiłekMiesiąc6 = dblZmiennePodstawaZasiłekMiesiąc6 + dblZmienneFaktycznyZasiłekMiesiąc6                            'Suma podstawy
-            lblZmienneZasiłekMiesiąc6.Text = CStr(Format(dblZmiennePodstawaZasiłekMiesiąc6, "0.00"))
+            lblZmienneZasiłekMiesiąc6.Text = Format(dblZmiennePodstawaZasiłekMiesiąc6, "0.00")
         Else
             lblZmienneZasiłekMiesiąc6.Text = "0,00"
         End If
@@ -151,7 +151,7 @@ Partial Public Class frmSkładnikiZmienne
             dblFaktura = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc7 / 100 * dblProcent), "0.00"))
             dblZmienneFaktycznyZasiłekMiesiąc7 = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc7 - dblFaktura), "0.00"))
             dblZmiennePodstawaZasiłekMiesiąc7 = dblZmiennePodstawaZasiłekMiesiąc7 + dblZmienneFaktycznyZasiłekMiesiąc7
-            lblZmienneZasiłekMiesiąc7.Text = CStr(Format(dblZmiennePodstawaZasiłekMiesiąc7, "0.00"))
+            lblZmienneZasiłekMiesiąc7.Text = Format(dblZmiennePodstawaZasiłekMiesiąc7, "0.00")
         Else
             lblZmienneZasiłekMiesiąc7.Text = "0,00"
         End If
@@ -210,7 +210,7 @@ Partial Public Class frmSkładnikiZmienne
             dblFaktura = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc7 / 100 * dblProcent), "0.00"))
             dblZmienneFaktycznyZasiłekMiesiąc7 = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc7 - dblFaktura), "0.00"))
             dblZmiennePodstawaZasiłekMiesiąc7 = dblZmiennePodstawaZasiłekMiesiąc7 + dblZmienneFaktycznyZasiłekMiesiąc7
-            lblZmienneZasiłekMiesiąc7.Text = CStr(Format(dblZmiennePodstawaZasiłekMiesiąc7, "0.00"))
+            lblZmienneZasiłekMiesiąc7.Text = Format(dblZmiennePodstawaZasiłekMiesiąc7, "0.00")
         Else
             lblZmienneZasiłekMiesiąc7.Text = "0,00"
         End If
@@ -273,7 +273,7 @@ Partial Public Class frmSkładnikiZmienne
             dblFaktura = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc8 / 100 * dblProcent), "0.00"))
             dblZmienneFaktycznyZasiłekMiesiąc8 = CDbl(Format((dblZmienneFaktycznyZasiłekMiesiąc8 - dblFaktura), "0.00"))
             dblZmiennePodstawaZasiłekMiesiąc8 = dblZmiennePodstawaZasiłekMiesiąc8 + dblZmienneFaktycznyZasiłekMiesiąc8
-            lblZmienneZasiłekMiesiąc8.Text = CStr(Format(dblZmiennePodstawaZasiłekMiesiąc8, "0.00"))
+            lblZmienneZasiłekMiesiąc8.Text = Format(dblZmiennePodstawaZasiłekMiesiąc8, "0.00")
         Else
             lblZmienneZasiłekMiesiąc8.Text = "0,00"
         End If
