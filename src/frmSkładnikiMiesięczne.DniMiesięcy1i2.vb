@@ -16,7 +16,7 @@ Partial Public Class frmSkładnikiMiesięczne
         ' Empty text is accepted silently so the box can be cleared while typing. The Leave
         ' handler later writes "0" into it.
         If txtPrzepracowałMiesiąc1.Text = "" Then
-        ElseIf Not (IsNumeric(txtPrzepracowałMiesiąc1.Text)) OrElse Not Integer.TryParse(txtPrzepracowałMiesiąc1.Text, PrzepracowałDni) OrElse PrzepracowałDni < 0 Then
+        ElseIf Not JestLiczbąDni(txtPrzepracowałMiesiąc1.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
             ' Clearing the text inside its own TextChanged handler runs this handler again with
             ' empty text. That nested run takes the empty branch. When control returns here, the

@@ -181,7 +181,7 @@ ChorobaJestPusta:
         If txtPrzepracowałMiesiąc5.Text = "" Then
             GoTo Koniec
         End If
-        If Not Integer.TryParse(txtPrzepracowałMiesiąc5.Text, Przepracował) OrElse Przepracował < 0 Then
+        If Not JestLiczbąDni(txtPrzepracowałMiesiąc5.Text) Then
             MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!")
             txtPrzepracowałMiesiąc5.Text = ""
         Else

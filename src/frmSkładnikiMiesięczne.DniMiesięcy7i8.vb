@@ -15,7 +15,7 @@ Partial Public Class frmSkładnikiMiesięczne
 
             ' Only a whole number of 0 or more is accepted, because every sum below reads this box
             ' with Integer.TryParse.
-            If Not Integer.TryParse(txtNieusprawiedliwiona7.Text, intNieusprawiedliwiona) OrElse intNieusprawiedliwiona < 0 Then
+            If Not JestLiczbąDni(txtNieusprawiedliwiona7.Text) Then
 
                 MsgBox("Wprowadzona wartość jest błędna! Ilość dni musi być liczbą większą lub równą 0!", MsgBoxStyle.OkOnly)
                 ' Setting Text raises this handler again with an empty string. That nested run
